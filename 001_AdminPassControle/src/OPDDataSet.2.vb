@@ -1,0 +1,7 @@
+Partial Class OPDDataSet
+
+    Partial Class UserFormsDataTable
+
+    End Class
+
+End Class

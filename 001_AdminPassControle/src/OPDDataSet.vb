@@ -1,0 +1,6 @@
+Partial Public Class OPDDataSet
+    Partial Class AbookDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class MDIParent1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BalanceSheetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProfitLossAcToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AccontBookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CashBankBookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LedgerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupSummaryToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdminToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateUserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetPermissionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoginHistoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RunAutomaticStatementsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BackupDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestoreDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RegisterSoftwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CalciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotepadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents lblConfiguration As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblOPDPaper As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblIPDPaper As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblNewOPD As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblPatHistory As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblLabTest As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblSysExamination As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblGenExamination As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblPrescription As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblDischarge As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblNewIPD As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblDischargeCert As System.Windows.Forms.LinkLabel
+End Class
