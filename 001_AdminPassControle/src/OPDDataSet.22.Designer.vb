@@ -579,6 +579,47 @@ Partial Public Class OPDDataSet
             Me.columnALedID = MyBase.Columns("ALedID")
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnInvoiceID = New Global.System.Data.DataColumn("InvoiceID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvoiceID)
+            Me.columnTransID = New Global.System.Data.DataColumn("TransID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTransID)
+            Me.columnReference = New Global.System.Data.DataColumn("Reference", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReference)
+            Me.columnLastModifiedDate = New Global.System.Data.DataColumn("LastModifiedDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastModifiedDate)
+            Me.columnTax = New Global.System.Data.DataColumn("Tax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTax)
+            Me.columnDiscount = New Global.System.Data.DataColumn("Discount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiscount)
+            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmount)
+            Me.columnRemark = New Global.System.Data.DataColumn("Remark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRemark)
+            Me.columnOther = New Global.System.Data.DataColumn("Other", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOther)
+            Me.columnLedID = New Global.System.Data.DataColumn("LedID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLedID)
+            Me.columnALedID = New Global.System.Data.DataColumn("ALedID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnALedID)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnInvoiceID}, true))
+            Me.columnInvoiceID.AutoIncrement = true
+            Me.columnInvoiceID.AllowDBNull = false
+            Me.columnInvoiceID.ReadOnly = true
+            Me.columnInvoiceID.Unique = true
+            Me.columnTransID.AllowDBNull = false
+            Me.columnReference.MaxLength = 150
+            Me.columnTax.AllowDBNull = false
+            Me.columnDiscount.AllowDBNull = false
+            Me.columnAmount.AllowDBNull = false
+            Me.columnRemark.AllowDBNull = false
+            Me.columnRemark.MaxLength = 250
+            Me.columnOther.AllowDBNull = false
+            Me.columnLedID.AllowDBNull = false
+            Me.columnALedID.AllowDBNull = false
+        End Sub
+        
     End Class
     
 End Class

@@ -1,4 +1,5 @@
 Public Class frmComment
+    Inherits System.Windows.Forms.Form
     Public Sub New(ByVal PID As Integer, ByVal FN As String, ByVal LN As String, ByVal Age As Integer, ByVal Sex As String)
         MyBase.New()
         ' Call
@@ -19,12 +20,20 @@ Public Class frmComment
     Friend WithEvents tctstatus As System.Windows.Forms.TextBox
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPID As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxName As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxAge As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxSex As System.Windows.Forms.TextBox
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.tctstatus = New System.Windows.Forms.TextBox
         Me.Label36 = New System.Windows.Forms.Label
         Me.Label37 = New System.Windows.Forms.Label
+        Me.TextBoxPID = New System.Windows.Forms.TextBox
+        Me.TextBoxName = New System.Windows.Forms.TextBox
+        Me.TextBoxAge = New System.Windows.Forms.TextBox
+        Me.TextBoxSex = New System.Windows.Forms.TextBox
         Me.GroupBox2.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -77,11 +86,47 @@ Public Class frmComment
         Me.Label37.Size = New System.Drawing.Size(80, 72)
         Me.Label37.TabIndex = 21
         '
+        'TextBoxPID
+        '
+        Me.TextBoxPID.Location = New System.Drawing.Point(8, 16)
+        Me.TextBoxPID.Name = "TextBoxPID"
+        Me.TextBoxPID.ReadOnly = True
+        Me.TextBoxPID.Size = New System.Drawing.Size(96, 20)
+        Me.TextBoxPID.TabIndex = 1
+        '
+        'TextBoxName
+        '
+        Me.TextBoxName.Location = New System.Drawing.Point(8, 48)
+        Me.TextBoxName.Name = "TextBoxName"
+        Me.TextBoxName.ReadOnly = True
+        Me.TextBoxName.Size = New System.Drawing.Size(328, 20)
+        Me.TextBoxName.TabIndex = 2
+        '
+        'TextBoxAge
+        '
+        Me.TextBoxAge.Location = New System.Drawing.Point(8, 80)
+        Me.TextBoxAge.Name = "TextBoxAge"
+        Me.TextBoxAge.ReadOnly = True
+        Me.TextBoxAge.Size = New System.Drawing.Size(96, 20)
+        Me.TextBoxAge.TabIndex = 3
+        '
+        'TextBoxSex
+        '
+        Me.TextBoxSex.Location = New System.Drawing.Point(8, 112)
+        Me.TextBoxSex.Name = "TextBoxSex"
+        Me.TextBoxSex.ReadOnly = True
+        Me.TextBoxSex.Size = New System.Drawing.Size(96, 20)
+        Me.TextBoxSex.TabIndex = 4
+        '
         'frmComment
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(352, 616)
         Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.TextBoxPID)
+        Me.Controls.Add(Me.TextBoxName)
+        Me.Controls.Add(Me.TextBoxAge)
+        Me.Controls.Add(Me.TextBoxSex)
         Me.Name = "frmComment"
         Me.Text = "Comment Details"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized

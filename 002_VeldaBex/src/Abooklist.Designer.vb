@@ -24,9 +24,9 @@ Partial Class Abooklist
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet()
+        Me.DS = New AdminPassControle.OPDDataSet()
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.AbookTableAdapter = New VeldaBex.OPDDataSetTableAdapters.AbookTableAdapter()
+        Me.AbookTableAdapter = New AdminPassControle.OPDDataSetTableAdapters.AbookTableAdapter()
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
         Me.AbookviewTableAdapter = New VeldaBex.OPDDataSetTableAdapters.abookviewTableAdapter()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
@@ -413,9 +413,9 @@ Partial Class Abooklist
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents AbookTableAdapter As VeldaBex.OPDDataSetTableAdapters.AbookTableAdapter
+    Friend WithEvents AbookTableAdapter As AdminPassControle.OPDDataSetTableAdapters.AbookTableAdapter
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
     Friend WithEvents AbookviewTableAdapter As VeldaBex.OPDDataSetTableAdapters.abookviewTableAdapter

@@ -24,7 +24,7 @@ Partial Class Admit
         Dim DataGridViewCellStyle38 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle39 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
         Me.OPDHistoryTableAdapter = New VeldaBex.OPDDataSetTableAdapters.OPDHistoryTableAdapter
@@ -602,7 +602,7 @@ Partial Class Admit
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
     Friend WithEvents OPDHistoryTableAdapter As VeldaBex.OPDDataSetTableAdapters.OPDHistoryTableAdapter

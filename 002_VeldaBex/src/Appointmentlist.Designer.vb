@@ -26,7 +26,7 @@ Partial Class Appointmentlist
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Appointmentlist))
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.TreeView1 = New System.Windows.Forms.TreeView
         Me.ImageList2 = New System.Windows.Forms.ImageList(Me.components)
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
@@ -433,7 +433,7 @@ Partial Class Appointmentlist
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
     Friend WithEvents ImageList2 As System.Windows.Forms.ImageList

@@ -35,8 +35,8 @@ Partial Class Appointments
         Me.Label6 = New System.Windows.Forms.Label
         Me.Avenue = New System.Windows.Forms.TextBox
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.OPDDataSet = New VeldaBex.OPDDataSet
-        Me.AbookTableAdapter = New VeldaBex.OPDDataSetTableAdapters.AbookTableAdapter
+        Me.OPDDataSet = New AdminPassControle.OPDDataSet
+        Me.AbookTableAdapter = New AdminPassControle.OPDDataSetTableAdapters.AbookTableAdapter
         Me.Aname = New System.Windows.Forms.ComboBox
         Me.Button1 = New System.Windows.Forms.Button
         Me.Label5 = New System.Windows.Forms.Label
@@ -405,8 +405,8 @@ Partial Class Appointments
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Avenue As System.Windows.Forms.TextBox
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents OPDDataSet As VeldaBex.OPDDataSet
-    Friend WithEvents AbookTableAdapter As VeldaBex.OPDDataSetTableAdapters.AbookTableAdapter
+    Friend WithEvents OPDDataSet As AdminPassControle.OPDDataSet
+    Friend WithEvents AbookTableAdapter As AdminPassControle.OPDDataSetTableAdapters.AbookTableAdapter
     Friend WithEvents Aname As System.Windows.Forms.ComboBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label

@@ -36,7 +36,7 @@ Partial Class Dcert
         Me.PatientID = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.TreeView1 = New System.Windows.Forms.TreeView
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.MCTableAdapter = New VeldaBex.OPDDataSetTableAdapters.MCTableAdapter
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
@@ -456,7 +456,7 @@ Partial Class Dcert
     End Sub
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents MCTableAdapter As VeldaBex.OPDDataSetTableAdapters.MCTableAdapter
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource

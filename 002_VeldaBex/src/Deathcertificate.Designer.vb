@@ -35,7 +35,7 @@ Partial Class Deathcertificate
         Me.Label9 = New System.Windows.Forms.Label
         Me.Label10 = New System.Windows.Forms.Label
         Me.Label11 = New System.Windows.Forms.Label
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.DT = New VeldaBex.OPDDataSetTableAdapters.DeathCertificateTableAdapter
         Me.ResA = New System.Windows.Forms.TextBox
@@ -434,7 +434,7 @@ Partial Class Deathcertificate
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents DT As VeldaBex.OPDDataSetTableAdapters.DeathCertificateTableAdapter
     Friend WithEvents ResA As System.Windows.Forms.TextBox

@@ -25,7 +25,7 @@ Partial Class Dislist
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.DataSet1 = New VeldaBex.DataSet1
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
         Me.OPDHistoryTableAdapter = New VeldaBex.OPDDataSetTableAdapters.OPDHistoryTableAdapter
@@ -546,7 +546,7 @@ Partial Class Dislist
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
     Friend WithEvents OPDHistoryTableAdapter As VeldaBex.OPDDataSetTableAdapters.OPDHistoryTableAdapter

@@ -24,7 +24,7 @@ Partial Class Doctorlist
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.DocDBTableAdapter = New VeldaBex.OPDDataSetTableAdapters.DocDBTableAdapter
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
@@ -401,7 +401,7 @@ Partial Class Doctorlist
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents DocDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.DocDBTableAdapter
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource

@@ -30,7 +30,7 @@ Partial Class DrugEntry
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button4 = New System.Windows.Forms.Button
         Me.Cat = New System.Windows.Forms.ComboBox
-        Me.OPDDataSet = New VeldaBex.OPDDataSet
+        Me.OPDDataSet = New AdminPassControle.OPDDataSet
         Me.Button1 = New System.Windows.Forms.Button
         Me.EID = New System.Windows.Forms.Label
         Me.mfg = New System.Windows.Forms.TextBox
@@ -321,7 +321,7 @@ Partial Class DrugEntry
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Dname As System.Windows.Forms.TextBox
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents OPDDataSet As VeldaBex.OPDDataSet
+    Friend WithEvents OPDDataSet As AdminPassControle.OPDDataSet
     Friend WithEvents FDrugCategaryTableAdapter As VeldaBex.OPDDataSetTableAdapters.FDrugCategaryTableAdapter
     Friend WithEvents bttnPeriod As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

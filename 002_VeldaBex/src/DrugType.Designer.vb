@@ -28,7 +28,7 @@ Partial Class DrugType
         Me.DTID = New System.Windows.Forms.Label
         Me.Dname = New System.Windows.Forms.ComboBox
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.DTname = New System.Windows.Forms.TextBox
         Me.Button6 = New System.Windows.Forms.Button
         Me.Label15 = New System.Windows.Forms.Label
@@ -406,7 +406,7 @@ Partial Class DrugType
     Friend WithEvents days As System.Windows.Forms.TextBox
     Friend WithEvents Desc As System.Windows.Forms.TextBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents FDDrugHeadTableAdapter As VeldaBex.OPDDataSetTableAdapters.FDDrugHeadTableAdapter
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -24,7 +24,7 @@ Partial Class Drugs
         Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Drugs))
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.DT = New VeldaBex.OPDDataSetTableAdapters.FDDrugHeadTableAdapter
         Me.Label2 = New System.Windows.Forms.Label
         Me.PanelBottom = New System.Windows.Forms.Panel
@@ -350,7 +350,7 @@ Partial Class Drugs
 
     End Sub
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents DT As VeldaBex.OPDDataSetTableAdapters.FDDrugHeadTableAdapter
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents PanelBottom As System.Windows.Forms.Panel

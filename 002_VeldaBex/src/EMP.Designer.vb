@@ -22,7 +22,7 @@ Partial Class EMP
         Me.components = New System.ComponentModel.Container
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(EMP))
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.OpdDataSet1 = New VeldaBex.OPDDataSet
+        Me.OpdDataSet1 = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
@@ -1330,7 +1330,7 @@ Partial Class EMP
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents OpdDataSet1 As VeldaBex.OPDDataSet
+    Friend WithEvents OpdDataSet1 As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents DepartmentTableAdapter As VeldaBex.OPDDataSetTableAdapters.DepartmentTableAdapter
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource

@@ -23,9 +23,9 @@ Partial Class Enquirylist
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Enquirylist))
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.DS = New VeldaBex.OPDDataSet()
+        Me.DS = New AdminPassControle.OPDDataSet()
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.EnquiryTableAdapter = New VeldaBex.OPDDataSetTableAdapters.EnquiryTableAdapter()
+        Me.EnquiryTableAdapter = New AdminPassControle.OPDDataSetTableAdapters.EnquiryTableAdapter()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.PanelTop = New System.Windows.Forms.Panel()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
@@ -326,9 +326,9 @@ Partial Class Enquirylist
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents EnquiryTableAdapter As VeldaBex.OPDDataSetTableAdapters.EnquiryTableAdapter
+    Friend WithEvents EnquiryTableAdapter As AdminPassControle.OPDDataSetTableAdapters.EnquiryTableAdapter
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents PanelTop As System.Windows.Forms.Panel
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip

@@ -27,7 +27,7 @@ Partial Class HeadDisplay
         Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(HeadDisplay))
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.FHdesignTableAdapter = New VeldaBex.OPDDataSetTableAdapters.FHdesignTableAdapter
         Me.PanelBottom = New System.Windows.Forms.Panel
@@ -422,7 +422,7 @@ Partial Class HeadDisplay
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents FHdesignTableAdapter As VeldaBex.OPDDataSetTableAdapters.FHdesignTableAdapter
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList

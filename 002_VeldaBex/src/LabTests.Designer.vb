@@ -28,7 +28,7 @@ Partial Class LabTests
         Me.Tnote = New System.Windows.Forms.TextBox
         Me.FHdesignFTdesignBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.FHdesignTableAdapter = New VeldaBex.OPDDataSetTableAdapters.FHdesignTableAdapter
         Me.FTdesignTableAdapter = New VeldaBex.OPDDataSetTableAdapters.FTdesignTableAdapter
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
@@ -42,7 +42,7 @@ Partial Class LabTests
         Me.POP = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.DeleteEntryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BindingSource4 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.LabTemplateTableAdapter = New VeldaBex.OPDDataSetTableAdapters.LabTemplateTableAdapter
+        Me.LabTemplateTableAdapter = New AdminPassControle.OPDDataSetTableAdapters.LabTemplateTableAdapter
         Me.PanelTop = New System.Windows.Forms.Panel
         Me.Label10 = New System.Windows.Forms.Label
         Me.Button4 = New System.Windows.Forms.Button
@@ -762,7 +762,7 @@ Partial Class LabTests
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Tnote As System.Windows.Forms.TextBox
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents FHdesignTableAdapter As VeldaBex.OPDDataSetTableAdapters.FHdesignTableAdapter
     Friend WithEvents FHdesignFTdesignBindingSource As System.Windows.Forms.BindingSource
@@ -778,7 +778,7 @@ Partial Class LabTests
     Friend WithEvents POP As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents DeleteEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BindingSource4 As System.Windows.Forms.BindingSource
-    Friend WithEvents LabTemplateTableAdapter As VeldaBex.OPDDataSetTableAdapters.LabTemplateTableAdapter
+    Friend WithEvents LabTemplateTableAdapter As AdminPassControle.OPDDataSetTableAdapters.LabTemplateTableAdapter
     Friend WithEvents PanelTop As System.Windows.Forms.Panel
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label

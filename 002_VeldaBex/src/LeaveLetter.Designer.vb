@@ -29,7 +29,7 @@ Partial Class LeaveLetter
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.DS = New VeldaBex.OPDDataSet()
+        Me.DS = New AdminPassControle.OPDDataSet()
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.DT = New VeldaBex.OPDDataSetTableAdapters.LeavCertificateTableAdapter()
         Me.Ltxt = New System.Windows.Forms.TextBox()
@@ -331,7 +331,7 @@ Partial Class LeaveLetter
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents DT As VeldaBex.OPDDataSetTableAdapters.LeavCertificateTableAdapter
     Friend WithEvents Ltxt As System.Windows.Forms.TextBox

@@ -162,7 +162,7 @@ Partial Class MDIParent1
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
         Me.LoginHistoryTableAdapter = New VeldaBex.DataSet1TableAdapters.LoginHistoryTableAdapter
         Me.SettingATableAdapter = New VeldaBex.OPDDataSetTableAdapters.SettingATableAdapter
-        Me.OPDDataSet = New VeldaBex.OPDDataSet
+        Me.OPDDataSet = New AdminPassControle.OPDDataSet
         Me.ClinicInformtionTableAdapter1 = New VeldaBex.VeldaBexDataSetTableAdapters.ClinicInformtionTableAdapter
         Me.VeldaBexDataSet = New VeldaBex.VeldaBexDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)

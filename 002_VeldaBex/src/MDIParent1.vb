@@ -25,7 +25,7 @@ Partial Public Class MDIParent1
     Friend WithEvents LoginHistoryTableAdapter As VeldaBex.DataSet1TableAdapters.LoginHistoryTableAdapter
     Friend WithEvents SettingATableAdapter As VeldaBex.OPDDataSetTableAdapters.SettingATableAdapter
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents OPDDataSet As VeldaBex.OPDDataSet
+    Friend WithEvents OPDDataSet As AdminPassControle.OPDDataSet
     Friend WithEvents ClinicInformtionTableAdapter1 As VeldaBex.VeldaBexDataSetTableAdapters.ClinicInformtionTableAdapter
     Friend WithEvents VeldaBexDataSet As VeldaBex.VeldaBexDataSet
     Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer

@@ -23,7 +23,7 @@ Partial Class MRNEntry
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MRNEntry))
         Me.Pname = New System.Windows.Forms.ComboBox
         Me.BndSrcMRN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.Desc = New System.Windows.Forms.TextBox
         Me.Label14 = New System.Windows.Forms.Label
         Me.Label4 = New System.Windows.Forms.Label
@@ -269,7 +269,7 @@ Partial Class MRNEntry
     Friend WithEvents Cancel As System.Windows.Forms.Button
     Friend WithEvents Save As System.Windows.Forms.Button
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents tme As System.Windows.Forms.DateTimePicker
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel

@@ -1,4 +1,4 @@
-Imports VeldaBex.OPDDataSet
+Imports AdminPassControle.OPDDataSet
 
 Public Class MRNEntry
     Dim G As New glob

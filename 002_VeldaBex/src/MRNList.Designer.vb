@@ -54,9 +54,9 @@ Partial Class MRNList
         Me.MRNTime = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.PatName = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Status = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BndSrcMRN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.MedicalRecordTableAdapter = New VeldaBex.OPDDataSetTableAdapters.MedicalRecordTableAdapter
+        Me.MedicalRecordTableAdapter = New AdminPassControle.OPDDataSetTableAdapters.MedicalRecordTableAdapter
         Me.PanelTop.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -405,7 +405,7 @@ Partial Class MRNList
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents PanelTop As System.Windows.Forms.Panel
     Friend WithEvents Entrydate As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents NewToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ModifyToolStripButton As System.Windows.Forms.ToolStripButton
@@ -426,7 +426,7 @@ Partial Class MRNList
     Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents BndSrcMRN As System.Windows.Forms.BindingSource
-    Friend WithEvents MedicalRecordTableAdapter As VeldaBex.OPDDataSetTableAdapters.MedicalRecordTableAdapter
+    Friend WithEvents MedicalRecordTableAdapter As AdminPassControle.OPDDataSetTableAdapters.MedicalRecordTableAdapter
     Friend WithEvents MNR As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MRNdate As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents MRNTime As System.Windows.Forms.DataGridViewTextBoxColumn

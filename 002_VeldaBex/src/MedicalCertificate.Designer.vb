@@ -28,7 +28,7 @@ Partial Class MedicalCertificate
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.MTxt = New System.Windows.Forms.TextBox()
-        Me.DS = New VeldaBex.OPDDataSet()
+        Me.DS = New AdminPassControle.OPDDataSet()
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.DT = New VeldaBex.OPDDataSetTableAdapters.MedCertificateTableAdapter()
         Me.Panel2 = New System.Windows.Forms.Panel()
@@ -262,7 +262,7 @@ Partial Class MedicalCertificate
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents DT As VeldaBex.OPDDataSetTableAdapters.MedCertificateTableAdapter
     Friend WithEvents MTxt As System.Windows.Forms.TextBox

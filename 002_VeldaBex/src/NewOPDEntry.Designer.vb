@@ -23,7 +23,7 @@ Partial Class NewOPDEntry
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(NewOPDEntry))
         Me.cmbMRN = New System.Windows.Forms.ComboBox
         Me.BndSrcMRN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.Desc = New System.Windows.Forms.TextBox
         Me.Label14 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
@@ -44,7 +44,7 @@ Partial Class NewOPDEntry
         Me.Adate = New System.Windows.Forms.DateTimePicker
         Me.Label5 = New System.Windows.Forms.Label
         Me.Label27 = New System.Windows.Forms.Label
-        Me.MedicalRecordTableAdapter = New VeldaBex.OPDDataSetTableAdapters.MedicalRecordTableAdapter
+        Me.MedicalRecordTableAdapter = New AdminPassControle.OPDDataSetTableAdapters.MedicalRecordTableAdapter
         CType(Me.BndSrcMRN, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DS, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DT, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -294,7 +294,7 @@ Partial Class NewOPDEntry
     Friend WithEvents Save As System.Windows.Forms.Button
     Friend WithEvents Idoc As System.Windows.Forms.ComboBox
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents DT As System.Windows.Forms.BindingSource
     Friend WithEvents DocDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.DocDBTableAdapter
     Friend WithEvents tme As System.Windows.Forms.DateTimePicker
@@ -305,7 +305,7 @@ Partial Class NewOPDEntry
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents BndSrcMRN As System.Windows.Forms.BindingSource
-    Friend WithEvents MedicalRecordTableAdapter As VeldaBex.OPDDataSetTableAdapters.MedicalRecordTableAdapter
+    Friend WithEvents MedicalRecordTableAdapter As AdminPassControle.OPDDataSetTableAdapters.MedicalRecordTableAdapter
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtPName As System.Windows.Forms.TextBox
 End Class

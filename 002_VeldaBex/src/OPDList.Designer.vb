@@ -58,7 +58,7 @@ Partial Class OPDList
         Me.DisDate = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.AdmitID = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.BindingSource4 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.OpdGEviewTableAdapter = New VeldaBex.OPDDataSetTableAdapters.OpdGEviewTableAdapter
         Me.BindingSource5 = New System.Windows.Forms.BindingSource(Me.components)
         Me.BindingSource7 = New System.Windows.Forms.BindingSource(Me.components)
@@ -74,7 +74,7 @@ Partial Class OPDList
         Me.OpdtreatviewTableAdapter = New VeldaBex.OPDDataSetTableAdapters.opdtreatviewTableAdapter
         Me.OpdDisTableAdapter1 = New VeldaBex.OPDDataSetTableAdapters.OPDDisTableAdapter
         Me.BindingSource8 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.MedicalRecordTableAdapter = New VeldaBex.OPDDataSetTableAdapters.MedicalRecordTableAdapter
+        Me.MedicalRecordTableAdapter = New AdminPassControle.OPDDataSetTableAdapters.MedicalRecordTableAdapter
         Me.PanelTop.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -540,7 +540,7 @@ Partial Class OPDList
     Friend WithEvents PanelTop As System.Windows.Forms.Panel
     Friend WithEvents Entrydate As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents BindingSource4 As System.Windows.Forms.BindingSource
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents OpdGEviewTableAdapter As VeldaBex.OPDDataSetTableAdapters.OpdGEviewTableAdapter
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents BindingSource5 As System.Windows.Forms.BindingSource
@@ -583,6 +583,6 @@ Partial Class OPDList
     Friend WithEvents DisDate As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents AdmitID As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents BindingSource8 As System.Windows.Forms.BindingSource
-    Friend WithEvents MedicalRecordTableAdapter As VeldaBex.OPDDataSetTableAdapters.MedicalRecordTableAdapter
+    Friend WithEvents MedicalRecordTableAdapter As AdminPassControle.OPDDataSetTableAdapters.MedicalRecordTableAdapter
 
 End Class

@@ -24,7 +24,7 @@ Partial Class OPDO
         Dim DataGridViewCellStyle10 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(OPDO))
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.OPDDisTableAdapter = New VeldaBex.OPDDataSetTableAdapters.OPDDisTableAdapter
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
@@ -540,7 +540,7 @@ Partial Class OPDO
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents OPDDisTableAdapter As VeldaBex.OPDDataSetTableAdapters.OPDDisTableAdapter
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource

@@ -60,7 +60,7 @@ Partial Class OPDOCer
         Me.DocName = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.AdmitDate = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DisDate = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.OPDDisTableAdapter = New VeldaBex.OPDDataSetTableAdapters.OPDDisTableAdapter
         Me.BindingSource3 = New System.Windows.Forms.BindingSource(Me.components)
@@ -589,7 +589,7 @@ Partial Class OPDOCer
     Friend WithEvents Button6 As System.Windows.Forms.Button
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents OPDDisTableAdapter As VeldaBex.OPDDataSetTableAdapters.OPDDisTableAdapter
     Friend WithEvents BindingSource3 As System.Windows.Forms.BindingSource

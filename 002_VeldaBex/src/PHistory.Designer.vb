@@ -24,7 +24,7 @@ Partial Class PHistory
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.ParticularTableAdapter = New VeldaBex.OPDDataSetTableAdapters.ParticularTableAdapter
         Me.PHeading = New System.Windows.Forms.ComboBox
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
@@ -605,7 +605,7 @@ Partial Class PHistory
 
     End Sub
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents ParticularTableAdapter As VeldaBex.OPDDataSetTableAdapters.ParticularTableAdapter
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents PHistoryDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.PHistoryDBTableAdapter

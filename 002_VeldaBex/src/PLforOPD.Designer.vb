@@ -23,7 +23,7 @@ Partial Class PLforOPD
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(PLforOPD))
         Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.PatientDBTableAdapter = New VeldaBex.OPDDataSetTableAdapters.PatientDBTableAdapter
         Me.Popdview1TableAdapter = New VeldaBex.OPDDataSetTableAdapters.Popdview1TableAdapter
@@ -388,7 +388,7 @@ Partial Class PLforOPD
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents PatientDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.PatientDBTableAdapter
     Friend WithEvents Popdview1TableAdapter As VeldaBex.OPDDataSetTableAdapters.Popdview1TableAdapter

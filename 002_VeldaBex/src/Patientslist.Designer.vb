@@ -25,7 +25,7 @@ Partial Class Patientslist
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Patientslist))
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.PatientDBTableAdapter = New VeldaBex.OPDDataSetTableAdapters.PatientDBTableAdapter
         Me.Popdview1TableAdapter = New VeldaBex.OPDDataSetTableAdapters.Popdview1TableAdapter
@@ -403,7 +403,7 @@ Partial Class Patientslist
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents PatientDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.PatientDBTableAdapter
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource

@@ -32,7 +32,7 @@ Partial Class RInput
         Me.Button1 = New System.Windows.Forms.Button
         Me.heading = New System.Windows.Forms.Label
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.OPDDataSet = New VeldaBex.OPDDataSet
+        Me.OPDDataSet = New AdminPassControle.OPDDataSet
         Me.OPDDBTableAdapter = New VeldaBex.OPDDataSetTableAdapters.OPDDBTableAdapter
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
         Me.AdmitTableAdapter = New VeldaBex.OPDDataSetTableAdapters.AdmitTableAdapter
@@ -216,7 +216,7 @@ Partial Class RInput
     Private WithEvents Pic As System.Windows.Forms.PictureBox
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents OPDDataSet As VeldaBex.OPDDataSet
+    Friend WithEvents OPDDataSet As AdminPassControle.OPDDataSet
     Friend WithEvents OPDDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.OPDDBTableAdapter
     Friend WithEvents heading As System.Windows.Forms.Label
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource

@@ -26,7 +26,7 @@ Partial Class RefLetter
         Me.Desc = New System.Windows.Forms.TextBox
         Me.Button5 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.DT = New VeldaBex.OPDDataSetTableAdapters.RefLetterTableAdapter
         Me.Atime = New System.Windows.Forms.DateTimePicker
@@ -237,7 +237,7 @@ Partial Class RefLetter
     Friend WithEvents Desc As System.Windows.Forms.TextBox
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents DT As VeldaBex.OPDDataSetTableAdapters.RefLetterTableAdapter
     Friend WithEvents Atime As System.Windows.Forms.DateTimePicker

@@ -30,7 +30,7 @@ Partial Class ReportView
         Me.PanelBottom = New System.Windows.Forms.Panel
         Me.CrystalReportViewer = New CrystalDecisions.Windows.Forms.CrystalReportViewer
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.OPDDataSet = New VeldaBex.OPDDataSet
+        Me.OPDDataSet = New AdminPassControle.OPDDataSet
         Me.PdetailsreportviewTableAdapter = New VeldaBex.OPDDataSetTableAdapters.PdetailsreportviewTableAdapter
         Me.PHistoryDBTableAdapter = New VeldaBex.OPDDataSetTableAdapters.PHistoryDBTableAdapter
         Me.ParticularTableAdapter = New VeldaBex.OPDDataSetTableAdapters.ParticularTableAdapter
@@ -339,7 +339,7 @@ Partial Class ReportView
     Friend WithEvents ItemNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents QuantiryDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents OPDDataSet As VeldaBex.OPDDataSet
+    Friend WithEvents OPDDataSet As AdminPassControle.OPDDataSet
     Friend WithEvents PdetailsreportviewTableAdapter As VeldaBex.OPDDataSetTableAdapters.PdetailsreportviewTableAdapter
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
     Friend WithEvents PHistoryDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.PHistoryDBTableAdapter

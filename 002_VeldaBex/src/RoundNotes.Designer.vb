@@ -31,7 +31,7 @@ Partial Class RoundNotes
         Me.Button8 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button3 = New System.Windows.Forms.Button()
-        Me.DS = New VeldaBex.OPDDataSet()
+        Me.DS = New AdminPassControle.OPDDataSet()
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
         Me.BindingSource3 = New System.Windows.Forms.BindingSource(Me.components)
         Me.DrugsTreatDBBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -39,7 +39,7 @@ Partial Class RoundNotes
         Me.AdrugtreatTableAdapter = New VeldaBex.OPDDataSetTableAdapters.AdrugtreatTableAdapter()
         Me.DocDBTableAdapter = New VeldaBex.OPDDataSetTableAdapters.DocDBTableAdapter()
         Me.BindingSource4 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TemplateTableAdapter = New VeldaBex.OPDDataSetTableAdapters.TemplateTableAdapter()
+        Me.TemplateTableAdapter = New AdminPassControle.OPDDataSetTableAdapters.TemplateTableAdapter()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label15 = New System.Windows.Forms.Label()
         Me.Label16 = New System.Windows.Forms.Label()
@@ -1081,7 +1081,7 @@ Partial Class RoundNotes
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
     Friend WithEvents BindingSource3 As System.Windows.Forms.BindingSource
     Friend WithEvents DrugsTreatDBBindingSource As System.Windows.Forms.BindingSource
@@ -1089,7 +1089,7 @@ Partial Class RoundNotes
     Friend WithEvents AdrugtreatTableAdapter As VeldaBex.OPDDataSetTableAdapters.AdrugtreatTableAdapter
     Friend WithEvents DocDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.DocDBTableAdapter
     Friend WithEvents BindingSource4 As System.Windows.Forms.BindingSource
-    Friend WithEvents TemplateTableAdapter As VeldaBex.OPDDataSetTableAdapters.TemplateTableAdapter
+    Friend WithEvents TemplateTableAdapter As AdminPassControle.OPDDataSetTableAdapters.TemplateTableAdapter
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label

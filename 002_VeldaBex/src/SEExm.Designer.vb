@@ -25,7 +25,7 @@ Partial Class SEExm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SEExm))
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet()
+        Me.DS = New AdminPassControle.OPDDataSet()
         Me.SEParticularBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.SEHistoryDBTableAdapter = New VeldaBex.OPDDataSetTableAdapters.SEHistoryDBTableAdapter()
         Me.SEParticularTableAdapter = New VeldaBex.OPDDataSetTableAdapters.SEParticularTableAdapter()
@@ -630,7 +630,7 @@ Partial Class SEExm
 
     End Sub
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents SEParticularBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents SEHistoryDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.SEHistoryDBTableAdapter
     Friend WithEvents SEParticularTableAdapter As VeldaBex.OPDDataSetTableAdapters.SEParticularTableAdapter

@@ -33,7 +33,7 @@ Partial Class TitleGroup
         Me.Details = New System.Windows.Forms.TextBox
         Me.Ingroup = New System.Windows.Forms.ComboBox
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.MG = New System.Windows.Forms.ComboBox
@@ -285,7 +285,7 @@ Partial Class TitleGroup
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents MG As System.Windows.Forms.ComboBox
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents FHdesignTableAdapter As VeldaBex.OPDDataSetTableAdapters.FHdesignTableAdapter
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource

@@ -32,7 +32,7 @@ Partial Class Wbedentry
         Me.Detail = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.Ingroup = New System.Windows.Forms.ComboBox
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.WardTableAdapter = New VeldaBex.OPDDataSetTableAdapters.WardTableAdapter
         Me.Panel1 = New System.Windows.Forms.Panel
@@ -269,7 +269,7 @@ Partial Class Wbedentry
     Friend WithEvents Detail As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Ingroup As System.Windows.Forms.ComboBox
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents WardTableAdapter As VeldaBex.OPDDataSetTableAdapters.WardTableAdapter
     Friend WithEvents Panel1 As System.Windows.Forms.Panel

@@ -29,9 +29,9 @@ Partial Class ptreat
         Me.Dnote = New System.Windows.Forms.TextBox()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet()
+        Me.DS = New AdminPassControle.OPDDataSet()
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TreatDBTableAdapter = New VeldaBex.OPDDataSetTableAdapters.TreatDBTableAdapter()
+        Me.TreatDBTableAdapter = New AdminPassControle.OPDDataSetTableAdapters.TreatDBTableAdapter()
         Me.BindingSource3 = New System.Windows.Forms.BindingSource(Me.components)
         Me.DrugsTreatDBTableAdapter = New VeldaBex.OPDDataSetTableAdapters.DrugsTreatDBTableAdapter()
         Me.DrugsTreatDBBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -1008,9 +1008,9 @@ Partial Class ptreat
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Dnote As System.Windows.Forms.TextBox
     Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
-    Friend WithEvents TreatDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.TreatDBTableAdapter
+    Friend WithEvents TreatDBTableAdapter As AdminPassControle.OPDDataSetTableAdapters.TreatDBTableAdapter
     Friend WithEvents BindingSource3 As System.Windows.Forms.BindingSource
     Friend WithEvents DrugsTreatDBTableAdapter As VeldaBex.OPDDataSetTableAdapters.DrugsTreatDBTableAdapter
     Friend WithEvents DrugsTreatDBBindingSource As System.Windows.Forms.BindingSource

@@ -24,7 +24,7 @@ Partial Class wardmanage
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet
+        Me.DS = New AdminPassControle.OPDDataSet
         Me.WardTableAdapter = New VeldaBex.OPDDataSetTableAdapters.WardTableAdapter
         Me.ToolStripTextBox1 = New System.Windows.Forms.ToolStripTextBox
         Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel
@@ -347,7 +347,7 @@ Partial Class wardmanage
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents WardTableAdapter As VeldaBex.OPDDataSetTableAdapters.WardTableAdapter
     Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox

@@ -32,7 +32,7 @@ Partial Class wbedlist
         Me.Status = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TreeView1 = New System.Windows.Forms.TreeView()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
-        Me.DS = New VeldaBex.OPDDataSet()
+        Me.DS = New AdminPassControle.OPDDataSet()
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.BindingSource2 = New System.Windows.Forms.BindingSource(Me.components)
         Me.WardTableAdapter = New VeldaBex.OPDDataSetTableAdapters.WardTableAdapter()
@@ -432,7 +432,7 @@ Partial Class wbedlist
     End Sub
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
-    Friend WithEvents DS As VeldaBex.OPDDataSet
+    Friend WithEvents DS As AdminPassControle.OPDDataSet
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
