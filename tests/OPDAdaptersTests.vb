@@ -9,13 +9,15 @@ Public Class OPDAdaptersTests
         Dim opd As Integer = New Random().Next(1000000, 2000000)
         Dim ta As New PHistoryDBTableAdapter
         Dim ds As New OPDDataSet
-        ds.PHistoryDB.Rows.Add(Nothing, opd, "mine", Today)
         ds.PHistoryDB.Rows.Add(Nothing, opd + 1, "other", Today)
         ta.Update(ds.PHistoryDB)
-        Assert.True(ds.PHistoryDB(0).PHistoryID > 0)
+        Dim mine As DataRow = ds.PHistoryDB.Rows.Add(Nothing, opd, "mine", Today)
+        ta.Update(ds.PHistoryDB)
+        Dim id As Integer = mine(0)
 
         ta.Fill(ds.PHistoryDB, opd)
         Assert.Equal(1, ds.PHistoryDB.Count)
+        Assert.Equal(id, ds.PHistoryDB(0).PHistoryID)
         Assert.Equal("mine", ds.PHistoryDB(0).Note)
     End Sub
 
