@@ -652,8 +652,9 @@ CREATE TABLE dbo.Ward (
 
 -- Views. Each returns the columns of the DataTable of the same name, read through
 -- "SELECT <columns> FROM dbo.<view>" with the Fill's key as a WHERE on one of them.
--- Written so that SQLite runs them too: plain joins, sums, CASE and COALESCE only.
--- Dates are compared and cut as text ("yyyy-MM-dd ..."), the form the stand-in stores.
+-- Written so that SQLite runs them too: plain joins, sums, CASE, COALESCE, CAST and SUBSTRING.
+-- Dates are compared and cut as text ("yyyy-MM-dd ..."), the form the stand-in stores them in.
+-- Computed amounts are floats, which the DataTables take into their Decimal columns.
 
 -- Patients, visits and doctors
 
@@ -1112,7 +1113,7 @@ INSERT INTO dbo.AccNature (NatureID, NatureName) VALUES (4, 'Expenses');
 -- 1 Bank Accounts and 5 Cash-in-hand (Contra, Receipt, Payment...), 25 Sundry Creditors (doctors
 -- and employees), 26 Sundry Debtors (patients), and the primary groups of the account trees
 -- (GroupUnder 0, each its own PriGroupID) under the nature the trees show them in.
--- Columns: DocNo, GroupName, GroupUnder, PriGroupID, GroupLevel, NatureID, Remarks, PreDefined.
+-- Their DocNo stays empty: generator 17 numbers the groups that users add.
 INSERT INTO dbo.LedgerGroups (GroupName, GroupUnder, PriGroupID, GroupLevel, NatureID, Remarks, PreDefined) VALUES ('Bank Accounts', 6, 6, 2, 1, '', 'Y');
 INSERT INTO dbo.LedgerGroups (GroupName, GroupUnder, PriGroupID, GroupLevel, NatureID, Remarks, PreDefined) VALUES ('Bank OD A/c', 17, 17, 2, 2, '', 'Y');
 INSERT INTO dbo.LedgerGroups (GroupName, GroupUnder, PriGroupID, GroupLevel, NatureID, Remarks, PreDefined) VALUES ('Branch / Divisions', 0, 3, 1, 2, '', 'Y');
