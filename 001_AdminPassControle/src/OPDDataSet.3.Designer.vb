@@ -680,6 +680,78 @@ Partial Public Class OPDDataSet
     End Property
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content),  _
+     Global.System.ComponentModel.Browsable(false)>  _
+    Public ReadOnly Property PC() As PCDataTable
+        Get
+            Return Me.tablePC
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content),  _
+     Global.System.ComponentModel.Browsable(false)>  _
+    Public ReadOnly Property MC() As MCDataTable
+        Get
+            Return Me.tableMC
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content),  _
+     Global.System.ComponentModel.Browsable(false)>  _
+    Public ReadOnly Property LC() As LCDataTable
+        Get
+            Return Me.tableLC
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content),  _
+     Global.System.ComponentModel.Browsable(false)>  _
+    Public ReadOnly Property DC() As DCDataTable
+        Get
+            Return Me.tableDC
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content),  _
+     Global.System.ComponentModel.Browsable(false)>  _
+    Public ReadOnly Property OPDDis() As OPDDisDataTable
+        Get
+            Return Me.tableOPDDis
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content),  _
+     Global.System.ComponentModel.Browsable(false)>  _
+    Public ReadOnly Property AllRoundnote() As AllRoundnoteDataTable
+        Get
+            Return Me.tableAllRoundnote
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content),  _
+     Global.System.ComponentModel.Browsable(false)>  _
+    Public ReadOnly Property AllTretviewrpt() As AllTretviewrptDataTable
+        Get
+            Return Me.tableAllTretviewrpt
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Content),  _
+     Global.System.ComponentModel.Browsable(false)>  _
+    Public ReadOnly Property AdmitReportviewforprint() As AdmitReportviewforprintDataTable
+        Get
+            Return Me.tableAdmitReportviewforprint
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.ComponentModel.BrowsableAttribute(true),  _
      Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
     Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode

@@ -310,6 +310,30 @@ Partial Public Class OPDDataSet
             If (Not (ds.Tables("ViewMRN")) Is Nothing) Then
                 MyBase.Tables.Add(New ViewMRNDataTable(ds.Tables("ViewMRN")))
             End If
+            If (Not (ds.Tables("PC")) Is Nothing) Then
+                MyBase.Tables.Add(New PCDataTable(ds.Tables("PC")))
+            End If
+            If (Not (ds.Tables("MC")) Is Nothing) Then
+                MyBase.Tables.Add(New MCDataTable(ds.Tables("MC")))
+            End If
+            If (Not (ds.Tables("LC")) Is Nothing) Then
+                MyBase.Tables.Add(New LCDataTable(ds.Tables("LC")))
+            End If
+            If (Not (ds.Tables("DC")) Is Nothing) Then
+                MyBase.Tables.Add(New DCDataTable(ds.Tables("DC")))
+            End If
+            If (Not (ds.Tables("OPDDis")) Is Nothing) Then
+                MyBase.Tables.Add(New OPDDisDataTable(ds.Tables("OPDDis")))
+            End If
+            If (Not (ds.Tables("AllRoundnote")) Is Nothing) Then
+                MyBase.Tables.Add(New AllRoundnoteDataTable(ds.Tables("AllRoundnote")))
+            End If
+            If (Not (ds.Tables("AllTretviewrpt")) Is Nothing) Then
+                MyBase.Tables.Add(New AllTretviewrptDataTable(ds.Tables("AllTretviewrpt")))
+            End If
+            If (Not (ds.Tables("AdmitReportviewforprint")) Is Nothing) Then
+                MyBase.Tables.Add(New AdmitReportviewforprintDataTable(ds.Tables("AdmitReportviewforprint")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace

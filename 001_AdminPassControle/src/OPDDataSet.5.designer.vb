@@ -603,6 +603,54 @@ Partial Public Class OPDDataSet
                 Me.tableViewMRN.InitVars
             End If
         End If
+        Me.tablePC = CType(MyBase.Tables("PC"),PCDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePC) Is Nothing) Then
+                Me.tablePC.InitVars
+            End If
+        End If
+        Me.tableMC = CType(MyBase.Tables("MC"),MCDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableMC) Is Nothing) Then
+                Me.tableMC.InitVars
+            End If
+        End If
+        Me.tableLC = CType(MyBase.Tables("LC"),LCDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableLC) Is Nothing) Then
+                Me.tableLC.InitVars
+            End If
+        End If
+        Me.tableDC = CType(MyBase.Tables("DC"),DCDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDC) Is Nothing) Then
+                Me.tableDC.InitVars
+            End If
+        End If
+        Me.tableOPDDis = CType(MyBase.Tables("OPDDis"),OPDDisDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableOPDDis) Is Nothing) Then
+                Me.tableOPDDis.InitVars
+            End If
+        End If
+        Me.tableAllRoundnote = CType(MyBase.Tables("AllRoundnote"),AllRoundnoteDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAllRoundnote) Is Nothing) Then
+                Me.tableAllRoundnote.InitVars
+            End If
+        End If
+        Me.tableAllTretviewrpt = CType(MyBase.Tables("AllTretviewrpt"),AllTretviewrptDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAllTretviewrpt) Is Nothing) Then
+                Me.tableAllTretviewrpt.InitVars
+            End If
+        End If
+        Me.tableAdmitReportviewforprint = CType(MyBase.Tables("AdmitReportviewforprint"),AdmitReportviewforprintDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAdmitReportviewforprint) Is Nothing) Then
+                Me.tableAdmitReportviewforprint.InitVars
+            End If
+        End If
         Me.relationFK_Admit_OPDDB = Me.Relations("FK_Admit_OPDDB")
         Me.relationFK_Adrugtreat_AtreatDB = Me.Relations("FK_Adrugtreat_AtreatDB")
         Me.relationFK_Appointment_Abook = Me.Relations("FK_Appointment_Abook")

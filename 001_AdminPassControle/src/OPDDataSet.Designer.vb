@@ -208,6 +208,22 @@ Partial Public Class OPDDataSet
     
     Private tableViewMRN As ViewMRNDataTable
     
+    Private tablePC As PCDataTable
+    
+    Private tableMC As MCDataTable
+    
+    Private tableLC As LCDataTable
+    
+    Private tableDC As DCDataTable
+    
+    Private tableOPDDis As OPDDisDataTable
+    
+    Private tableAllRoundnote As AllRoundnoteDataTable
+    
+    Private tableAllTretviewrpt As AllTretviewrptDataTable
+    
+    Private tableAdmitReportviewforprint As AdmitReportviewforprintDataTable
+    
     Private relationFK_Admit_OPDDB As Global.System.Data.DataRelation
     
     Private relationFK_Adrugtreat_AtreatDB As Global.System.Data.DataRelation
