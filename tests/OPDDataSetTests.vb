@@ -1,0 +1,48 @@
+Imports AdminPassControle
+Imports AdminPassControle.OPDDataSetTableAdapters
+
+Public Class OPDDataSetTests
+    <Fact>
+    Public Sub TreatmentSavedIsFilledBackByItsOPD()
+        ' ptreat loads a visit's treatments by its OPD ID, adds one, saves it and reads back its key.
+        Dim opd As Integer = New Random().Next(100000, 900000)
+        Dim other As New OPDDataSet()
+        Dim ta As New TreatDBTableAdapter()
+        other.TreatDB.Rows.Add(Nothing, opd + 1, "Other visit", Date.Today, "Cold")
+        ta.Update(other.TreatDB)
+        Dim ds As New OPDDataSet()
+        Assert.Equal(0, ta.Fill(ds.TreatDB, opd))
+        Dim Nr As DataRow = ds.TreatDB.NewRow
+        Nr(1) = opd
+        Nr(2) = "Rest"
+        Nr(3) = Date.Today
+        Nr(4) = "Fever"
+        ds.TreatDB.Rows.Add(Nr)
+        ta.Update(ds.TreatDB)
+        Dim SED As Integer = Nr(0)
+        Assert.Equal(1, ta.Fill(ds.TreatDB, opd))
+        Assert.Equal(SED, ds.TreatDB(0).TreatID)
+        Assert.Equal("Fever", ds.TreatDB(0).Dignosis)
+    End Sub
+
+    <Fact>
+    Public Sub GenerateIDFollowsTheLargestStoredID()
+        ' MRNEntry shows GenerateID on the filled MedicalRecord table as the next record number.
+        Dim ds As New OPDDataSet()
+        Assert.Equal(1, ds.GenerateID("MedicalRecord", "MNR"))
+        Dim ta As New MedicalRecordTableAdapter()
+        ta.Fill(ds.MedicalRecord)
+        Dim r As DataRow = ds.MedicalRecord.NewRow
+        r(1) = Date.Today
+        r(2) = "10:00"
+        r(3) = 1
+        r(4) = "GenerateID"
+        r(5) = "Active"
+        r(6) = "Test Patient"
+        ds.MedicalRecord.Rows.Add(r)
+        ta.Update(ds.MedicalRecord)
+        Dim saved As Integer = r(0)
+        ta.Fill(ds.MedicalRecord)
+        Assert.Equal(saved + 1, ds.GenerateID("MedicalRecord", "MNR"))
+    End Sub
+End Class
