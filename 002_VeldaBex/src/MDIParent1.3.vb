@@ -3,8 +3,6 @@ Imports System.Data.SqlClient
 Partial Public Class MDIParent1
     Inherits System.Windows.Forms.Form
 
-    Dim lid As Integer
-
     Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
         Support.ShowDialog()
     End Sub

@@ -201,6 +201,42 @@ Partial Public Class VeldaBexDataSet
         End Try
     End Function
     
+    Public Delegate Sub AccNatureRowChangeEventHandler(ByVal sender As Object, ByVal e As AccNatureRowChangeEvent)
+    
+    Public Delegate Sub IDGeneratorRowChangeEventHandler(ByVal sender As Object, ByVal e As IDGeneratorRowChangeEvent)
+    
+    Public Delegate Sub LedgerGroupsRowChangeEventHandler(ByVal sender As Object, ByVal e As LedgerGroupsRowChangeEvent)
+    
+    Public Delegate Sub LedgersRowChangeEventHandler(ByVal sender As Object, ByVal e As LedgersRowChangeEvent)
+    
+    Public Delegate Sub ClinicInformtionRowChangeEventHandler(ByVal sender As Object, ByVal e As ClinicInformtionRowChangeEvent)
+    
+    Public Delegate Sub OPDDBRowChangeEventHandler(ByVal sender As Object, ByVal e As OPDDBRowChangeEvent)
+    
+    Public Delegate Sub PatientDBRowChangeEventHandler(ByVal sender As Object, ByVal e As PatientDBRowChangeEvent)
+    
+    Public Delegate Sub InvOPDParticularRowChangeEventHandler(ByVal sender As Object, ByVal e As InvOPDParticularRowChangeEvent)
+    
+    Public Delegate Sub OPDbillingviewRowChangeEventHandler(ByVal sender As Object, ByVal e As OPDbillingviewRowChangeEvent)
+    
+    Public Delegate Sub InvoiceRowChangeEventHandler(ByVal sender As Object, ByVal e As InvoiceRowChangeEvent)
+    
+    Public Delegate Sub AdmitviewforbillingRowChangeEventHandler(ByVal sender As Object, ByVal e As AdmitviewforbillingRowChangeEvent)
+    
+    Public Delegate Sub InvoiceAbillparticularRowChangeEventHandler(ByVal sender As Object, ByVal e As InvoiceAbillparticularRowChangeEvent)
+    
+    Public Delegate Sub InvItemsRowChangeEventHandler(ByVal sender As Object, ByVal e As InvItemsRowChangeEvent)
+    
+    Public Delegate Sub InviceDocviewRowChangeEventHandler(ByVal sender As Object, ByVal e As InviceDocviewRowChangeEvent)
+    
+    Public Delegate Sub DocDBRowChangeEventHandler(ByVal sender As Object, ByVal e As DocDBRowChangeEvent)
+    
+    Public Delegate Sub EmployeeDBRowChangeEventHandler(ByVal sender As Object, ByVal e As EmployeeDBRowChangeEvent)
+    
+    Public Delegate Sub TransactionDetailsRowChangeEventHandler(ByVal sender As Object, ByVal e As TransactionDetailsRowChangeEvent)
+    
+    Public Delegate Sub TransactionsRowChangeEventHandler(ByVal sender As Object, ByVal e As TransactionsRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>

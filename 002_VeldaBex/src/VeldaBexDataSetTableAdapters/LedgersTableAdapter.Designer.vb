@@ -4,7 +4,7 @@ Namespace VeldaBexDataSetTableAdapters
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
-     Global.System.Diagnostics.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true),  _
      Global.System.ComponentModel.DataObjectAttribute(true),  _
      Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
