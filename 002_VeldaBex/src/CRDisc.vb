@@ -1,0 +1,22 @@
+Option Strict Off
+Option Explicit On
+
+''' <summary>
+''' Typed wrapper for the embedded CRDisc.rpt report layout.
+''' </summary>
+Public Class CRDisc
+Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+    
+    Public Sub New()
+        MyBase.New
+    End Sub
+    
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CRDisc.rpt"
+        End Get
+        Set
+            'Do nothing
+        End Set
+    End Property
+End Class

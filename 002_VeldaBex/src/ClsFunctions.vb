@@ -1,0 +1,15 @@
+''' <summary>
+''' Functions that the forms share.
+''' </summary>
+Public Class ClsFunctions
+    ''' <summary>
+    ''' Opens the report viewer on the report named by rptName (one of the cases of ReportView's
+    ''' Load). A new viewer is made each time, since it reads sSelect only when it loads.
+    ''' </summary>
+    Public Sub setReportViewer(ByVal rptName As String)
+        ReportView.sSelect = rptName
+        Using rv As New ReportView
+            rv.ShowDialog()
+        End Using
+    End Sub
+End Class
