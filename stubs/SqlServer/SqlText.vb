@@ -245,7 +245,10 @@ Module SqlText
                     If pars IsNot Nothing Then Bind(cmd, pars)
                     Using r = cmd.ExecuteReader()
                         If r.FieldCount > 0 Then
-                            t.Done(doneToken, &H10 Or more, &HC1, WriteResult(r, t))
+                            Dim result = New TokenWriter()
+                            Dim count = WriteResult(r, result)
+                            t.W.Write(result.Buffer.ToArray())
+                            t.Done(doneToken, &H10 Or more, &HC1, count)
                         ElseIf verb = "INSERT" OrElse verb = "UPDATE" OrElse verb = "DELETE" Then
                             t.Done(doneToken, &H10 Or more, If(verb = "INSERT", &HC3, If(verb = "DELETE", &HC4, &HC5)), r.RecordsAffected)
                         Else
@@ -270,6 +273,8 @@ Module SqlText
     Private Function ErrorNumber(ex As Exception) As Integer
         Dim e = TryCast(ex, SqliteException)
         If e Is Nothing Then Return 50000
+        If ex.Message.Contains("NOT NULL") Then Return 515
+        If ex.Message.Contains("FOREIGN KEY") Then Return 547
         If e.SqliteErrorCode = 19 Then Return 2627
         If ex.Message.Contains("no such table") Then Return 208
         If ex.Message.Contains("no such column") Then Return 207
