@@ -407,7 +407,7 @@ Module SqlText
                 w.Write(CByte(17)) : w.Write(CByte(If(d < 0, 0, 1)))
                 w.Write(bits(0)) : w.Write(bits(1)) : w.Write(bits(2)) : w.Write(0)
             Case "datetime"
-                Dim dt = If(TypeOf v Is String, DateTime.Parse(CStr(v), Inv), Convert.ToDateTime(v, Inv))
+                Dim dt = If(TypeOf v Is String, If(CStr(v).Trim() = "", New DateTime(1900, 1, 1), DateTime.Parse(CStr(v), Inv)), Convert.ToDateTime(v, Inv))
                 Dim days = (dt.Date - New DateTime(1900, 1, 1)).Days
                 Dim ticks = CLng(Math.Round(dt.TimeOfDay.TotalMilliseconds * 0.3))
                 If ticks >= 25920000 Then days += 1 : ticks = 0
