@@ -245,7 +245,10 @@ Module SqlText
                     If pars IsNot Nothing Then Bind(cmd, pars)
                     Using r = cmd.ExecuteReader()
                         If r.FieldCount > 0 Then
-                            t.Done(doneToken, &H10 Or more, &HC1, WriteResult(r, t))
+                            Dim result = New TokenWriter()
+                            Dim count = WriteResult(r, result)
+                            t.W.Write(result.Buffer.ToArray())
+                            t.Done(doneToken, &H10 Or more, &HC1, count)
                         ElseIf verb = "INSERT" OrElse verb = "UPDATE" OrElse verb = "DELETE" Then
                             t.Done(doneToken, &H10 Or more, If(verb = "INSERT", &HC3, If(verb = "DELETE", &HC4, &HC5)), r.RecordsAffected)
                         Else
@@ -270,6 +273,8 @@ Module SqlText
     Private Function ErrorNumber(ex As Exception) As Integer
         Dim e = TryCast(ex, SqliteException)
         If e Is Nothing Then Return 50000
+        If ex.Message.Contains("NOT NULL") Then Return 515
+        If ex.Message.Contains("FOREIGN KEY") Then Return 547
         If e.SqliteErrorCode = 19 Then Return 2627
         If ex.Message.Contains("no such table") Then Return 208
         If ex.Message.Contains("no such column") Then Return 207
@@ -402,7 +407,7 @@ Module SqlText
                 w.Write(CByte(17)) : w.Write(CByte(If(d < 0, 0, 1)))
                 w.Write(bits(0)) : w.Write(bits(1)) : w.Write(bits(2)) : w.Write(0)
             Case "datetime"
-                Dim dt = If(TypeOf v Is String, DateTime.Parse(CStr(v), Inv), Convert.ToDateTime(v, Inv))
+                Dim dt = If(TypeOf v Is String, If(CStr(v).Trim() = "", New DateTime(1900, 1, 1), DateTime.Parse(CStr(v), Inv)), Convert.ToDateTime(v, Inv))
                 Dim days = (dt.Date - New DateTime(1900, 1, 1)).Days
                 Dim ticks = CLng(Math.Round(dt.TimeOfDay.TotalMilliseconds * 0.3))
                 If ticks >= 25920000 Then days += 1 : ticks = 0
