@@ -1,4 +1,5 @@
 Imports Xunit
+Imports AdminPassControle
 Imports VeldaBex.OPDDataSetTableAdapters
 
 Public Class OPDAdaptersTests
