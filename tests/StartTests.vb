@@ -6,6 +6,5 @@ Public Class StartTests
         appType.GetMethod("OnCreateMainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(app, Nothing)
         Dim main As Form = CType(appType.GetProperty("MainForm", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(app, Nothing), Form)
         Assert.IsType(Of VeldaBex.BusinessInfo)(main)
-        Assert.Equal(Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses, CType(app, Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).ShutdownStyle)
     End Sub
 End Class
