@@ -1,0 +1,78 @@
+Imports System.Windows.Forms
+Imports Xunit
+Imports VeldaBex
+
+Public Class AccountsAndSignInTests
+
+    ' Runs the action, closing every message box it raises; returns how many there were.
+    Private Shared Function MessagesDuring(ByVal action As Action) As Integer
+        Dim n As Integer = 0
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If f.GetType().Name = "MessageBoxForm" Then n += 1 : f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        action()
+        t.Stop()
+        Return n
+    End Function
+
+    <Fact>
+    Public Sub SignInAcceptsOnlyTheUsersPassword()
+        Dim users As New DataSet1.UsersDataTable
+        Call New DataSet1TableAdapters.UsersTableAdapter().Fill(users)
+        Dim first As DataSet1.UsersRow = users.FindByUserID(1)
+        Dim z As New Zlog
+        z.Show()
+        z.USER.SelectedValue = 1
+        z.pass.Text = first.Pass & "x"
+        Assert.Equal(1, MessagesDuring(Sub() z.OK.PerformClick()))
+        Assert.True(z.Visible)
+        Assert.Empty(Application.OpenForms.OfType(Of MDIParent1)())
+
+        z.pass.Text = first.Pass
+        Assert.Equal(0, MessagesDuring(Sub() z.OK.PerformClick()))
+        Assert.False(z.Visible)
+        Dim main As MDIParent1 = Application.OpenForms.OfType(Of MDIParent1)().Single()
+        Assert.True(main.Visible)
+        main.Hide() ' closing it would End the process
+    End Sub
+
+    ' Debit less Credit of one trial balance row (a ledger group); 0 while it has no lines.
+    Private Shared Function Balance(ByVal t As VeldaBexViewDataSet.TrialBalanceDataTable, ByVal groupID As Integer) As Decimal
+        Dim r As VeldaBexViewDataSet.TrialBalanceRow = t.FindByID(groupID)
+        Return If(r Is Nothing, 0D, r.Debit - r.Credit)
+    End Function
+
+    <Fact>
+    Public Sub VoucherLinesAreSummedByTheTrialBalance()
+        Dim ds As New VeldaBexDataSet
+        Call New VeldaBexDataSetTableAdapters.LedgersTableAdapter().Fill(ds.Ledgers)
+        Dim cash As VeldaBexDataSet.LedgersRow = ds.Ledgers.Select("LedgerName = 'Cash'")(0)
+        Dim opd As VeldaBexDataSet.LedgersRow = ds.Ledgers.Select("LedgerName = 'OPD Charges'")(0)
+        Dim trial As New VeldaBexViewDataSetTableAdapters.TrialBalanceTableAdapter
+        Dim tb As New VeldaBexViewDataSet.TrialBalanceDataTable
+        trial.Fill(tb)
+        Dim cash0 As Decimal = Balance(tb, cash.LedGroupID), opd0 As Decimal = Balance(tb, opd.LedGroupID)
+
+        Dim transID As Integer = CInt(New VeldaBexDataSetTableAdapters.TransactionsTableAdapter().InsertQuery("T-1", Today, "Receipt", "", "", "test"))
+        ds.TransactionDetails.TransIDColumn.DefaultValue = transID
+        For Each ledger As VeldaBexDataSet.LedgersRow In {cash, opd}
+            Dim line As VeldaBexDataSet.TransactionDetailsRow = ds.TransactionDetails.NewTransactionDetailsRow()
+            line.TranType = If(ledger Is cash, "DR", "CR")
+            line.LedgerID = ledger.LedgerID
+            line.DR = If(ledger Is cash, 125.5D, 0D)
+            line.CR = If(ledger Is cash, 0D, 125.5D)
+            ds.TransactionDetails.AddTransactionDetailsRow(line)
+        Next
+        Dim details As New VeldaBexDataSetTableAdapters.TransactionDetailsTableAdapter
+        details.Synchronize(ds.TransactionDetails, 0)
+
+        Assert.Equal(2, details.Fill(ds.TransactionDetails, transID))
+        trial.Fill(tb)
+        Assert.Equal(125.5D, Balance(tb, cash.LedGroupID) - cash0)
+        Assert.Equal(-125.5D, Balance(tb, opd.LedGroupID) - opd0)
+    End Sub
+End Class
