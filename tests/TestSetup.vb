@@ -1,0 +1,21 @@
+Imports System.Configuration
+Imports Xunit.Abstractions
+Imports Xunit.Sdk
+
+<Assembly: Xunit.TestFramework("Tests.TestSetup", "Tests")>
+
+''' <summary>
+''' Runs once before the tests. Mono's settings provider reads no config file when the process has
+''' no entry assembly, as in the test host, so 002's connection strings are taken from Tests.dll.config
+''' here, as the program takes them from its App.config.
+''' </summary>
+Public Class TestSetup
+    Inherits XunitTestFramework
+
+    Public Sub New(ByVal sink As IMessageSink)
+        MyBase.New(sink)
+        For Each name As String In New String() {"OPDConnectionString", "GARLELIA_DatasetConnectionString"}
+            VeldaBex.My.MySettings.Default(name) = ConfigurationManager.ConnectionStrings("VeldaBex.My.MySettings." & name).ConnectionString
+        Next
+    End Sub
+End Class
