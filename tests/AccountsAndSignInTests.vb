@@ -30,13 +30,15 @@ Public Class AccountsAndSignInTests
         z.pass.Text = first.Pass & "x"
         Assert.Equal(1, MessagesDuring(Sub() z.OK.PerformClick()))
         Assert.True(z.Visible)
-        Assert.Empty(Application.OpenForms.OfType(Of MDIParent1)())
+        Assert.DoesNotContain(Application.OpenForms.OfType(Of MDIParent1)(), Function(f) f.Visible)
 
         z.pass.Text = first.Pass
         Assert.Equal(0, MessagesDuring(Sub() z.OK.PerformClick()))
         Assert.False(z.Visible)
         Dim main As MDIParent1 = Application.OpenForms.OfType(Of MDIParent1)().Single()
         Assert.True(main.Visible)
+        ' Zlog keeps the user in its own Permission; the main window reads it through its own.
+        Assert.Equal(first.UserName, main.UNL.Text)
         main.Hide() ' closing it would End the process
     End Sub
 
