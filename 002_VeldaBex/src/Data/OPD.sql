@@ -921,11 +921,11 @@ INNER JOIN dbo.OPDDB o ON o.PatientID = p.PatientID
 INNER JOIN dbo.Admit a ON a.OPDID = o.OPDID
 LEFT JOIN dbo.DocDB d ON d.DoctID = o.DoctID;
 
--- Day book: every voucher line, in a date range chosen by the Fill.
+-- Day book: one row a voucher (its first line's ledger and amounts), in a date range chosen by the Fill.
 CREATE VIEW dbo.DayBook AS
 SELECT t.TransID, t.TransDate, l.LedgerName, t.VouType, t.DocNo, d.TranType, d.DR AS Debit, d.CR AS Credit
 FROM dbo.Transactions t
-INNER JOIN dbo.TransactionDetails d ON d.TransID = t.TransID
+INNER JOIN dbo.TransactionDetails d ON d.TransDetID = (SELECT MIN(d1.TransDetID) FROM dbo.TransactionDetails d1 WHERE d1.TransID = t.TransID)
 INNER JOIN dbo.Ledgers l ON l.LedgerID = d.LedgerID;
 
 -- Vouchers of one ledger (LedgerID): Particulars is the other ledger of the voucher.
