@@ -76,7 +76,9 @@ Partial Public Class OPDDataSet
             MyBase.Columns.Add(Me.columnDignosis)
             Me.columnWard = New Global.System.Data.DataColumn("Ward", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnWard)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAdmitID}, true))
             Me.columnAdmitID.AllowDBNull = false
+            Me.columnAdmitID.Unique = true
             Me.columnOPDID.AllowDBNull = false
             Me.columnAdmitDate.AllowDBNull = false
             Me.columnTitle.MaxLength = 50
