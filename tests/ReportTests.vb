@@ -1,17 +1,18 @@
-Public Class ReportTests
-    <Fact>
-    Public Sub PatientListPrintShowsThePatientInTheViewer()
-        Dim name As String = "Rpt " & Guid.NewGuid().ToString("N").Substring(0, 10)
-        Dim patients As New AdminPassControle.OPDDataSet.PatientDBDataTable
-        Dim row As DataRow = patients.NewRow()
-        row("PName") = name
-        row("LedgerID") = 0
-        patients.Rows.Add(row)
-        Dim adapter As New VeldaBex.OPDDataSetTableAdapters.PatientDBTableAdapter
-        adapter.Update(patients)
+Imports System.Data.SqlClient
 
-        Dim list = VeldaBex.My.MyProject.Forms.Patientslist
-        list.Show()
+Public Class ReportTests
+    ' The OPD paper: RInput takes the OPD number and opens the viewer on that visit's patient.
+    <Fact>
+    Public Sub OPDPaperShowsThePatientOfTheVisit()
+        Dim name As String = "Rpt " & Guid.NewGuid().ToString("N").Substring(0, 10)
+        Dim opd As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate) VALUES ('Dr Rao', 1, @p0)", Date.Today)
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, LedgerID) VALUES ('Mr', @p0, 0)", name)
+            opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, '10:00', 0)", patient, doc, Date.Today)
+        End Using
+
         ' The viewer opens as a dialog: a timer reads its grids and closes it.
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 300}
@@ -28,11 +29,22 @@ Public Class ReportTests
                 viewer.Close()
             End Sub
         timer.Start()
-        list.PrintToolStripButton.PerformClick()
+        VeldaBex.glob.FD = 1
+        Dim ask As New VeldaBex.RInput
+        ask.Show()
+        ask.Ename.Text = CStr(opd)
+        ask.Button1.PerformClick()
         timer.Dispose()
-        list.Hide()
         Assert.Contains(name, seen)
     End Sub
+
+    Private Shared Function Insert(ByVal cn As SqlConnection, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Dim cmd As New SqlCommand(sql & "; SELECT CAST(SCOPE_IDENTITY() AS int)", cn)
+        For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, values(i))
+        Next
+        Return CInt(cmd.ExecuteScalar())
+    End Function
 
     Private Shared Function Descendants(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Descendants(c)))
