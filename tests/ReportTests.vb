@@ -8,8 +8,8 @@ Public Class ReportTests
         Dim opd As Integer
         Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
             cn.Open()
-            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate) VALUES ('Dr Rao', 1, @p0)", Date.Today)
-            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, LedgerID) VALUES ('Mr', @p0, 0)", name)
+            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES ('Dr Rao', 1, @p0, 0)", Date.Today)
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', @p0, @p1, 0)", name, Date.Today)
             opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, '10:00', 0)", patient, doc, Date.Today)
         End Using
 
