@@ -318,7 +318,7 @@ Public Class PatientEntry
     ''' </summary>
     Private Sub clrf()
         pname.Text = String.Empty
-        BOD.Text = Now
+        BOD.Value = Now
         sex.SelectedIndex = 0
         Title.SelectedIndex = 0
         Address.Text = String.Empty
