@@ -31,7 +31,7 @@ Public Class Appointments
             ' The table is filled first so GenerateID works from the current rows.
             Appointmentlist.AppointmentTableAdapter.Fill(Appointmentlist.DS.Appointment)
             EID.Text = Appointmentlist.DS.GenerateID("Appointment", "AppointmentlistID")
-            Adate.Text = Now
+            Adate.Value = Now
             ' In new-entry mode, G.od preselects the person rather than naming an appointment.
             Aname.SelectedValue = G.od
             Asubject.Text = String.Empty
@@ -107,7 +107,7 @@ Public Class Appointments
     Sub clrf()
         Aname.Text = String.Empty
         Asubject.Text = String.Empty
-        Adate.Text = Now
+        Adate.Value = Now
         Atime.Text = "00:00"
     End Sub
     Private Sub Button3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -172,7 +172,7 @@ Public Class DoctorsEntry
     End Sub
     Private Sub clrf()
         pname.Text = String.Empty
-        BOD.Text = Now
+        BOD.Value = Now
         sex.SelectedIndex = 0
         Title.SelectedIndex = 0
         Address.Text = String.Empty

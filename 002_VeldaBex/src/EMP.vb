@@ -288,7 +288,7 @@ Par2:
     ''' </summary>
     Private Sub clrf()
         pname.Text = String.Empty
-        BOD.Text = Now
+        BOD.Value = Now
         sex.SelectedIndex = 0
         Title.SelectedIndex = 0
         Address.Text = String.Empty
@@ -301,7 +301,7 @@ Par2:
         web.Text = String.Empty
         Email.Text = String.Empty
         Education.Text = String.Empty
-        HDate.Text = Now
+        HDate.Value = Now
         Salary.Text = String.Empty
         OT.Text = String.Empty
         HW.Text = String.Empty
