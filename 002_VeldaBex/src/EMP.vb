@@ -53,7 +53,7 @@ Public Class EMP
             Department.Text = dr(14)
             Jobtitle.Text = dr(15).ToString
             Education.Text = dr(16).ToString
-            HDate.Text = (dr(17))
+            HDate.Value = (dr(17))
             Salary.Text = dr(18).ToString
             OT.Text = dr(19).ToString
             HW.Text = dr(20).ToString
@@ -190,7 +190,7 @@ Par2:
             R(14) = Department.Text.ToString
             R(15) = Jobtitle.Text.ToString
             R(16) = Education.Text.ToString
-            R(17) = HDate.Text.ToString
+            R(17) = HDate.Value
             R(18) = Salary.Text.ToString
             R(19) = OT.Text.ToString
             R(20) = HW.Text.ToString
@@ -261,7 +261,7 @@ Par2:
             dr(14) = Department.Text.ToString
             dr(15) = Jobtitle.Text.ToString
             dr(16) = Education.Text.ToString
-            dr(17) = HDate.Text.ToString
+            dr(17) = HDate.Value
             dr(18) = Salary.Text.ToString
             dr(19) = OT.Text.ToString
             dr(20) = HW.Text.ToString
