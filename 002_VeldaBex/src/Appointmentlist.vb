@@ -254,6 +254,10 @@ Public Class Appointmentlist
 
     End Sub
 
+    Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
+        sFunctions.setReportViewer("APreports")
+    End Sub
+
     Private Sub NewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
         Abooklist.MdiParent = MDIParent1
         MDIParent1.SplitContainer1.Panel2.Controls.Add(Abooklist)
