@@ -213,8 +213,8 @@ Partial Class Appointments
         'Aname
         '
         Me.Aname.AccessibleName = "0"
-        Me.Aname.DataSource = Me.OPDDataSet
-        Me.Aname.DisplayMember = "Abook.Aname"
+        Me.Aname.DataSource = Me.BindingSource1
+        Me.Aname.DisplayMember = "Aname"
         Me.Aname.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Aname.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.Aname.FormattingEnabled = True
