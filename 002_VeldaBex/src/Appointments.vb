@@ -20,7 +20,7 @@ Public Class Appointments
             ' order Editentry and Newenntry use. Find returns Nothing when G.od matches no key,
             ' and the next line then throws.
             Dim row As DataRow = Appointmentlist.DS.Appointment.Rows.Find(G.od)
-            Adate.Text = row(1)
+            Adate.Value = row(1)
             Aname.SelectedValue = row(2)
             Docname.SelectedValue = row(3)
             Asubject.Text = row(4)
@@ -36,7 +36,7 @@ Public Class Appointments
             Aname.SelectedValue = G.od
             Asubject.Text = String.Empty
             Avenue.Text = "In Hospital"
-            Atime.Text = "00:00"
+            Atime.Value = Today
         End If
     End Sub
     Private Sub Editentry()
@@ -108,7 +108,7 @@ Public Class Appointments
         Aname.Text = String.Empty
         Asubject.Text = String.Empty
         Adate.Value = Now
-        Atime.Text = "00:00"
+        Atime.Value = Today
     End Sub
     Private Sub Button3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Adate.Focus()
