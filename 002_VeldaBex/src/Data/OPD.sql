@@ -1059,7 +1059,7 @@ INSERT INTO dbo.[Key] (Pass) VALUES ('');
 INSERT INTO dbo.Users (UserName, Pass, Status) VALUES ('Admin', 'admin', 0);
 
 -- The screens that rights are given for, in the order MDIParent1 reads them by position
--- (UserPermissions rows 0 to 11). New users copy these rows.
+-- (UserPermissions rows 0 to 13; nothing reads row 12). New users copy these rows.
 INSERT INTO dbo.UserForms (Form, AddData, ModifyData, DeleteData) VALUES ('Patient Registration', 1, 1, 1);
 INSERT INTO dbo.UserForms (Form, AddData, ModifyData, DeleteData) VALUES ('Address Book', 1, 1, 1);
 INSERT INTO dbo.UserForms (Form, AddData, ModifyData, DeleteData) VALUES ('Employees', 1, 1, 1);
@@ -1072,6 +1072,8 @@ INSERT INTO dbo.UserForms (Form, AddData, ModifyData, DeleteData) VALUES ('Case 
 INSERT INTO dbo.UserForms (Form, AddData, ModifyData, DeleteData) VALUES ('OPD Management', 1, 1, 1);
 INSERT INTO dbo.UserForms (Form, AddData, ModifyData, DeleteData) VALUES ('Admit Treatment Details', 1, 1, 1);
 INSERT INTO dbo.UserForms (Form, AddData, ModifyData, DeleteData) VALUES ('Discharge', 1, 1, 1);
+INSERT INTO dbo.UserForms (Form, AddData, ModifyData, DeleteData) VALUES ('Accounts', 1, 1, 1);
+INSERT INTO dbo.UserForms (Form, AddData, ModifyData, DeleteData) VALUES ('Medical Record', 1, 1, 1);
 
 INSERT INTO dbo.UserPermissions (UserID, Form, AddData, ModifyData, DeleteData) VALUES (1, 'Patient Registration', 1, 1, 1);
 INSERT INTO dbo.UserPermissions (UserID, Form, AddData, ModifyData, DeleteData) VALUES (1, 'Address Book', 1, 1, 1);
@@ -1085,6 +1087,8 @@ INSERT INTO dbo.UserPermissions (UserID, Form, AddData, ModifyData, DeleteData) 
 INSERT INTO dbo.UserPermissions (UserID, Form, AddData, ModifyData, DeleteData) VALUES (1, 'OPD Management', 1, 1, 1);
 INSERT INTO dbo.UserPermissions (UserID, Form, AddData, ModifyData, DeleteData) VALUES (1, 'Admit Treatment Details', 1, 1, 1);
 INSERT INTO dbo.UserPermissions (UserID, Form, AddData, ModifyData, DeleteData) VALUES (1, 'Discharge', 1, 1, 1);
+INSERT INTO dbo.UserPermissions (UserID, Form, AddData, ModifyData, DeleteData) VALUES (1, 'Accounts', 1, 1, 1);
+INSERT INTO dbo.UserPermissions (UserID, Form, AddData, ModifyData, DeleteData) VALUES (1, 'Medical Record', 1, 1, 1);
 
 -- Document numbers (DocHandler): the next number of each code.
 INSERT INTO dbo.IDGenerator (DocID, DocName, NextNo) VALUES (5, 'OPD Bill', 1);
