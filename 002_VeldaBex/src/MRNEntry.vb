@@ -21,7 +21,7 @@ Public Class MRNEntry
             Me.MRN.Text = G.od
             ' Rows.Find needs a primary key on MedicalRecord.
             Dim T1 As DataRow = (MRNList.DS.MedicalRecord.Rows.Find(G.od))
-            Me.Adate.Text = T1(1)
+            Me.Adate.Value = T1(1)
             Me.tme.Text = T1(2)
             ' Column 3 holds PatientID, which matches the combo's ValueMember.
             Me.Pname.SelectedValue = T1(3)
