@@ -44,7 +44,7 @@ Public Class NewOPDEntry
             Me.cmbMRN.SelectedValue = DR(1)
             Me.Idoc.SelectedValue = DR(2)
             Me.Desc.Text = DR(3).ToString
-            Me.Adate.Text = DR(4).ToString
+            Me.Adate.Value = DR(4)
             Me.tme.Text = DR(5).ToString
             Me.cmbMRN.Enabled = False
         Else
