@@ -134,8 +134,8 @@ Partial Class DrugEntry
         'Cat
         '
         Me.Cat.AccessibleName = "0"
-        Me.Cat.DataSource = Me.OPDDataSet
-        Me.Cat.DisplayMember = "FDrugCategary.Categary"
+        Me.Cat.DataSource = Me.BindingSource1
+        Me.Cat.DisplayMember = "Categary"
         Me.Cat.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Cat.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Cat.FormattingEnabled = True
@@ -143,7 +143,7 @@ Partial Class DrugEntry
         Me.Cat.Name = "Cat"
         Me.Cat.Size = New System.Drawing.Size(273, 23)
         Me.Cat.TabIndex = 0
-        Me.Cat.ValueMember = "FDrugCategary.CatID"
+        Me.Cat.ValueMember = "CatID"
         '
         'OPDDataSet
         '

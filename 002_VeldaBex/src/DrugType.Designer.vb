@@ -265,8 +265,8 @@ Partial Class DrugType
         'DT
         '
         Me.DT.AccessibleName = "0"
-        Me.DT.DataSource = Me.DS
-        Me.DT.DisplayMember = "DTypes.Type"
+        Me.DT.DataSource = Me.BindingSource2
+        Me.DT.DisplayMember = "Type"
         Me.DT.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.DT.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.DT.FormattingEnabled = True
@@ -274,7 +274,7 @@ Partial Class DrugType
         Me.DT.Name = "DT"
         Me.DT.Size = New System.Drawing.Size(225, 23)
         Me.DT.TabIndex = 2
-        Me.DT.ValueMember = "DTypes.DTypeId"
+        Me.DT.ValueMember = "DTypeId"
         '
         'BindingSource2
         '

@@ -132,8 +132,8 @@ Partial Class Wbedentry
         '
         'Ingroup
         '
-        Me.Ingroup.DataSource = Me.DS
-        Me.Ingroup.DisplayMember = "Ward.Type"
+        Me.Ingroup.DataSource = Me.BindingSource1
+        Me.Ingroup.DisplayMember = "Type"
         Me.Ingroup.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Ingroup.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Ingroup.FormattingEnabled = True
@@ -141,7 +141,7 @@ Partial Class Wbedentry
         Me.Ingroup.Name = "Ingroup"
         Me.Ingroup.Size = New System.Drawing.Size(276, 23)
         Me.Ingroup.TabIndex = 957
-        Me.Ingroup.ValueMember = "Ward.WardID"
+        Me.Ingroup.ValueMember = "WardID"
         '
         'DS
         '
