@@ -82,7 +82,7 @@ Public Class DrugEntry
             Y.Item(1) = Dname.Text
             Y.Item(2) = mfg.Text
             Y.Item(3) = Cat.SelectedValue
-
+            Drugs.DT.Update(Drugs.DS.FDDrugHead)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
