@@ -151,7 +151,7 @@ Public Class PHistory
     End Sub
     Private Sub Editentry()
         Try
-            Dim RowX As DataRow = DS.PHistoryDB.Rows.Find(G.od)
+            Dim RowX As DataRow = DS.PHistoryDB.Rows.Find(RN)
             RowX(2) = PHnote.Text
             RowX(3) = DateTimePicker1.Text      'date
             PHistoryDBTableAdapter.Update(DS.PHistoryDB)
