@@ -249,7 +249,7 @@ Public Class LabTests
         Lpin.Text = R.Item(5)
         Lphone.Text = R.Item(6)
         Tnote.Text = R.Item(7)
-        Tdate.Text = R.Item(8)
+        Tdate.Value = R.Item(8)
         Label10.Text = GEVisitHistory.SelectedNode.Text
         ' Loading an entry switches both buttons to their edit modes until New or Delete resets
         ' them.
