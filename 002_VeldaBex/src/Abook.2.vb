@@ -47,7 +47,7 @@ Partial Public Class Abook
         If G.FD = 1 Then
             Editentry()
             MsgBox("Record Updated")
-            Dispose()
+            Close() : Dispose()
             Exit Sub
         End If
         Newenntry()

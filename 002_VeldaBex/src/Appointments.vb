@@ -91,7 +91,7 @@ Public Class Appointments
         If G.FD = 1 Then
             Editentry()
             MsgBox("Record Updated")
-            Me.Dispose()
+            Me.Close() : Me.Dispose()
         Else
             Newenntry()
             MsgBox("Record Successfully saved")

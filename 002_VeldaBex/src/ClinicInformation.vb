@@ -30,7 +30,7 @@ Public Class ClinicInformation
         Button3.Text = "Update"
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dispose()
+        Close() : Dispose()
     End Sub
     Private Sub Button8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Cname.Focus()

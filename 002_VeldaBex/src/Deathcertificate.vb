@@ -29,7 +29,7 @@ Dim rcount As Integer
         End If
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Dispose()
+        Close() : Dispose()
     End Sub
     Private Sub Newenntry()
         Try
@@ -78,7 +78,7 @@ Dim rcount As Integer
         Else
             Editentry()
             MsgBox("Record Updated")
-            Dispose()
+            Close() : Dispose()
         End If
     End Sub
     Private Sub Button5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.LostFocus

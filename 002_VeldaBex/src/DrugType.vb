@@ -77,7 +77,7 @@ Public Class DrugType
         If G.FD = 1 Then
             Editentry()
             MsgBox("Record Updated")
-            Me.Dispose()
+            Me.Close() : Me.Dispose()
 
         Else
             Newenntry()

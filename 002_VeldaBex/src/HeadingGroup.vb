@@ -82,7 +82,7 @@ Public Class HeadingGroup
             Editentry()
             HeadDisplay.FHdesignTableAdapter.Fill(HeadDisplay.DS.FHdesign)
             MsgBox("Record Updated")
-            Me.Dispose()
+            Me.Close() : Me.Dispose()
         Else
             Newenntry()
             MsgBox("Record Successfully saved")

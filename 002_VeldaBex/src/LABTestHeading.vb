@@ -69,7 +69,7 @@ Public Class LABTestHeading
         If G.FD = 1 Then
             Editentry()
             MsgBox("Record Updated")
-            Me.Dispose()
+            Me.Close() : Me.Dispose()
         Else
             Newenntry()
             MsgBox("Record Successfully saved")

@@ -44,7 +44,7 @@ Public Class Labsubtest
             Editentry()
             MsgBox("Record Updated", MsgBoxStyle.OkOnly)
             ' Edit mode closes after one save; new-entry mode stays open for more entries.
-            Dispose()
+            Close() : Dispose()
         Else
             Newenntry()
             MsgBox("Record Successfully saved", MsgBoxStyle.OkOnly)

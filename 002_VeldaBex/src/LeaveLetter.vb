@@ -13,7 +13,7 @@ Public Class LeaveLetter
         Else
             Editentry()
             MsgBox("Record Updated")
-            Me.Dispose()
+            Me.Close() : Me.Dispose()
         End If
     End Sub
     Private Sub LeaveLetter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -43,7 +43,7 @@ Public Class LeaveLetter
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
     Private Sub Newenntry()
         Try

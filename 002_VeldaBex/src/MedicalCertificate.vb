@@ -23,7 +23,7 @@ Public Class MedicalCertificate
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 
     Private Sub Newenntry()
@@ -75,7 +75,7 @@ Public Class MedicalCertificate
         Else
             Editentry()
             MsgBox("Record Updated")
-            Me.Dispose()
+            Me.Close() : Me.Dispose()
         End If
     End Sub
     Private Sub MTxt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -62,7 +62,7 @@ Public Class RefLetter
         End Try
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' The button caption doubles as the mode flag and must match "Save" exactly.
@@ -77,7 +77,7 @@ Public Class RefLetter
         Else
             Editentry()
             MsgBox("Record Updated")
-            Me.Dispose()
+            Me.Close() : Me.Dispose()
         End If
 
     End Sub

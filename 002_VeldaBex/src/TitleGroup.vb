@@ -72,7 +72,7 @@ Public Class TitleGroup
         If G.FD = 1 Then
             Editentry()
             MsgBox("Record Updated")
-            Me.Dispose()
+            Me.Close() : Me.Dispose()
         Else
             Newenntry()
             MsgBox("Record Successfully saved")

@@ -44,7 +44,7 @@ Public Class Wbedentry
         If G.FD = 1 Then
             Editentry()
             MsgBox("Record Updated")
-            Dispose()
+            Close() : Dispose()
         Else
             Newenntry()
             MsgBox("Record Successfully saved")

@@ -84,7 +84,7 @@ Public Class wardcreat
             Editentry()
             MsgBox("Record Updated")
             ' After an update the form closes; after a new entry it stays open for another one.
-            Me.Dispose()
+            Me.Close() : Me.Dispose()
         Else
             Newenntry()
             MsgBox("Record Successfully saved")
