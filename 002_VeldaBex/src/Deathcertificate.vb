@@ -20,7 +20,7 @@ Dim rcount As Integer
             ' Newenntry writes into columns 0 and 1.
             Dim DR As DataRow = DS.DeathCertificate.Rows.Find(G.od)
             DateTimePicker2.Text = DR.Item(2)
-            atdate.Text = DR.Item(3)
+            atdate.Value = DR.Item(3)
             ResA.Text = DR.Item(4)
             ResB.Text = DR.Item(5)
             ResC.Text = DR.Item(6)
