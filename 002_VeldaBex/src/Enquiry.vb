@@ -15,7 +15,7 @@ Public Class Enquiry
             ' entry stamp. G.od is the EnquiryID chosen in Enquirylist.
             Dim row As DataRow = Enquirylist.DS.Enquiry.Rows.Find(G.od)
             Edate.Value = row(1)
-            Etime.Text = row(2)
+            Etime.Value = Today.Add(CDate(row(2)).TimeOfDay)
             Ename.Text = row(3)
             Esubject.Text = row(4)
             Econtact.Text = row(6).ToString
@@ -87,7 +87,7 @@ Public Class Enquiry
         Esubject.Text = String.Empty
         Econtact.Text = String.Empty
         Edate.Value = Now
-        Etime.Text = "00:00"
+        Etime.Value = Today
     End Sub
 
     Private Sub Ename_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ename.LostFocus

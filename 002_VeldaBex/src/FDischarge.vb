@@ -24,7 +24,7 @@ Public Class FDischarge
             DID.Text = G.UP
             LAdmitID.Text = r(3)
             DisDate.Value = r(1)
-            dtime.Text = r(2)
+            dtime.Value = Today.Add(CDate(r(2)).TimeOfDay)
             For i As Integer = 4 To DS.Discharge.Columns.Count - 1
                 Field(i).Text = r(i).ToString
             Next

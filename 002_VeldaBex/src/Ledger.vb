@@ -3,7 +3,6 @@ Public Class Ledger
     Dim GAtr As New GlobAttributes
     Dim Dh As New DocHandler
 
-    Dim NatureID As Integer
     Dim PreDefined As Char
 
     ''' <summary>
@@ -57,8 +56,6 @@ Public Class Ledger
         ' The ledger takes the nature of its group.
         If cmbGroupUnder.SelectedIndex >= 0 Then
             Dim dr As DataRow = VeldaBexDataSet.LedgerGroups.Rows.Find(cmbGroupUnder.SelectedValue)
-            If dr Is Nothing Then Exit Sub
-            NatureID = dr(6)
             lblNature.Text = dr(9).ToString
         End If
     End Sub
@@ -74,8 +71,6 @@ Public Class Ledger
             i += 1
         Next
         dr(24) = PreDefined
-        dr(25) = NatureID
-        dr(26) = Now
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

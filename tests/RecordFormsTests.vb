@@ -1,0 +1,129 @@
+Imports System.Reflection
+Imports VeldaBex.OPDDataSetTableAdapters
+
+Public Class RecordFormsTests
+    Private Shared ReadOnly Tag As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+
+    <Fact>
+    Public Sub EnquiryIsSavedThenEdited()
+        Dim G As New VeldaBex.glob
+        G.FD = 0
+        Dim f As New VeldaBex.Enquiry
+        f.Show()
+        f.Ename.Text = "Enq " & Tag
+        f.Esubject.Text = "Visiting hours"
+        Press(f.Button7)
+        Dim table As New AdminPassControle.OPDDataSet.EnquiryDataTable
+        Dim adapter As New AdminPassControle.OPDDataSetTableAdapters.EnquiryTableAdapter
+        adapter.Fill(table)
+        Dim id As Integer = table.Select("EName = 'Enq " & Tag & "'").Single()("EnquiryID")
+
+        G.FD = 1
+        G.od = id
+        Dim f2 As New VeldaBex.Enquiry
+        f2.Show()
+        Assert.Equal("Visiting hours", f2.Esubject.Text)
+        f2.Esubject.Text = "Fees"
+        Press(f2.Button7)
+        adapter.Fill(table)
+        Assert.Equal("Fees", table.FindByEnquiryID(id).Subject)
+    End Sub
+
+    <Fact>
+    Public Sub LedgerIsCreatedUnderAGroup()
+        Dim dh As New VeldaBex.DocHandler
+        dh.InitilizeDocuments()
+        Dim GA As New VeldaBex.GlobAttributes
+        GA.FrmStatus = 0
+        Dim f As New VeldaBex.Ledger
+        f.Show()
+        f.txtLedgerName.Text = "Led " & Tag
+        f.cmbGroupUnder.SelectedValue = 1
+        Press(f.btnSave)
+        Dim table As New VeldaBex.VeldaBexDataSet.LedgersDataTable
+        Dim adapter As New VeldaBex.VeldaBexDataSetTableAdapters.LedgersTableAdapter
+        adapter.Fill(table)
+        Dim row As DataRow = table.Select("LedgerName = 'Led " & Tag & "'").Single()
+        Assert.Equal(1, row("LedGroupID"))
+    End Sub
+
+    <Fact>
+    Public Sub PatientIsAdmittedShiftedAndDischarged()
+        Dim ds As New AdminPassControle.OPDDataSet
+        Dim wards As New WardTableAdapter, beds As New BedTableAdapter
+        Dim w As DataRow = ds.Ward.NewRow
+        w(1) = "Ward " & Tag : w(2) = "" : w(3) = Now : w(4) = 150
+        ds.Ward.Rows.Add(w)
+        wards.Update(ds.Ward)
+        For Each n In {"A", "B"}
+            ds.Bed.Rows.Add(Nothing, w(0), n, "", Now, "Vacant", 0)
+            beds.Update(ds.Bed)
+        Next
+        Dim bedA As Integer = ds.Bed(0).BedID, bedB As Integer = ds.Bed(1).BedID
+        Dim opd As Integer = New Random().Next(100000, 999999)
+
+        Dim bs As New VeldaBex.bedstatus
+        bs.OPDid.Text = opd
+        bs.Show()
+        ChooseBed(bs.TreeView1, bs.DataGridView1, w(0), bedA)
+        Assert.Equal("150", bs.wchar.Text)
+        bs.Dignosis.Text = "Fever"
+        Press(bs.Button1)
+        Dim admits As New AdminPassControle.OPDDataSet.AdmitDataTable
+        Dim ad As New AdmitTableAdapter
+        ad.Fill(admits)
+        Dim admission As DataRow = admits.Select("OPDID = " & opd).Single()
+        Assert.Equal(CStr(bedA), admission("BedID"))
+        Assert.Equal(admission("AdmitID"), BedRow(bedA)("ID"))
+
+        Dim G As New VeldaBex.glob
+        G.FD = 1
+        G.od = admission("AdmitID")
+        Dim ps As New VeldaBex.PatientShifting
+        ps.Show()
+        ChooseBed(ps.TreeView1, ps.DataGridView1, w(0), bedB)
+        Press(ps.Button1)
+        Assert.Equal("Vacant", BedRow(bedA)("Status"))
+        Assert.Equal("Busy with OPDID:  " & opd, BedRow(bedB)("Status"))
+
+        Dim Pr As New VeldaBex.Permission
+        Pr.A = 1
+        G.FD = 0
+        G.od = admission("AdmitID")
+        Dim fd As New VeldaBex.FDischarge
+        fd.Show()
+        fd.Dignosis.Text = "Recovered"
+        Press(fd.Button1)
+        Dim dis As New AdminPassControle.OPDDataSet.DischargeDataTable
+        Call New DischargeTableAdapter().Fill(dis)
+        Assert.Single(dis.Select("AdmitID = " & admission("AdmitID")))
+        Assert.Equal("Vacant", BedRow(bedB)("Status"))
+    End Sub
+
+    Private Shared Function BedRow(ByVal id As Integer) As DataRow
+        Dim t As New AdminPassControle.OPDDataSet.BedDataTable
+        Call New BedTableAdapter().Fill(t)
+        Return t.FindByBedID(id)
+    End Function
+
+    ''' <summary>Selects the ward in the tree, then clicks the bed's row in the free-bed grid.</summary>
+    Private Shared Sub ChooseBed(ByVal tree As TreeView, ByVal grid As DataGridView, ByVal ward As Integer, ByVal bed As Integer)
+        tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode).Single(Function(n) n.Tag = ward)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(0).Value = bed).Cells(0)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Clicks the button and closes the message boxes it shows.</summary>
+    Private Shared Sub Press(ByVal b As Button)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
+                    box.Close()
+                Next
+            End Sub
+        timer.Start()
+        b.PerformClick()
+        timer.Dispose()
+    End Sub
+End Class
