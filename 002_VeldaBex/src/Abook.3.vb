@@ -4,7 +4,7 @@ Partial Public Class Abook
     Private Sub clrf()
         AName.Text = String.Empty
         ' Resets the birth date picker to the current date and time.
-        BOD.Text = Now
+        BOD.Value = Now
         ' Index 0 requires the Gender and Title lists to be non-empty.
         Gender.SelectedIndex = 0
         Title.SelectedIndex = 0
