@@ -79,7 +79,7 @@ Public Class FDischarge
                 bed(6) = 0
                 BedTableAdapter.Update(DS.Bed)
                 MsgBox("Patient Discharged")
-                Admit.AdmitviewTableAdapter.Fill(Admit.DS.Admitview)
+                Admit.asetup()
             Catch ex As Exception
                 MsgBox(ex.Message)
                 Exit Sub

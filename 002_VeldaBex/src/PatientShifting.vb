@@ -69,8 +69,8 @@ Public Class PatientShifting
             AdmitTableAdapter.Update(DS.Admit)
             BedTableAdapter.Update(DS.Bed)
             MsgBox("Patient Shifted")
-            ' Admit's list reads the bed of each admission from its view.
-            Admit.AdmitviewTableAdapter.Fill(Admit.DS.Admitview)
+            ' Admit's list is refilled, as when it opens: it reads each admission's bed from its view.
+            Admit.asetup()
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
