@@ -21,7 +21,6 @@ Public Class Enquiry
             Econtact.Text = row(6).ToString
             EID.Text = G.od
         Else
-            Enquirylist.EnquiryTableAdapter.Fill(Enquirylist.DS.Enquiry)
             EID.Text = Enquirylist.DS.GenerateID("Enquiry", "EnquiryID")
             clrf()
         End If

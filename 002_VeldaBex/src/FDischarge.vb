@@ -93,6 +93,8 @@ Public Class FDischarge
                 Fillrow(DS.Discharge.Rows.Find(G.UP))
                 DischargeTableAdapter.Update(DS.Discharge)
                 MsgBox("Record Updated")
+                ' Dislist finds the discharge in its own table when deleting, so both are refilled.
+                Dislist.DischargeTableAdapter.Fill(Dislist.DS.Discharge)
                 Dislist.DisviewTableAdapter.Fill(Dislist.DS.Disview)
             Catch ex As Exception
                 MsgBox(ex.Message)
