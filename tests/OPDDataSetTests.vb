@@ -1,5 +1,6 @@
 Imports AdminPassControle
 Imports AdminPassControle.OPDDataSetTableAdapters
+Imports System.Data.SqlClient
 
 Public Class OPDDataSetTests
     <Fact>
@@ -44,5 +45,30 @@ Public Class OPDDataSetTests
         Dim saved As Integer = r(0)
         ta.Fill(ds.MedicalRecord)
         Assert.Equal(saved + 1, ds.GenerateID("MedicalRecord", "MNR"))
+    End Sub
+
+    <Fact>
+    Public Sub CertificateListShowsThePatient()
+        ' Dcert lists the medical certificates through the MC view with the patient's name.
+        Dim cer As Integer = New Random().Next(100000, 900000)
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            For Each q In New String() {
+                "INSERT INTO PatientDB (PName, Title, LedgerID, Entrydate) VALUES (@n, 'Mr', 1, @d)",
+                "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES ((SELECT MAX(PatientID) FROM PatientDB), 1, @d, '10:00', 1)",
+                "INSERT INTO MedCertificate (CerID, OPDID, IllnessDetails, DisDate, Time) VALUES (@c, (SELECT MAX(OPDID) FROM OPDDB), 'Flu', @d, '11:00')"}
+                Dim cmd As New SqlCommand(q, cn)
+                cmd.Parameters.AddWithValue("@n", "Cert Patient")
+                cmd.Parameters.AddWithValue("@d", Date.Today)
+                cmd.Parameters.AddWithValue("@c", cer)
+                cmd.ExecuteNonQuery()
+            Next
+        End Using
+        Dim f As New VeldaBex.Dcert()
+        f.Show()
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes(0)
+        Dim row = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CInt(r.Cells(0).Value) = cer)
+        Assert.Equal("Cert Patient", row.Cells(2).Value)
+        f.Close()
     End Sub
 End Class
