@@ -1096,6 +1096,7 @@ INSERT INTO dbo.IDGenerator (DocID, DocName, NextNo) VALUES (11, 'Journal', 1);
 INSERT INTO dbo.IDGenerator (DocID, DocName, NextNo) VALUES (12, 'Credit Note', 1);
 INSERT INTO dbo.IDGenerator (DocID, DocName, NextNo) VALUES (13, 'Debit Note', 1);
 INSERT INTO dbo.IDGenerator (DocID, DocName, NextNo) VALUES (17, 'Ledger Group', 1);
+INSERT INTO dbo.IDGenerator (DocID, DocName, NextNo) VALUES (18, 'Ledger', 1);
 INSERT INTO dbo.IDGenerator (DocID, DocName, NextNo) VALUES (19, 'Patient', 1);
 INSERT INTO dbo.IDGenerator (DocID, DocName, NextNo) VALUES (20, 'Doctor', 1);
 INSERT INTO dbo.IDGenerator (DocID, DocName, NextNo) VALUES (21, 'Employee', 1);
