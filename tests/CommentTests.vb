@@ -1,4 +1,3 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class CommentTests
     <Fact>

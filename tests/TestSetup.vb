@@ -3,11 +3,12 @@ Imports Xunit.Abstractions
 Imports Xunit.Sdk
 
 <Assembly: Xunit.TestFramework("Tests.TestSetup", "Tests")>
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Runs once before the tests. Mono's settings provider reads no config file when the process has
-''' no entry assembly, as in the test host, so 002's connection strings are taken from Tests.dll.config
-''' here, as the program takes them from its App.config.
+''' no entry assembly, as in the test host, so the parts' connection strings are taken from Tests.dll.config
+''' here, as the program takes them from its App.config. Forms are made one test at a time.
 ''' </summary>
 Public Class TestSetup
     Inherits XunitTestFramework
@@ -17,5 +18,6 @@ Public Class TestSetup
         For Each name As String In New String() {"OPDConnectionString", "GARLELIA_DatasetConnectionString"}
             VeldaBex.My.MySettings.Default(name) = ConfigurationManager.ConnectionStrings("VeldaBex.My.MySettings." & name).ConnectionString
         Next
+        AdminPassControle.My.MySettings.Default("OPDConnectionString") = ConfigurationManager.ConnectionStrings("AdminPassControle.My.MySettings.OPDConnectionString").ConnectionString
     End Sub
 End Class
