@@ -1,4 +1,3 @@
-
 Public Class CommentTests
     <Fact>
     Public Sub CommentTypedIsReadBackAfterClose()

@@ -36,7 +36,7 @@ Public Class Appointments
             Aname.SelectedValue = G.od
             Asubject.Text = String.Empty
             Avenue.Text = "In Hospital"
-            Atime.Text = "00:00"
+            Atime.Value = Today
         End If
     End Sub
     Private Sub Editentry()
@@ -108,7 +108,7 @@ Public Class Appointments
         Aname.Text = String.Empty
         Asubject.Text = String.Empty
         Adate.Text = Now
-        Atime.Text = "00:00"
+        Atime.Value = Today
     End Sub
     Private Sub Button3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Adate.Focus()
