@@ -13,6 +13,7 @@ Public Class RecordFormsTests
         f.Ename.Text = "Enq " & Tag
         f.Esubject.Text = "Visiting hours"
         Press(f.Button7)
+        f.Close()
         Dim table As New AdminPassControle.OPDDataSet.EnquiryDataTable
         Dim adapter As New AdminPassControle.OPDDataSetTableAdapters.EnquiryTableAdapter
         adapter.Fill(table)
@@ -40,6 +41,7 @@ Public Class RecordFormsTests
         f.txtLedgerName.Text = "Led " & Tag
         f.cmbGroupUnder.SelectedValue = 1
         Press(f.btnSave)
+        f.Close()
         Dim table As New VeldaBex.VeldaBexDataSet.LedgersDataTable
         Dim adapter As New VeldaBex.VeldaBexDataSetTableAdapters.LedgersTableAdapter
         adapter.Fill(table)
