@@ -268,7 +268,7 @@ Public Class Admit
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         G.FD = 0
         G.od = b
-        RoundNotes.MdiParent = MDIParent1
+        RoundNotes.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(RoundNotes)
         RoundNotes.Show()
     End Sub
@@ -295,7 +295,7 @@ Public Class Admit
 
         b = DataGridView1.Item(0, rind).Value
 
-        FDischarge.MdiParent = MDIParent1
+        FDischarge.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(FDischarge)
         FDischarge.Show()
     End Sub
@@ -308,7 +308,7 @@ Public Class Admit
         ' Only this path sets G.FD to 1; every other action sets it to 0.
         G.FD = 1
         G.od = b
-        PatientShifting.MdiParent = MDIParent1
+        PatientShifting.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(PatientShifting)
         PatientShifting.Show()
     End Sub

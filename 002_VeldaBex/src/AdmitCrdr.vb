@@ -17,7 +17,7 @@ Public Class AdmitCrdr
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         GAtr.FrmStatus = 0
-        AdInvoice.MdiParent = MDIParent1
+        AdInvoice.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(AdInvoice)
         AdInvoice.Show()
     End Sub
@@ -28,7 +28,7 @@ Public Class AdmitCrdr
         ' Column 0 is AdmitID. G.od is set before AdInvoice is shown.
         G.od = DataGridView1.Item(0, ind).Value
         GAtr.FrmStatus = 0
-        AdInvoice.MdiParent = MDIParent1
+        AdInvoice.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(AdInvoice)
         AdInvoice.Show()
     End Sub
@@ -137,7 +137,7 @@ Public Class AdmitCrdr
         G.UP = 2
         GAtr.FrmStatus = 0
         GAtr.VouType = "Receipt"
-        Receipt.MdiParent = MDIParent1
+        Receipt.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(Receipt)
         Receipt.Show()
         Exit Sub

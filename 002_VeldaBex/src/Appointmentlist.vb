@@ -255,7 +255,7 @@ Public Class Appointmentlist
     End Sub
 
     Private Sub NewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
-        Abooklist.MdiParent = MDIParent1
+        Abooklist.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(Abooklist)
         Abooklist.Show()
     End Sub

@@ -32,7 +32,7 @@ Public Class BankAc
             ' Column 0 is the hidden LedgerID column. User reordering changes only display order,
             ' so this index holds.
             GAtr.LedgerID = DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value
-            MonthwiseTrans.MdiParent = MDIParent1
+            MonthwiseTrans.TopLevel = False
             MDIParent1.SplitContainer1.Panel2.Controls.Add(MonthwiseTrans)
             MonthwiseTrans.Show()
         End If
@@ -42,7 +42,7 @@ Public Class BankAc
     Private Sub DataGridView2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView2.KeyDown
         If e.KeyCode = Keys.Enter Then
             GAtr.LedgerID = DataGridView2.Item(0, DataGridView2.CurrentRow.Index).Value
-            MonthwiseTrans.MdiParent = MDIParent1
+            MonthwiseTrans.TopLevel = False
             MDIParent1.SplitContainer1.Panel2.Controls.Add(MonthwiseTrans)
             MonthwiseTrans.Show()
         End If

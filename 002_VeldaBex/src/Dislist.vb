@@ -371,7 +371,7 @@ Public Class Dislist
         G.FD = 1
         G.od = c
         G.UP = b
-        FDischarge.MdiParent = MDIParent1
+        FDischarge.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(FDischarge)
         FDischarge.Show()
     End Sub

@@ -43,7 +43,7 @@ Public Class LedGroups
                 ' than its displayed name.
                 TrialBalance.Par = DataGridView1.Item(0, idx).Value
                 Me.Close()
-                TrialBalance.MdiParent = MDIParent1
+                TrialBalance.TopLevel = False
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(TrialBalance)
                 TrialBalance.Show()
 

@@ -35,9 +35,9 @@ Public Class Ledgers
         GAtr.LedgerID = DataGridView1.Item(0, i).Value
         Me.Close()
 
-        MonthwiseTrans.MdiParent = MDIParent1
+        MonthwiseTrans.TopLevel = False
 
-        ' MdiParent must be set first; it makes the form non-top-level, and a top-level form
+        ' TopLevel must be turned off first: a top-level form
         ' cannot be added to a control's collection.
         MDIParent1.SplitContainer1.Panel2.Controls.Add(MonthwiseTrans)
 

@@ -54,7 +54,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        PLforOPD.MdiParent = Me
+        PLforOPD.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(PLforOPD)
         PLforOPD.Show()
 
@@ -70,7 +70,7 @@ Partial Public Class MDIParent1
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
         G.FD = 102
-        OPDO.MdiParent = Me
+        OPDO.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDO)
         OPDO.Show()
     End Sub
@@ -81,7 +81,7 @@ Partial Public Class MDIParent1
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
         G.FD = 104
-        OPDO.MdiParent = Me
+        OPDO.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDO)
         OPDO.Show()
     End Sub
@@ -92,7 +92,7 @@ Partial Public Class MDIParent1
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
         G.FD = 105
-        OPDO.MdiParent = Me
+        OPDO.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDO)
         OPDO.Show()
     End Sub
@@ -106,7 +106,7 @@ Partial Public Class MDIParent1
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
         G.FD = 101
-        OPDO.MdiParent = Me
+        OPDO.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDO)
         OPDO.Show()
     End Sub
@@ -117,7 +117,7 @@ Partial Public Class MDIParent1
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
         G.FD = 103
-        OPDO.MdiParent = Me
+        OPDO.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDO)
         OPDO.Show()
     End Sub
@@ -132,7 +132,7 @@ Partial Public Class MDIParent1
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
         G.FD = 201
-        OPDOCer.MdiParent = Me
+        OPDOCer.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDOCer)
         OPDOCer.Show()
     End Sub
@@ -143,7 +143,7 @@ Partial Public Class MDIParent1
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
         G.FD = 202
-        OPDOCer.MdiParent = Me
+        OPDOCer.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDOCer)
         OPDOCer.Show()
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class MDIParent1
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
         G.FD = 204
-        OPDOCer.MdiParent = Me
+        OPDOCer.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDOCer)
         OPDOCer.Show()
     End Sub
@@ -165,7 +165,7 @@ Partial Public Class MDIParent1
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
         G.FD = 203
-        OPDOCer.MdiParent = Me
+        OPDOCer.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDOCer)
         OPDOCer.Show()
     End Sub
@@ -192,7 +192,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        Dcert.MdiParent = Me
+        Dcert.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Dcert)
         Dcert.Show()
     End Sub
@@ -205,7 +205,7 @@ Partial Public Class MDIParent1
         ' Closing the default instance disposes it, so the next line gets a new form that reloads
         ' its list. Screens without this Close reuse the open instance.
         Patientslist.Close()
-        Patientslist.MdiParent = Me
+        Patientslist.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Patientslist)
         Patientslist.Show()
     End Sub
@@ -218,7 +218,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        Employeelist.MdiParent = Me
+        Employeelist.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Employeelist)
         Employeelist.Show()
     End Sub
@@ -232,7 +232,7 @@ Partial Public Class MDIParent1
         ' Closes first for the same reason as the patient list, so the doctor list reloads on
         ' every open.
         Doctorlist.Close()
-        Doctorlist.MdiParent = Me
+        Doctorlist.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Doctorlist)
         Doctorlist.Show()
     End Sub
@@ -243,7 +243,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        Appointmentlist.MdiParent = Me
+        Appointmentlist.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Appointmentlist)
         Appointmentlist.Show()
     End Sub
@@ -254,7 +254,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        Enquirylist.MdiParent = Me
+        Enquirylist.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Enquirylist)
         Enquirylist.Show()
     End Sub
@@ -265,7 +265,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        HeadDisplay.MdiParent = Me
+        HeadDisplay.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(HeadDisplay)
 
         HeadDisplay.Show()
@@ -276,7 +276,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        TitleDisplay.MdiParent = Me
+        TitleDisplay.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(TitleDisplay)
         TitleDisplay.Show()
     End Sub
@@ -286,7 +286,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        labdisplay.MdiParent = Me
+        labdisplay.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(labdisplay)
         labdisplay.Show()
     End Sub
@@ -296,7 +296,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        LABTitleDisplay.MdiParent = Me
+        LABTitleDisplay.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(LABTitleDisplay)
         LABTitleDisplay.Show()
     End Sub
@@ -306,7 +306,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        Drugs.MdiParent = Me
+        Drugs.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Drugs)
         Drugs.Show()
     End Sub
@@ -316,7 +316,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        DrugTitleDisplay.MdiParent = Me
+        DrugTitleDisplay.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(DrugTitleDisplay)
         DrugTitleDisplay.Show()
     End Sub
@@ -370,7 +370,7 @@ Partial Public Class MDIParent1
         Pr.A = CInt(row(3))
         Pr.E = CInt(row(4))
         Pr.D = CInt(row(5))
-        Abooklist.MdiParent = Me
+        Abooklist.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Abooklist)
         Abooklist.Show()
     End Sub

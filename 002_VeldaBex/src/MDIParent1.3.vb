@@ -8,7 +8,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub WardManagmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WardManagmentToolStripMenuItem.Click
-        wardmanage.MdiParent = Me
+        wardmanage.TopLevel = False
         ' Adding the child to Panel2 shows it inside the right-hand panel instead of the main
         ' client area. Every screen opened below follows this pattern.
         SplitContainer1.Panel2.Controls.Add(wardmanage)
@@ -16,7 +16,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub BedSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BedSetupToolStripMenuItem.Click
-        wbedlist.MdiParent = Me
+        wbedlist.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(wbedlist)
         wbedlist.Show()
     End Sub
@@ -29,7 +29,7 @@ Partial Public Class MDIParent1
         Pr.A = R(3)
         Pr.E = R(4)
         Pr.D = R(5)
-        Admit.MdiParent = Me
+        Admit.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Admit)
         Admit.Show()
     End Sub
@@ -42,7 +42,7 @@ Partial Public Class MDIParent1
         Pr.A = R(3)
         Pr.E = R(4)
         Pr.D = R(5)
-        Dislist.MdiParent = Me
+        Dislist.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Dislist)
         Dislist.Show()
     End Sub
@@ -179,13 +179,13 @@ Partial Public Class MDIParent1
         ' Closing the default instance disposes it, so the next access below gets a fresh form
         ' that reloads its data.
         LHistory.Close()
-        LHistory.MdiParent = Me
+        LHistory.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(LHistory)
         LHistory.Show()
     End Sub
 
     Private Sub OptionsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem1.Click, lblConfiguration.Click
-        Tools.MdiParent = Me
+        Tools.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Tools)
         Tools.Show()
     End Sub
@@ -208,7 +208,7 @@ Partial Public Class MDIParent1
 
     Private Sub PurToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurToolStripMenuItem.Click
         G.od = 0
-        OPDCrdr.MdiParent = Me
+        OPDCrdr.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDCrdr)
         OPDCrdr.Show()
     End Sub
@@ -218,7 +218,7 @@ Partial Public Class MDIParent1
         ' Otherwise the screen sees whatever the previous voucher left there.
         GAtr.FrmStatus = 0
         GAtr.VouType = "Contra"
-        Contra.MdiParent = Me
+        Contra.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Contra)
         Contra.Show()
     End Sub
@@ -226,7 +226,7 @@ Partial Public Class MDIParent1
     Private Sub PaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentToolStripMenuItem.Click
         GAtr.FrmStatus = 0
         GAtr.VouType = "Payment"
-        Payment.MdiParent = Me
+        Payment.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Payment)
         Payment.Show()
     End Sub
@@ -236,7 +236,7 @@ Partial Public Class MDIParent1
         G.UP = 0
         GAtr.FrmStatus = 0
         GAtr.VouType = "Receipt"
-        Receipt.MdiParent = Me
+        Receipt.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Receipt)
         Receipt.Show()
     End Sub
@@ -244,7 +244,7 @@ Partial Public Class MDIParent1
     Private Sub JournalToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JournalToolStripMenuItem1.Click
         GAtr.FrmStatus = 0
         GAtr.VouType = "Journal"
-        Journal.MdiParent = Me
+        Journal.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Journal)
         Journal.Show()
     End Sub
@@ -252,7 +252,7 @@ Partial Public Class MDIParent1
     Private Sub CreditNoteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreditNoteToolStripMenuItem1.Click
         GAtr.FrmStatus = 0
         GAtr.VouType = "Credit Note"
-        CreditNote.MdiParent = Me
+        CreditNote.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(CreditNote)
         CreditNote.Show()
     End Sub
@@ -260,7 +260,7 @@ Partial Public Class MDIParent1
     Private Sub DebitNoteToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DebitNoteToolStripMenuItem1.Click
         GAtr.FrmStatus = 0
         GAtr.VouType = "Debit Note"
-        DebitNote.MdiParent = Me
+        DebitNote.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(DebitNote)
         DebitNote.Show()
     End Sub
@@ -269,14 +269,14 @@ Partial Public Class MDIParent1
         GAtr.RptType = "Trial"
         ' Par is reset each time before Show.
         TrialBalance.Par = 0
-        TrialBalance.MdiParent = Me
+        TrialBalance.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(TrialBalance)
         TrialBalance.Show()
     End Sub
 
     Private Sub DayBookToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DayBookToolStripMenuItem1.Click
         GAtr.RptType = "DayBook"
-        DayBook.MdiParent = Me
+        DayBook.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(DayBook)
         DayBook.Show()
     End Sub
@@ -297,7 +297,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub DisplayLedgerGroupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DisplayLedgerGroupToolStripMenuItem.Click
-        LedgerGroupList.MdiParent = Me
+        LedgerGroupList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(LedgerGroupList)
         LedgerGroupList.Show()
     End Sub
@@ -308,7 +308,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub DisplayLedgerToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DisplayLedgerToolStripMenuItem1.Click
-        LedgerList.MdiParent = Me
+        LedgerList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(LedgerList)
         LedgerList.Show()
     End Sub
@@ -318,7 +318,7 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub DisplayTransactionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DisplayTransactionsToolStripMenuItem.Click
-        TransactionList.MdiParent = Me
+        TransactionList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(TransactionList)
         TransactionList.Show()
     End Sub
@@ -326,25 +326,25 @@ Partial Public Class MDIParent1
     Private Sub AdmitInvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdmitInvoiceToolStripMenuItem.Click
         ' G.od is reset the same way as for the OPD screen above.
         G.od = 0
-        AdmitCrdr.MdiParent = Me
+        AdmitCrdr.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(AdmitCrdr)
         AdmitCrdr.Show()
     End Sub
 
     Private Sub ProfitLossAcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfitLossAcToolStripMenuItem.Click
-        PL.MdiParent = Me
+        PL.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(PL)
         PL.Show()
     End Sub
 
     Private Sub BalanceSheetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BalanceSheetToolStripMenuItem.Click
-        Bsheet.MdiParent = Me
+        Bsheet.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(Bsheet)
         Bsheet.Show()
     End Sub
 
     Private Sub CashBankBookToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CashBankBookToolStripMenuItem.Click
-        BankAc.MdiParent = Me
+        BankAc.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(BankAc)
         BankAc.Show()
     End Sub
@@ -357,7 +357,7 @@ Partial Public Class MDIParent1
         Pr.A = R(3)
         Pr.E = R(4)
         Pr.D = R(5)
-        MRNList.MdiParent = Me
+        MRNList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(MRNList)
         MRNList.Show()
     End Sub
@@ -369,7 +369,7 @@ Partial Public Class MDIParent1
         Pr.A = R(3)
         Pr.E = R(4)
         Pr.D = R(5)
-        OPDList.MdiParent = Me
+        OPDList.TopLevel = False
         SplitContainer1.Panel2.Controls.Add(OPDList)
         OPDList.Show()
     End Sub

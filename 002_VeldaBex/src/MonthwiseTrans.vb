@@ -51,7 +51,7 @@ Public Class MonthwiseTrans
             LedVouchers.DRT.Text = DataGridView1.Item(4, DataGridView1.CurrentRow.Index).Value
             LedVouchers.CRT.Text = DataGridView1.Item(5, DataGridView1.CurrentRow.Index).Value
             GAtr.LedgerID = DataGridView1.Item(2, DataGridView1.CurrentRow.Index).Value
-            LedVouchers.MdiParent = MDIParent1
+            LedVouchers.TopLevel = False
             MDIParent1.SplitContainer1.Panel2.Controls.Add(LedVouchers)
             LedVouchers.Show()
         End If

@@ -16,7 +16,7 @@ Public Class OPDCrdr
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         GAtr.FrmStatus = 0
-        Invoice.MdiParent = MDIParent1
+        Invoice.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(Invoice)
         Invoice.Show()
     End Sub
@@ -27,7 +27,7 @@ Public Class OPDCrdr
         ' Column 0 is OPDID; reordering the grid columns changes what this reads.
         G.od = CInt(DataGridView1.Item(0, SI).Value)
         GAtr.FrmStatus = 0
-        Invoice.MdiParent = MDIParent1
+        Invoice.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(Invoice)
         Invoice.Show()
     End Sub
@@ -116,7 +116,7 @@ Public Class OPDCrdr
         G.UP = 1
         GAtr.FrmStatus = 0
         GAtr.VouType = "Receipt"
-        Receipt.MdiParent = MDIParent1
+        Receipt.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(Receipt)
         Receipt.Show()
     End Sub

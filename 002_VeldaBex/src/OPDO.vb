@@ -113,27 +113,27 @@ Public Class OPDO
         treatnt()
     End Sub
     Private Sub phist()
-        PHistory.MdiParent = MDIParent1
+        PHistory.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(PHistory)
         PHistory.Show()
     End Sub
     Private Sub gxm()
-        GeneralExamination.MdiParent = MDIParent1
+        GeneralExamination.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(GeneralExamination)
         GeneralExamination.Show()
     End Sub
     Private Sub sxm()
-        SEExm.MdiParent = MDIParent1
+        SEExm.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(SEExm)
         SEExm.Show()
     End Sub
     Private Sub ltes()
-        LabTests.MdiParent = MDIParent1
+        LabTests.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(LabTests)
         LabTests.Show()
     End Sub
     Private Sub treatnt()
-        ptreat.MdiParent = MDIParent1
+        ptreat.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(ptreat)
         ptreat.Show()
     End Sub
@@ -153,7 +153,7 @@ Public Class OPDO
             bedstatus.LBedID.Text = String.Empty
             bedstatus.Lward.Text = String.Empty
             bedstatus.wchar.Text = String.Empty
-            bedstatus.MdiParent = MDIParent1
+            bedstatus.TopLevel = False
             MDIParent1.SplitContainer1.Panel2.Controls.Add(bedstatus)
             bedstatus.Show()
         Else

@@ -63,7 +63,7 @@ Public Class OPDOCer
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' Dcert is shown inside the parent's split container panel rather than as a free window.
-        Dcert.MdiParent = MDIParent1
+        Dcert.TopLevel = False
         MDIParent1.SplitContainer1.Panel2.Controls.Add(Dcert)
         Dcert.Show()
     End Sub

@@ -63,35 +63,35 @@ Public Class TransactionList
         ' A voucher type not listed here opens no form and shows no message.
         Select Case Frm
             Case "Payment"
-                Payment.MdiParent = MDIParent1
+                Payment.TopLevel = False
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(Payment)
                 Payment.Show()
             Case "Receipt"
-                Receipt.MdiParent = MDIParent1
+                Receipt.TopLevel = False
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(Receipt)
                 Receipt.Show()
             Case "Contra"
-                Contra.MdiParent = MDIParent1
+                Contra.TopLevel = False
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(Contra)
                 Contra.Show()
             Case "Journal"
-                Journal.MdiParent = MDIParent1
+                Journal.TopLevel = False
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(Journal)
                 Journal.Show()
             Case "Debit_Note"
-                DebitNote.MdiParent = MDIParent1
+                DebitNote.TopLevel = False
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(DebitNote)
                 DebitNote.Show()
             Case "Credit_Note"
-                CreditNote.MdiParent = MDIParent1
+                CreditNote.TopLevel = False
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(CreditNote)
                 CreditNote.Show()
             Case "OPD_Bill"
-                Invoice.MdiParent = MDIParent1
+                Invoice.TopLevel = False
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(Invoice)
                 Invoice.Show()
             Case "Admit_Bill"
-                AdInvoice.MdiParent = MDIParent1
+                AdInvoice.TopLevel = False
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(AdInvoice)
                 AdInvoice.Show()
         End Select

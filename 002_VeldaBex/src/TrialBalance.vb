@@ -166,7 +166,7 @@ Public Class TrialBalance
         Else
             If DataGridView1.Item(6, SelIndex).Value = "Ledger" Then
                 GAtr.LedgerID = DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value
-                MonthwiseTrans.MdiParent = MDIParent1
+                MonthwiseTrans.TopLevel = False
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(MonthwiseTrans)
                 MonthwiseTrans.Show()
             Else
