@@ -20,7 +20,7 @@ Public Class Appointments
             ' order Editentry and Newenntry use. Find returns Nothing when G.od matches no key,
             ' and the next line then throws.
             Dim row As DataRow = Appointmentlist.DS.Appointment.Rows.Find(G.od)
-            Adate.Text = row(1)
+            Adate.Value = row(1)
             Aname.SelectedValue = row(2)
             Docname.SelectedValue = row(3)
             Asubject.Text = row(4)
@@ -31,7 +31,7 @@ Public Class Appointments
             ' The table is filled first so GenerateID works from the current rows.
             Appointmentlist.AppointmentTableAdapter.Fill(Appointmentlist.DS.Appointment)
             EID.Text = Appointmentlist.DS.GenerateID("Appointment", "AppointmentlistID")
-            Adate.Text = Now
+            Adate.Value = Now
             ' In new-entry mode, G.od preselects the person rather than naming an appointment.
             Aname.SelectedValue = G.od
             Asubject.Text = String.Empty
@@ -107,7 +107,7 @@ Public Class Appointments
     Sub clrf()
         Aname.Text = String.Empty
         Asubject.Text = String.Empty
-        Adate.Text = Now
+        Adate.Value = Now
         Atime.Value = Today
     End Sub
     Private Sub Button3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs)
