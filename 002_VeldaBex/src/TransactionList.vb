@@ -78,11 +78,11 @@ Public Class TransactionList
                 Journal.MdiParent = MDIParent1
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(Journal)
                 Journal.Show()
-            Case "Debit_Note"
+            Case "Debit Note"
                 DebitNote.MdiParent = MDIParent1
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(DebitNote)
                 DebitNote.Show()
-            Case "Credit_Note"
+            Case "Credit Note"
                 CreditNote.MdiParent = MDIParent1
                 MDIParent1.SplitContainer1.Panel2.Controls.Add(CreditNote)
                 CreditNote.Show()
