@@ -166,7 +166,7 @@ Module SqlText
         Dim s = MapCode(stmt, Function(code)
                                   code = Regex.Replace(code, "(\[dbo\]|\bdbo)\s*\.\s*", "", Ic)
                                   code = Regex.Replace(code, "\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY\b", "last_insert_rowid()", Ic)
-                                  Return Regex.Replace(code, "\bGETDATE\s*\(\s*\)", "strftime('%Y-%m-%d %H:%M:%f','now','localtime')", Ic)
+                                  Return Regex.Replace(code, "\bGETDATE\s*\(\s*\)", "strftime('%Y-%m-%d %H:%M:%S.000','now','localtime')", Ic)
                               End Function)
         Dim top = Regex.Match(s, "^\s*SELECT\s+(DISTINCT\s+)?TOP\s*\(?\s*(\d+)\s*\)?\s", Ic)
         If top.Success Then s = "SELECT " & top.Groups(1).Value & s.Substring(top.Length) & " LIMIT " & top.Groups(2).Value
