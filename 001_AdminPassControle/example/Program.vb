@@ -1,7 +1,5 @@
 ' Example: opens the library's comment dialog for one patient and prints the comment typed into it.
 ' Usage: CommentExample.exe <patient id> <first name> <last name> <age> <sex>
-Imports System
-Imports System.Windows.Forms
 
 Module Program
 
