@@ -1,5 +1,3 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 Public Class CommentTests
     <Fact>
     Public Sub CommentTypedIsReadBackAfterClose()

@@ -24,7 +24,7 @@ Public Class FDischarge
             DID.Text = G.UP
             LAdmitID.Text = r(3)
             DisDate.Value = r(1)
-            dtime.Text = r(2)
+            dtime.Value = Today.Add(CDate(r(2)).TimeOfDay)
             For i As Integer = 4 To DS.Discharge.Columns.Count - 1
                 Field(i).Text = r(i).ToString
             Next
@@ -79,7 +79,7 @@ Public Class FDischarge
                 bed(6) = 0
                 BedTableAdapter.Update(DS.Bed)
                 MsgBox("Patient Discharged")
-                Admit.AdmitviewTableAdapter.Fill(Admit.DS.Admitview)
+                Admit.asetup()
             Catch ex As Exception
                 MsgBox(ex.Message)
                 Exit Sub
@@ -93,6 +93,8 @@ Public Class FDischarge
                 Fillrow(DS.Discharge.Rows.Find(G.UP))
                 DischargeTableAdapter.Update(DS.Discharge)
                 MsgBox("Record Updated")
+                ' Dislist finds the discharge in its own table when deleting, so both are refilled.
+                Dislist.DischargeTableAdapter.Fill(Dislist.DS.Discharge)
                 Dislist.DisviewTableAdapter.Fill(Dislist.DS.Disview)
             Catch ex As Exception
                 MsgBox(ex.Message)
