@@ -1143,8 +1143,10 @@ INSERT INTO dbo.LedgerGroups (GroupName, GroupUnder, PriGroupID, GroupLevel, Nat
 INSERT INTO dbo.LedgerGroups (GroupName, GroupUnder, PriGroupID, GroupLevel, NatureID, Remarks, PreDefined) VALUES ('Suspense A/c', 0, 27, 1, 2, '', 'Y');
 INSERT INTO dbo.LedgerGroups (GroupName, GroupUnder, PriGroupID, GroupLevel, NatureID, Remarks, PreDefined) VALUES ('Unsecured Loans', 17, 17, 2, 2, '', 'Y');
 
--- The predefined ledgers, LedgerID 1 to 3: the two sales registers that the bills credit
--- (income groups, NatureID 3) and Cash (3), which receipts debit (OPDCrdr, AdmitCrdr).
+-- The predefined ledgers, LedgerID 1 to 4: the two sales registers that the bills credit
+-- (income groups, NatureID 3), Cash (3), which receipts debit (OPDCrdr, AdmitCrdr), and a bank
+-- account (4): the cash and bank book sums the ledgers of groups 5 and 1 and needs one of each.
 INSERT INTO dbo.Ledgers (EnrollmentDate, LedType, LedgerName, LedGroupID, Remarks, Name, PreDefined) VALUES ('2024-04-01 00:00:00', '', 'OPD Charges', 22, '', 'OPD Charges', 'Y');
 INSERT INTO dbo.Ledgers (EnrollmentDate, LedType, LedgerName, LedGroupID, Remarks, Name, PreDefined) VALUES ('2024-04-01 00:00:00', '', 'IPD Charges', 22, '', 'IPD Charges', 'Y');
 INSERT INTO dbo.Ledgers (EnrollmentDate, LedType, LedgerName, LedGroupID, Remarks, Name, PreDefined) VALUES ('2024-04-01 00:00:00', '', 'Cash', 5, '', 'Cash', 'Y');
+INSERT INTO dbo.Ledgers (EnrollmentDate, LedType, LedgerName, LedGroupID, Remarks, Name, PreDefined) VALUES ('2024-04-01 00:00:00', '', 'Bank Account', 1, '', 'Bank Account', 'Y');
