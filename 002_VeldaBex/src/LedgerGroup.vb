@@ -69,7 +69,7 @@ Public Class LedgerGroup
         If cmbGroupUnder.SelectedIndex >= 0 Then
             Dim dr As DataRow
             Dim i As Integer = cmbGroupUnder.SelectedValue
-            dr = LedgerGroupList.VeldaBexDataSet.LedgerGroups.Rows.Find(i)
+            dr = VeldaBexDataSet.LedgerGroups.Rows.Find(i)
             PriGroupID = dr(4)
             ' A child sits one level below its parent (parent level 2 gives 3) and takes the
             ' parent's primary group and nature.
