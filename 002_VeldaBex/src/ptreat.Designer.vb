@@ -604,15 +604,15 @@ Partial Class ptreat
         '
         Me.ComboBox1.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.ComboBox1.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.ComboBox1.DataSource = Me.DS
-        Me.ComboBox1.DisplayMember = "FDrugCategary.Categary"
+        Me.ComboBox1.DataSource = Me.BindingSource4
+        Me.ComboBox1.DisplayMember = "Categary"
         Me.ComboBox1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(114, 313)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(274, 23)
         Me.ComboBox1.TabIndex = 1313
-        Me.ComboBox1.ValueMember = "FDrugCategary.Categary"
+        Me.ComboBox1.ValueMember = "Categary"
         '
         'Label9
         '
@@ -640,20 +640,20 @@ Partial Class ptreat
         '
         Me.Dig.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.Dig.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.Dig.DataSource = Me.DS
-        Me.Dig.DisplayMember = "DignosisMaster.Disnosis"
+        Me.Dig.DataSource = Me.BindingSource6
+        Me.Dig.DisplayMember = "Disnosis"
         Me.Dig.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Dig.FormattingEnabled = True
         Me.Dig.Location = New System.Drawing.Point(114, 252)
         Me.Dig.Name = "Dig"
         Me.Dig.Size = New System.Drawing.Size(274, 23)
         Me.Dig.TabIndex = 1302
-        Me.Dig.ValueMember = "DignosisMaster.DigID"
+        Me.Dig.ValueMember = "DigID"
         '
         'txtInstructions
         '
-        Me.txtInstructions.DataSource = Me.DS
-        Me.txtInstructions.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.FK_FDTDrugType_FDDrugHead.Instruction"
+        Me.txtInstructions.DataSource = Me.BindingSource1
+        Me.txtInstructions.DisplayMember = "Instruction"
         Me.txtInstructions.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.txtInstructions.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtInstructions.FormattingEnabled = True
@@ -664,8 +664,8 @@ Partial Class ptreat
         '
         'txtDays
         '
-        Me.txtDays.DataSource = Me.DS
-        Me.txtDays.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.FK_FDTDrugType_FDDrugHead.Days"
+        Me.txtDays.DataSource = Me.BindingSource1
+        Me.txtDays.DisplayMember = "Days"
         Me.txtDays.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.txtDays.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtDays.FormattingEnabled = True
@@ -677,8 +677,8 @@ Partial Class ptreat
         '
         'txtMethode
         '
-        Me.txtMethode.DataSource = Me.DS
-        Me.txtMethode.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.FK_FDTDrugType_FDDrugHead.Method"
+        Me.txtMethode.DataSource = Me.BindingSource1
+        Me.txtMethode.DisplayMember = "Method"
         Me.txtMethode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.txtMethode.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtMethode.FormattingEnabled = True
@@ -689,8 +689,8 @@ Partial Class ptreat
         '
         'txtDoes
         '
-        Me.txtDoes.DataSource = Me.DS
-        Me.txtDoes.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.FK_FDTDrugType_FDDrugHead.Dose"
+        Me.txtDoes.DataSource = Me.BindingSource1
+        Me.txtDoes.DisplayMember = "Dose"
         Me.txtDoes.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.txtDoes.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtDoes.FormattingEnabled = True
@@ -704,8 +704,8 @@ Partial Class ptreat
         '
         Me.DType.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.DType.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.DType.DataSource = Me.DS
-        Me.DType.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.FK_FDTDrugType_FDDrugHead.DrugName"
+        Me.DType.DataSource = Me.BindingSource1
+        Me.DType.DisplayMember = "DrugName"
         Me.DType.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DType.FormattingEnabled = True
         Me.DType.Location = New System.Drawing.Point(114, 367)
@@ -717,15 +717,15 @@ Partial Class ptreat
         '
         Me.FDName.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.FDName.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.FDName.DataSource = Me.DS
-        Me.FDName.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.DrugName"
+        Me.FDName.DataSource = Me.BindingSource5
+        Me.FDName.DisplayMember = "DrugName"
         Me.FDName.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FDName.FormattingEnabled = True
         Me.FDName.Location = New System.Drawing.Point(114, 340)
         Me.FDName.Name = "FDName"
         Me.FDName.Size = New System.Drawing.Size(205, 23)
         Me.FDName.TabIndex = 1303
-        Me.FDName.ValueMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.DrugID"
+        Me.FDName.ValueMember = "DrugID"
         '
         'Button6
         '
