@@ -590,8 +590,8 @@ Partial Class RoundNotes
         'Tempcombo
         '
         Me.Tempcombo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Tempcombo.DataSource = Me.DS
-        Me.Tempcombo.DisplayMember = "Template.TemplateName"
+        Me.Tempcombo.DataSource = Me.BindingSource4
+        Me.Tempcombo.DisplayMember = "TemplateName"
         Me.Tempcombo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Tempcombo.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Tempcombo.FormattingEnabled = True
@@ -599,12 +599,12 @@ Partial Class RoundNotes
         Me.Tempcombo.Name = "Tempcombo"
         Me.Tempcombo.Size = New System.Drawing.Size(222, 24)
         Me.Tempcombo.TabIndex = 2
-        Me.Tempcombo.ValueMember = "Template.TemplateID"
+        Me.Tempcombo.ValueMember = "TemplateID"
         '
         'Idoc
         '
-        Me.Idoc.DataSource = Me.DS
-        Me.Idoc.DisplayMember = "DocDB.DocName"
+        Me.Idoc.DataSource = Me.DS.DocDB
+        Me.Idoc.DisplayMember = "DocName"
         Me.Idoc.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Idoc.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Idoc.FormattingEnabled = True
@@ -924,8 +924,8 @@ Partial Class RoundNotes
         '
         Me.Instructionse.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Instructionse.DataSource = Me.DS
-        Me.Instructionse.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.FK_FDTDrugType_FDDrugHead.Instruction"
+        Me.Instructionse.DataSource = Me.BindingSource7
+        Me.Instructionse.DisplayMember = "Instruction"
         Me.Instructionse.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Instructionse.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Instructionse.FormattingEnabled = True
@@ -958,20 +958,20 @@ Partial Class RoundNotes
         '
         Me.ComboBox1.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.ComboBox1.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.ComboBox1.DataSource = Me.DS
-        Me.ComboBox1.DisplayMember = "FDrugCategary.Categary"
+        Me.ComboBox1.DataSource = Me.DS.FDrugCategary
+        Me.ComboBox1.DisplayMember = "Categary"
         Me.ComboBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(114, 9)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(333, 24)
         Me.ComboBox1.TabIndex = 12
-        Me.ComboBox1.ValueMember = "FDrugCategary.Categary"
+        Me.ComboBox1.ValueMember = "Categary"
         '
         'Dayse
         '
-        Me.Dayse.DataSource = Me.DS
-        Me.Dayse.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.FK_FDTDrugType_FDDrugHead.Days"
+        Me.Dayse.DataSource = Me.BindingSource7
+        Me.Dayse.DisplayMember = "Days"
         Me.Dayse.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Dayse.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Dayse.FormattingEnabled = True
@@ -984,20 +984,20 @@ Partial Class RoundNotes
         '
         Me.FDName.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.FDName.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.FDName.DataSource = Me.DS
-        Me.FDName.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.DrugName"
+        Me.FDName.DataSource = Me.BindingSource1
+        Me.FDName.DisplayMember = "DrugName"
         Me.FDName.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FDName.FormattingEnabled = True
         Me.FDName.Location = New System.Drawing.Point(0, 39)
         Me.FDName.Name = "FDName"
         Me.FDName.Size = New System.Drawing.Size(205, 24)
         Me.FDName.TabIndex = 13
-        Me.FDName.ValueMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.DrugID"
+        Me.FDName.ValueMember = "DrugID"
         '
         'Methode
         '
-        Me.Methode.DataSource = Me.DS
-        Me.Methode.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.FK_FDTDrugType_FDDrugHead.Method"
+        Me.Methode.DataSource = Me.BindingSource7
+        Me.Methode.DisplayMember = "Method"
         Me.Methode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Methode.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Methode.FormattingEnabled = True
@@ -1010,8 +1010,8 @@ Partial Class RoundNotes
         '
         Me.DType.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.DType.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.DType.DataSource = Me.DS
-        Me.DType.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.FK_FDTDrugType_FDDrugHead.DrugName"
+        Me.DType.DataSource = Me.BindingSource7
+        Me.DType.DisplayMember = "DrugName"
         Me.DType.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DType.FormattingEnabled = True
         Me.DType.Location = New System.Drawing.Point(214, 39)
@@ -1021,8 +1021,8 @@ Partial Class RoundNotes
         '
         'Dosee
         '
-        Me.Dosee.DataSource = Me.DS
-        Me.Dosee.DisplayMember = "FDrugCategary.FK_FDDrugHead_FDrugCategary.FK_FDTDrugType_FDDrugHead.Dose"
+        Me.Dosee.DataSource = Me.BindingSource7
+        Me.Dosee.DisplayMember = "Dose"
         Me.Dosee.DropDownStyle = System.Windows.Forms.ComboBoxStyle.Simple
         Me.Dosee.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Dosee.FormattingEnabled = True
