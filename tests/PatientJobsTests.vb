@@ -1,0 +1,105 @@
+Imports System.Data.SqlClient
+
+Public Class PatientJobsTests
+    Private Shared ReadOnly Tag As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+
+    ' A visit's history is updated on the history row chosen in the visit tree, whose number is not the OPD number.
+    <Fact>
+    Public Sub PatientHistoryUpdateIsSavedOnTheChosenVisit()
+        Dim opd, hid As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES ('Dr Rao', 1, @p0, 0)", Date.Today)
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Address, City, Phonep, Entrydate, LedgerID) VALUES ('Mr', @p0, '', 'Pune', '1', @p1, 0)", "PH " & Tag, Date.Today)
+            opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, '10:00', 0)", patient, doc, Date.Today)
+            Do
+                hid = Insert(cn, "INSERT INTO PHistoryDB (OPDID, Note, Edate) VALUES (@p0, 'before', @p1)", opd, Date.Today)
+            Loop While hid = opd
+        End Using
+        ' OPDO has put the visit's tree into the main window, where the saved history is shown.
+        VeldaBex.My.MyProject.Forms.MDIParent1.TreeView1.Nodes.Add("patient").Nodes.Add("visit").Nodes.Add("history")
+        VeldaBex.glob.od = opd
+        VeldaBex.Permission.E = 1
+        Dim f As New VeldaBex.PHistory
+        f.Show()
+        f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes.Cast(Of TreeNode).Single(Function(n) n.Tag = hid)
+        f.PHnote.Text = "After"
+        Press(f.Button3)
+        Dim t As New AdminPassControle.OPDDataSet.PHistoryDBDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.PHistoryDBTableAdapter().Fill(t, opd)
+        Assert.Equal("After", t.Select("PHistoryID = " & hid).Single()("Note"))
+        f.Dispose()
+    End Sub
+
+    ' An edited drug is written back to the database.
+    <Fact>
+    Public Sub DrugEditIsSaved()
+        Dim ds As New AdminPassControle.OPDDataSet
+        ds.FDrugCategary.Rows.Add(Nothing, "Cat " & Tag)
+        Call New VeldaBex.OPDDataSetTableAdapters.FDrugCategaryTableAdapter().Update(ds.FDrugCategary)
+        Dim adapter As New VeldaBex.OPDDataSetTableAdapters.FDDrugHeadTableAdapter
+        ds.FDDrugHead.Rows.Add(Nothing, "Drug " & Tag, "Maker", ds.FDrugCategary(0).CatID)
+        adapter.Update(ds.FDDrugHead)
+        adapter.Fill(ds.FDDrugHead)
+        Dim id As Integer = ds.FDDrugHead.Select("DrugName = 'Drug " & Tag & "'").Single()("DrugID")
+        VeldaBex.My.MyProject.Forms.Drugs.Show()
+        VeldaBex.glob.FD = 1
+        VeldaBex.glob.od = id
+        Dim f As New VeldaBex.DrugEntry
+        f.Show()
+        f.mfg.Text = "Other maker"
+        Press(f.Button3)
+        adapter.Fill(ds.FDDrugHead)
+        Assert.Equal("Other maker", ds.FDDrugHead.FindByDrugID(id).MfgName)
+        f.Dispose()
+        VeldaBex.My.MyProject.Forms.Drugs.Close()
+    End Sub
+
+    ' An appointment is saved for the person chosen in the address book, with the chosen doctor.
+    <Fact>
+    Public Sub AppointmentIsSavedForTheChosenPerson()
+        Dim person, doc As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES (@p0, 1, @p1, 0)", "Dr " & Tag, Date.Today)
+            person = Insert(cn, "INSERT INTO Abook (Aname) VALUES (@p0)", "Ap " & Tag)
+        End Using
+        VeldaBex.My.MyProject.Forms.Appointmentlist.Show()
+        VeldaBex.glob.FD = 0
+        VeldaBex.glob.od = person
+        Dim f As New VeldaBex.Appointments
+        f.Show()
+        f.Docname.SelectedValue = doc
+        f.Asubject.Text = "Checkup " & Tag
+        Press(f.Button7)
+        Dim t As New AdminPassControle.OPDDataSet.AppointmentDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.AppointmentTableAdapter().Fill(t)
+        Dim r As DataRow = t.Select("Subject = 'Checkup " & Tag & "'").Single()
+        Assert.Equal(person, r("AbookID"))
+        Assert.Equal(doc, r("DoctID"))
+        f.Dispose()
+        VeldaBex.My.MyProject.Forms.Appointmentlist.Close()
+    End Sub
+
+    Private Shared Function Insert(ByVal cn As SqlConnection, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Dim cmd As New SqlCommand(sql & "; SELECT CAST(SCOPE_IDENTITY() AS int)", cn)
+        For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, values(i))
+        Next
+        Return CInt(cmd.ExecuteScalar())
+    End Function
+
+    ''' <summary>Clicks the button and closes the message boxes it shows.</summary>
+    Private Shared Sub Press(ByVal b As Button)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
+                    box.Close()
+                Next
+            End Sub
+        timer.Start()
+        b.PerformClick()
+        timer.Dispose()
+    End Sub
+End Class
