@@ -1,0 +1,60 @@
+Imports Xunit
+
+Public Class AccountsJobsTests
+
+    ' A debit note saved from its menu reopens from the transaction list with its lines.
+    <Fact>
+    Public Sub DebitNoteReopensFromTheTransactionList()
+        FormsOpenTests.SignIn()
+        Dim transID As Integer = CInt(New VeldaBex.VeldaBexDataSetTableAdapters.TransactionsTableAdapter().InsertQuery("DN-1", Today, "Debit Note", "", "", "returned drugs"))
+        Dim ds As New VeldaBex.VeldaBexDataSet
+        For Each side As String In {"DR", "CR"}
+            Dim line As VeldaBex.VeldaBexDataSet.TransactionDetailsRow = ds.TransactionDetails.NewTransactionDetailsRow()
+            line.TransID = transID : line.TranType = side : line.LedgerID = If(side = "DR", 3, 1)
+            line.DR = If(side = "DR", 40D, 0D) : line.CR = If(side = "CR", 40D, 0D)
+            ds.TransactionDetails.AddTransactionDetailsRow(line)
+        Next
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionDetailsTableAdapter().Synchronize(ds.TransactionDetails, 0)
+
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.TransactionList.Close() : forms.DebitNote.Close() ' reopened, they load afresh
+        forms.MDIParent1.DisplayTransactionsToolStripMenuItem.PerformClick()
+        Dim grid As DataGridView = forms.TransactionList.DataGridView1
+        Dim row As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = transID)
+        grid.CurrentCell = row.Cells(1)
+        forms.TransactionList.ModifyToolStripButton.PerformClick()
+
+        Dim note As VeldaBex.DebitNote = forms.DebitNote
+        Assert.Equal("returned drugs", note.txtAddress.Text)
+        Assert.Equal(2, note.VeldaBexDataSet.TransactionDetails.Count)
+        note.Close()
+        forms.TransactionList.Close()
+        VeldaBex.GlobAttributes.FrmStatus = 0 ' as the menus leave it for the next new voucher
+    End Sub
+
+    ' A new ledger group takes its primary group, level and nature from the group it is put under,
+    ' also when the group list has not been opened before.
+    <Fact>
+    Public Sub LedgerGroupTakesItsNatureFromTheGroupAbove()
+        FormsOpenTests.SignIn()
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.LedgerGroupList.VeldaBexDataSet.LedgerGroups.Clear()
+        forms.LedgerGroup.Close()
+        VeldaBex.GlobAttributes.FrmStatus = 0
+        Dim dialog As VeldaBex.LedgerGroup = forms.LedgerGroup
+        dialog.Show()
+        Dim name As String = "Staff Advances " & Now.Ticks
+        dialog.txtGroupName.Text = name
+        dialog.cmbGroupUnder.SelectedValue = 6 ' Current Assets
+        dialog.btnSave.PerformClick()
+        dialog.Close()
+
+        Dim groups As New VeldaBex.VeldaBexDataSet.LedgerGroupsDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.LedgerGroupsTableAdapter().Fill(groups)
+        Dim saved As VeldaBex.VeldaBexDataSet.LedgerGroupsRow = groups.Select("GroupName = '" & name & "'").Cast(Of VeldaBex.VeldaBexDataSet.LedgerGroupsRow)().Single()
+        Assert.Equal(6, saved.GroupUnder)
+        Assert.Equal(6, saved.PriGroupID)
+        Assert.Equal(2, saved.GroupLevel)
+        Assert.Equal(1, saved.NatureID)
+    End Sub
+End Class
