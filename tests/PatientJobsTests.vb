@@ -81,6 +81,33 @@ Public Class PatientJobsTests
         VeldaBex.My.MyProject.Forms.Appointmentlist.Close()
     End Sub
 
+    ' Closing a certificate dialog gives the windows under it back (a dialog that only disposes itself keeps them disabled under Mono).
+    <Fact>
+    Public Sub ClosedCertificateGivesTheWindowsBack()
+        Dim owner As New Form
+        owner.Show()
+        VeldaBex.glob.od = 0
+        Dim f As New VeldaBex.MedicalCertificate
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   If Not f.Visible Then Return
+                                   timer.Stop()
+                                   f.Button5.PerformClick()
+                               End Sub
+        timer.Start()
+        Dim ui As Threading.Thread = Threading.Thread.CurrentThread
+        Using watchdog As New Threading.Timer(Sub() ui.Abort(), Nothing, 20000, Threading.Timeout.Infinite)
+            Try
+                f.ShowDialog()
+            Catch ex As Threading.ThreadAbortException
+                Threading.Thread.ResetAbort()
+            End Try
+        End Using
+        timer.Dispose()
+        Assert.True(owner.Enabled)
+        owner.Dispose()
+    End Sub
+
     Private Shared Function Insert(ByVal cn As SqlConnection, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
         Dim cmd As New SqlCommand(sql & "; SELECT CAST(SCOPE_IDENTITY() AS int)", cn)
         For i As Integer = 0 To values.Length - 1
