@@ -257,7 +257,9 @@ Partial Public Class OPDDataSet
             MyBase.Columns.Add(Me.columnDocName)
             Me.columnBedID = New Global.System.Data.DataColumn("BedID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBedID)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnDischargeID}, true))
             Me.columnDischargeID.AllowDBNull = false
+            Me.columnDischargeID.Unique = true
             Me.columnDisDate.AllowDBNull = false
             Me.columnPName.MaxLength = 50
             Me.columnDocName.MaxLength = 50

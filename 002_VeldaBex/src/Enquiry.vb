@@ -71,6 +71,7 @@ Public Class Enquiry
         If G.FD = 1 Then
             Editentry()
             MsgBox("Record Updated")
+            Me.Close()
             Me.Dispose()
         Else
             Newenntry()
