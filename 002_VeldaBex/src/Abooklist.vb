@@ -204,7 +204,8 @@ Public Class Abooklist
     Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
         sFunctions.setReportViewer("Abookreport")
     End Sub
-    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
 
         ' Filtering adds and removes grid rows, so these two handlers keep the buttons usable only
         ' while rows are shown.

@@ -419,7 +419,8 @@ Public Class Admit
     ''' RowsAdded and RowsRemoved keep the action buttons enabled only while the grid has rows,
     ''' including after filtering or refilling.
     ''' </summary>
-    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
         If DataGridView1.Rows.Count = 0 Then
             Button1.Enabled = False
             Button3.Enabled = False

@@ -33,7 +33,8 @@ Public Class AdmitCrdr
         AdInvoice.Show()
     End Sub
 
-    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
         ' When a filter leaves no rows, Receipt and Invoice are disabled. Receipt reads
         ' CurrentRow, which has no row then.
         If DataGridView1.Rows.Count = 0 Then

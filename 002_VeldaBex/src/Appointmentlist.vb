@@ -221,7 +221,8 @@ Public Class Appointmentlist
     ''' <summary>
     ''' This follows the same rule as asetup, using the live grid row count.
     ''' </summary>
-    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
         If Me.DataGridView1.Rows.Count = 0 Then
             ModifyToolStripButton.Enabled = False
             DeleteToolStripButton.Enabled = False

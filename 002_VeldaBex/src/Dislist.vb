@@ -338,7 +338,8 @@ Public Class Dislist
             devent()
         End If
     End Sub
-    Private Sub DataGridView1_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
         ' The grid is disabled whenever it has no rows, so clicks cannot reach devent with nothing
         ' selected.
         If DataGridView1.Rows.Count = 0 Then

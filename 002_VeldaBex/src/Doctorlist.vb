@@ -219,7 +219,8 @@ Public Class Doctorlist
     ''' Keeps Modify, Delete and the grid in step with the visible rows, including when a filter
     ''' hides them all.
     ''' </summary>
-    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
         If DataGridView1.Rows.Count = 0 Then
             ModifyToolStripButton.Enabled = False
             DeleteToolStripButton.Enabled = False

@@ -148,7 +148,8 @@ Public Class DrugTitleDisplay
         End If
     End Sub
 
-    Private Sub DataGridView1_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
         ' Unlike asetup, this leaves a and G.od unchanged.
         If DataGridView1.Rows.Count = 0 Then
             Me.ModifyToolStripButton.Enabled = False

@@ -133,7 +133,8 @@ Public Class LABTitleDisplay
         If ToolStripComboBox1.SelectedIndex = 2 Then DataGridView1.Sort(FTName, System.ComponentModel.ListSortDirection.Descending)
     End Sub
 
-    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
         ModifyToolStripButton.Enabled = DataGridView1.Rows.Count > 0
         DeleteToolStripButton.Enabled = DataGridView1.Rows.Count > 0
         DataGridView1.Enabled = DataGridView1.Rows.Count > 0

@@ -164,7 +164,8 @@ Public Class MRNList
         MedicalRecordTableAdapter.Fill(DS.MedicalRecord)
     End Sub
 
-    Private Sub DataGridView1_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
         ' Filtering adds and removes grid rows, so the buttons are re-synced here. With no rows,
         ' Modify and Delete stay off, which keeps CurrentRow from being used when empty.
         If DataGridView1.Rows.Count = 0 Then

@@ -157,7 +157,8 @@ Public Class TitleDisplay
         If ToolStripComboBox1.SelectedIndex = 2 Then DataGridView1.Sort(FTName, System.ComponentModel.ListSortDirection.Descending)
     End Sub
 
-    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
         ' This keeps the buttons in step whenever a filter changes the visible rows.
         If DataGridView1.Rows.Count = 0 Then
             ModifyToolStripButton.Enabled = False

@@ -112,7 +112,8 @@ Public Class TransactionList
         End If
     End Sub
 
-    Private Sub DataGridView1_RowsAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
         ' With no rows, Modify and Delete are disabled so they can't act on a missing row.
         If DataGridView1.Rows.Count = 0 Then
             ModifyToolStripButton.Enabled = False

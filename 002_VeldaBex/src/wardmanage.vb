@@ -147,7 +147,8 @@ Public Class wardmanage
     ''' A filter that matches nothing removes every row and disables the grid; typing again re-adds
     ''' rows and re-enables it.
     ''' </summary>
-    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsAddedEventArgs) Handles DataGridView1.RowsAdded
+    ' Mono's grid adds bound rows without RowsAdded; CurrentCellChanged follows them there.
+    Private Sub DataGridView1_RowsAdded(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.RowsAdded, DataGridView1.CurrentCellChanged
 
         If Me.DataGridView1.Rows.Count = 0 Then
             Me.ModifyToolStripButton.Enabled = False
