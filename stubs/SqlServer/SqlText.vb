@@ -13,7 +13,7 @@ Module SqlText
     Private ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
 
     Function Open(path As String) As SqliteConnection
-        Dim c = New SqliteConnection(New SqliteConnectionStringBuilder With {.DataSource = path, .DefaultTimeout = 30}.ToString())
+        Dim c = New SqliteConnection(New SqliteConnectionStringBuilder With {.DataSource = path, .DefaultTimeout = 30, .ForeignKeys = True}.ToString())
         c.Open()
         Return c
     End Function

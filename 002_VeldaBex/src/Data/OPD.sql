@@ -589,16 +589,6 @@ CREATE TABLE dbo.Template (
     Dnote ntext NOT NULL
 );
 
-CREATE TABLE dbo.TransactionDetails (
-    TransDetID int IDENTITY(1,1) PRIMARY KEY,
-    TransID int,
-    TranType nvarchar(2) NOT NULL,
-    LedgerID int NOT NULL,
-    DR decimal(18,2) NOT NULL,
-    CR decimal(18,2) NOT NULL,
-    LastModifiedDate datetime DEFAULT (GETDATE())
-);
-
 CREATE TABLE dbo.Transactions (
     TransID int IDENTITY(1,1) PRIMARY KEY,
     DocNo nvarchar(50),
@@ -607,6 +597,16 @@ CREATE TABLE dbo.Transactions (
     ChequeNo nvarchar(50),
     ChequeDate nvarchar(50),
     Remarks nvarchar(250),
+    LastModifiedDate datetime DEFAULT (GETDATE())
+);
+
+CREATE TABLE dbo.TransactionDetails (
+    TransDetID int IDENTITY(1,1) PRIMARY KEY,
+    TransID int CONSTRAINT FK_TransactionDetails_Transactions REFERENCES dbo.Transactions (TransID) ON DELETE CASCADE,
+    TranType nvarchar(2) NOT NULL,
+    LedgerID int NOT NULL,
+    DR decimal(18,2) NOT NULL,
+    CR decimal(18,2) NOT NULL,
     LastModifiedDate datetime DEFAULT (GETDATE())
 );
 
