@@ -1,3 +1,4 @@
+Imports System.Data.SqlClient
 Imports Xunit
 
 Public Class AccountsJobs2Tests
@@ -22,19 +23,49 @@ Public Class AccountsJobs2Tests
         forms.MDIParent1.DisplayTransactionsToolStripMenuItem.PerformClick()
         Dim grid As DataGridView = forms.TransactionList.DataGridView1
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = transID).Cells(1)
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
-                    box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick()
-                Next
-            End Sub
-        timer.Start()
-        forms.TransactionList.DeleteToolStripButton.PerformClick()
-        timer.Dispose()
+        Press(AddressOf forms.TransactionList.DeleteToolStripButton.PerformClick)
         forms.TransactionList.Close()
 
         lines.Fill(ds.TransactionDetails, transID)
         Assert.Equal(0, ds.TransactionDetails.Count)
+    End Sub
+
+    ' A new OPD bill starts on the first sales register, so a bill saved without picking one posts its lines.
+    <Fact>
+    Public Sub OPDBillSavedWithoutPickingARegisterPostsItsLines()
+        FormsOpenTests.SignIn()
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim cmd As New SqlCommand("INSERT INTO PatientDB (PName, LedgerID, Entrydate) VALUES ('Bill Patient', 3, @d); " &
+                "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES ((SELECT MAX(PatientID) FROM PatientDB), 0, @d, '10:00', 0)", cn)
+            cmd.Parameters.AddWithValue("@d", Today)
+            cmd.ExecuteNonQuery()
+        End Using
+        VeldaBex.GlobAttributes.FrmStatus = 0
+        Dim bill As New VeldaBex.Invoice
+        bill.Show()
+        Press(AddressOf bill.btnSave.PerformClick)
+        bill.Close()
+
+        Dim bills As New VeldaBex.VeldaBexDataSet.TransactionsDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionsTableAdapter().Fill(bills)
+        Dim lines As New VeldaBex.VeldaBexDataSet.TransactionDetailsDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionDetailsTableAdapter().Fill(lines, bills.Select("VouType = 'OPD_Bill'", "TransID DESC")(0)("TransID"))
+        Assert.Equal(2, lines.Count)
+    End Sub
+
+    ''' <summary>Does the action, answering Yes to the message boxes it shows or closing them.</summary>
+    Private Shared Sub Press(ByVal action As Action)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
+                    Dim yes As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+                    If yes IsNot Nothing Then yes.PerformClick() Else box.Close()
+                Next
+            End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
     End Sub
 End Class

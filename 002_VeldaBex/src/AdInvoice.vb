@@ -24,6 +24,8 @@ Public Class AdInvoice
         dv = New DataView(Me.VeldaBexDataSet.Tables("TransactionDetails"), "", "TranType", DataViewRowState.CurrentRows)
 
         Me.LedgersTableAdapter.Fill(Me.VeldaBexDataSet.Ledgers)
+        ' Mono leaves the box unselected when the Fill resets its list; .NET follows the list's position.
+        cmbSalesReg.SelectedIndex = BindingSource2.Position
         Me.AdmitviewforbillingTableAdapter.Fill(Me.VeldaBexDataSet.Admitviewforbilling)
 
         Dim ds As Integer

@@ -20,6 +20,8 @@ Public Class Invoice
         ' two ledger rows when an invoice is updated.
         dv = New DataView(VeldaBexDataSet.Tables("TransactionDetails"), "", "TranType", DataViewRowState.CurrentRows)
         Me.LedgersTableAdapter.Fill(Me.VeldaBexDataSet.Ledgers)
+        ' Mono leaves the box unselected when the Fill resets its list; .NET follows the list's position.
+        cmbSalesReg.SelectedIndex = BindingSource2.Position
         Me.OPDbillingviewTableAdapter.Fill(Me.VeldaBexDataSet.OPDbillingview)
         Me.InvOPDParticularTableAdapter.Fill(Me.VeldaBexDataSet.InvOPDParticular)
         setcalculation()
