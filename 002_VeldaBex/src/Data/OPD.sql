@@ -330,16 +330,6 @@ CREATE TABLE dbo.IDGenerator (
     NextNo int
 );
 
-CREATE TABLE dbo.InvItems (
-    InvID int IDENTITY(1,1) PRIMARY KEY,
-    InvoiceID int NOT NULL,
-    ApartID int NOT NULL,
-    Rate decimal(18,2) NOT NULL,
-    Tax decimal(18,2) NOT NULL,
-    Discount decimal(18,2) NOT NULL,
-    Ldate datetime DEFAULT (GETDATE())
-);
-
 CREATE TABLE dbo.InvLAB (
     INVLABID int IDENTITY(1,1) PRIMARY KEY,
     OPDID int NOT NULL,
@@ -361,9 +351,21 @@ CREATE TABLE dbo.InvOPDParticular (
     Discount decimal(18,2) NOT NULL
 );
 
+-- Made before the bills' tables, whose keys reference it.
+CREATE TABLE dbo.Transactions (
+    TransID int IDENTITY(1,1) PRIMARY KEY,
+    DocNo nvarchar(50),
+    TransDate datetime,
+    VouType nvarchar(50),
+    ChequeNo nvarchar(50),
+    ChequeDate nvarchar(50),
+    Remarks nvarchar(250),
+    LastModifiedDate datetime DEFAULT (GETDATE())
+);
+
 CREATE TABLE dbo.Invoice (
     InvoiceID int IDENTITY(1,1) PRIMARY KEY,
-    TransID int NOT NULL,
+    TransID int NOT NULL CONSTRAINT FK_Invoice_Transactions1 REFERENCES dbo.Transactions (TransID) ON DELETE CASCADE,
     Reference nvarchar(150),
     LastModifiedDate datetime DEFAULT (GETDATE()),
     Tax decimal(18,2) NOT NULL,
@@ -373,6 +375,16 @@ CREATE TABLE dbo.Invoice (
     Other decimal(18,2) NOT NULL,
     LedID int NOT NULL,
     ALedID int NOT NULL
+);
+
+CREATE TABLE dbo.InvItems (
+    InvID int IDENTITY(1,1) PRIMARY KEY,
+    InvoiceID int NOT NULL CONSTRAINT FK_InvItems_Invoice REFERENCES dbo.Invoice (InvoiceID) ON DELETE CASCADE,
+    ApartID int NOT NULL,
+    Rate decimal(18,2) NOT NULL,
+    Tax decimal(18,2) NOT NULL,
+    Discount decimal(18,2) NOT NULL,
+    Ldate datetime DEFAULT (GETDATE())
 );
 
 CREATE TABLE dbo.InvoiceAbillparticular (
@@ -587,17 +599,6 @@ CREATE TABLE dbo.Template (
     Assessment ntext NOT NULL,
     Planning ntext NOT NULL,
     Dnote ntext NOT NULL
-);
-
-CREATE TABLE dbo.Transactions (
-    TransID int IDENTITY(1,1) PRIMARY KEY,
-    DocNo nvarchar(50),
-    TransDate datetime,
-    VouType nvarchar(50),
-    ChequeNo nvarchar(50),
-    ChequeDate nvarchar(50),
-    Remarks nvarchar(250),
-    LastModifiedDate datetime DEFAULT (GETDATE())
 );
 
 CREATE TABLE dbo.TransactionDetails (

@@ -1,0 +1,58 @@
+Imports System.Data.SqlClient
+Imports Xunit
+
+Public Class BillsTests
+
+    ' Deleting an IPD bill's voucher from the transaction list takes its invoice and items with it.
+    <Fact>
+    Public Sub DeletingABillsVoucherDeletesItsInvoiceAndItems()
+        FormsOpenTests.SignIn()
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim cmd As New SqlCommand("INSERT INTO PatientDB (PName, LedgerID, Entrydate) VALUES ('Admitted Patient', 3, @d); " &
+                "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES ((SELECT MAX(PatientID) FROM PatientDB), 0, @d, '10:00', 0); " &
+                "INSERT INTO Admit (OPDID, BedID, AdmitDate, Time, Dignosis, Ward, wcharge) VALUES ((SELECT MAX(OPDID) FROM OPDDB), 'B1', @d, '11:00', 'fever', 'General', 300)", cn)
+            cmd.Parameters.AddWithValue("@d", Today)
+            cmd.ExecuteNonQuery()
+        End Using
+        VeldaBex.GlobAttributes.FrmStatus = 0
+        Dim bill As New VeldaBex.AdInvoice
+        bill.Show()
+        bill.VeldaBexDataSet.InvItems.Rows.Add(Nothing, 0, 1, 1000D, 5D, 10D)
+        Press(AddressOf bill.btnSave.PerformClick)
+        bill.Close()
+
+        Dim bills As New VeldaBex.VeldaBexDataSet.TransactionsDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionsTableAdapter().Fill(bills)
+        Dim transID As Integer = bills.Select("VouType = 'Admit_Bill'", "TransID DESC")(0)("TransID")
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.TransactionList.Close()
+        forms.MDIParent1.DisplayTransactionsToolStripMenuItem.PerformClick()
+        Dim grid As DataGridView = forms.TransactionList.DataGridView1
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = transID).Cells(1)
+        Press(AddressOf forms.TransactionList.DeleteToolStripButton.PerformClick)
+        forms.TransactionList.Close()
+
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim left As New SqlCommand("SELECT (SELECT COUNT(*) FROM Invoice WHERE TransID = @t) + (SELECT COUNT(*) FROM InvItems WHERE InvoiceID NOT IN (SELECT InvoiceID FROM Invoice))", cn)
+            left.Parameters.AddWithValue("@t", transID)
+            Assert.Equal(0, CInt(left.ExecuteScalar()))
+        End Using
+    End Sub
+
+    ''' <summary>Does the action, answering Yes to the message boxes it shows or closing them.</summary>
+    Private Shared Sub Press(ByVal action As Action)
+        Dim timer As New Timer With {.Interval = 200}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
+                    Dim yes As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
+                    If yes IsNot Nothing Then yes.PerformClick() Else box.Close()
+                Next
+            End Sub
+        timer.Start()
+        action()
+        timer.Dispose()
+    End Sub
+End Class
