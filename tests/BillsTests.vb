@@ -3,9 +3,36 @@ Imports Xunit
 
 Public Class BillsTests
 
+    ' An IPD bill's voucher charges the total of its items, as the bill shows it.
+    <Fact>
+    Public Sub IPDBillChargesItsItemsTotal()
+        Dim lines As New VeldaBex.VeldaBexDataSet.TransactionDetailsDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionDetailsTableAdapter().Fill(lines, SaveIPDBill())
+        Assert.Equal(949.5D, CDec(lines.Select("TranType = 'DR'")(0)("DR")))
+    End Sub
+
     ' Deleting an IPD bill's voucher from the transaction list takes its invoice and items with it.
     <Fact>
     Public Sub DeletingABillsVoucherDeletesItsInvoiceAndItems()
+        Dim transID As Integer = SaveIPDBill()
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.TransactionList.Close()
+        forms.MDIParent1.DisplayTransactionsToolStripMenuItem.PerformClick()
+        Dim grid As DataGridView = forms.TransactionList.DataGridView1
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = transID).Cells(1)
+        Press(AddressOf forms.TransactionList.DeleteToolStripButton.PerformClick)
+        forms.TransactionList.Close()
+
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim left As New SqlCommand("SELECT (SELECT COUNT(*) FROM Invoice WHERE TransID = @t) + (SELECT COUNT(*) FROM InvItems WHERE InvoiceID NOT IN (SELECT InvoiceID FROM Invoice))", cn)
+            left.Parameters.AddWithValue("@t", transID)
+            Assert.Equal(0, CInt(left.ExecuteScalar()))
+        End Using
+    End Sub
+
+    ''' <summary>Saves a new IPD bill of one item (rate 1000, tax 5 %, discount 10 %) for a new admission; returns its voucher.</summary>
+    Private Shared Function SaveIPDBill() As Integer
         FormsOpenTests.SignIn()
         Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
             cn.Open()
@@ -24,22 +51,8 @@ Public Class BillsTests
 
         Dim bills As New VeldaBex.VeldaBexDataSet.TransactionsDataTable
         Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionsTableAdapter().Fill(bills)
-        Dim transID As Integer = bills.Select("VouType = 'Admit_Bill'", "TransID DESC")(0)("TransID")
-        Dim forms = VeldaBex.My.MyProject.Forms
-        forms.TransactionList.Close()
-        forms.MDIParent1.DisplayTransactionsToolStripMenuItem.PerformClick()
-        Dim grid As DataGridView = forms.TransactionList.DataGridView1
-        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = transID).Cells(1)
-        Press(AddressOf forms.TransactionList.DeleteToolStripButton.PerformClick)
-        forms.TransactionList.Close()
-
-        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
-            cn.Open()
-            Dim left As New SqlCommand("SELECT (SELECT COUNT(*) FROM Invoice WHERE TransID = @t) + (SELECT COUNT(*) FROM InvItems WHERE InvoiceID NOT IN (SELECT InvoiceID FROM Invoice))", cn)
-            left.Parameters.AddWithValue("@t", transID)
-            Assert.Equal(0, CInt(left.ExecuteScalar()))
-        End Using
-    End Sub
+        Return bills.Select("VouType = 'Admit_Bill'", "TransID DESC")(0)("TransID")
+    End Function
 
     ''' <summary>Does the action, answering Yes to the message boxes it shows or closing them.</summary>
     Private Shared Sub Press(ByVal action As Action)

@@ -331,7 +331,8 @@ Public Class AdInvoice
 
     End Sub
 
-    Private Sub DataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridView1.DataBindingComplete
+    ' Mono's grid raises no DataBindingComplete for added or changed items; their list's ListChanged follows them there.
+    Private Sub DataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.DataBindingComplete, BindingSource5.ListChanged
         ' With no items, the totals keep the zeros set by RefereshForm.
         If VeldaBexDataSet.InvItems.Rows.Count = 0 Then Exit Sub
         Compute()
