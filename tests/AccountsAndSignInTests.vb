@@ -4,21 +4,6 @@ Imports VeldaBex
 
 Public Class AccountsAndSignInTests
 
-    ' Runs the action, closing every message box it raises; returns how many there were.
-    Private Shared Function MessagesDuring(ByVal action As Action) As Integer
-        Dim n As Integer = 0
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If f.GetType().Name = "MessageBoxForm" Then n += 1 : f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        action()
-        t.Stop()
-        Return n
-    End Function
-
     <Fact>
     Public Sub SignInAcceptsOnlyTheUsersPassword()
         Dim users As New DataSet1.UsersDataTable
@@ -28,12 +13,12 @@ Public Class AccountsAndSignInTests
         z.Show()
         z.USER.SelectedValue = 1
         z.pass.Text = first.Pass & "x"
-        Assert.Equal(1, MessagesDuring(Sub() z.OK.PerformClick()))
+        Assert.Equal(1, Press(Sub() z.OK.PerformClick()))
         Assert.True(z.Visible)
         Assert.DoesNotContain(Application.OpenForms.OfType(Of MDIParent1)(), Function(f) f.Visible)
 
         z.pass.Text = first.Pass
-        Assert.Equal(0, MessagesDuring(Sub() z.OK.PerformClick()))
+        Assert.Equal(0, Press(Sub() z.OK.PerformClick()))
         Assert.False(z.Visible)
         Dim main As MDIParent1 = Application.OpenForms.OfType(Of MDIParent1)().Single()
         Assert.True(main.Visible)

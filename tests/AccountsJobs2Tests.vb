@@ -23,7 +23,7 @@ Public Class AccountsJobs2Tests
         forms.MDIParent1.DisplayTransactionsToolStripMenuItem.PerformClick()
         Dim grid As DataGridView = forms.TransactionList.DataGridView1
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = transID).Cells(1)
-        Press(AddressOf forms.TransactionList.DeleteToolStripButton.PerformClick)
+        Press(AddressOf forms.TransactionList.DeleteToolStripButton.PerformClick, True)
         forms.TransactionList.Close()
 
         lines.Fill(ds.TransactionDetails, transID)
@@ -44,7 +44,7 @@ Public Class AccountsJobs2Tests
         VeldaBex.GlobAttributes.FrmStatus = 0
         Dim bill As New VeldaBex.Invoice
         bill.Show()
-        Press(AddressOf bill.btnSave.PerformClick)
+        Press(AddressOf bill.btnSave.PerformClick, True)
         bill.Close()
 
         Dim bills As New VeldaBex.VeldaBexDataSet.TransactionsDataTable
@@ -52,20 +52,5 @@ Public Class AccountsJobs2Tests
         Dim lines As New VeldaBex.VeldaBexDataSet.TransactionDetailsDataTable
         Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionDetailsTableAdapter().Fill(lines, bills.Select("VouType = 'OPD_Bill'", "TransID DESC")(0)("TransID"))
         Assert.Equal(2, lines.Count)
-    End Sub
-
-    ''' <summary>Does the action, answering Yes to the message boxes it shows or closing them.</summary>
-    Private Shared Sub Press(ByVal action As Action)
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
-                    Dim yes As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
-                    If yes IsNot Nothing Then yes.PerformClick() Else box.Close()
-                Next
-            End Sub
-        timer.Start()
-        action()
-        timer.Dispose()
     End Sub
 End Class

@@ -20,7 +20,7 @@ Public Class BillsTests
         forms.MDIParent1.DisplayTransactionsToolStripMenuItem.PerformClick()
         Dim grid As DataGridView = forms.TransactionList.DataGridView1
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = transID).Cells(1)
-        Press(AddressOf forms.TransactionList.DeleteToolStripButton.PerformClick)
+        Press(AddressOf forms.TransactionList.DeleteToolStripButton.PerformClick, True)
         forms.TransactionList.Close()
 
         Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
@@ -46,26 +46,11 @@ Public Class BillsTests
         Dim bill As New VeldaBex.AdInvoice
         bill.Show()
         bill.VeldaBexDataSet.InvItems.Rows.Add(Nothing, 0, 1, 1000D, 5D, 10D)
-        Press(AddressOf bill.btnSave.PerformClick)
+        Press(AddressOf bill.btnSave.PerformClick, True)
         bill.Close()
 
         Dim bills As New VeldaBex.VeldaBexDataSet.TransactionsDataTable
         Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionsTableAdapter().Fill(bills)
         Return bills.Select("VouType = 'Admit_Bill'", "TransID DESC")(0)("TransID")
     End Function
-
-    ''' <summary>Does the action, answering Yes to the message boxes it shows or closing them.</summary>
-    Private Shared Sub Press(ByVal action As Action)
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
-                    Dim yes As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
-                    If yes IsNot Nothing Then yes.PerformClick() Else box.Close()
-                Next
-            End Sub
-        timer.Start()
-        action()
-        timer.Dispose()
-    End Sub
 End Class

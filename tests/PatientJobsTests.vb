@@ -107,26 +107,4 @@ Public Class PatientJobsTests
         Assert.True(owner.Enabled)
         owner.Dispose()
     End Sub
-
-    Private Shared Function Insert(ByVal cn As SqlConnection, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
-        Dim cmd As New SqlCommand(sql & "; SELECT CAST(SCOPE_IDENTITY() AS int)", cn)
-        For i As Integer = 0 To values.Length - 1
-            cmd.Parameters.AddWithValue("@p" & i, values(i))
-        Next
-        Return CInt(cmd.ExecuteScalar())
-    End Function
-
-    ''' <summary>Clicks the button and closes the message boxes it shows.</summary>
-    Private Shared Sub Press(ByVal b As Button)
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
-                    box.Close()
-                Next
-            End Sub
-        timer.Start()
-        b.PerformClick()
-        timer.Dispose()
-    End Sub
 End Class

@@ -114,18 +114,4 @@ Public Class RecordFormsTests
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(0).Value = bed).Cells(0)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
     End Sub
-
-    ''' <summary>Clicks the button and closes the message boxes it shows.</summary>
-    Private Shared Sub Press(ByVal b As Button)
-        Dim timer As New Timer With {.Interval = 200}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name.Contains("MessageBox")).ToList()
-                    box.Close()
-                Next
-            End Sub
-        timer.Start()
-        b.PerformClick()
-        timer.Dispose()
-    End Sub
 End Class
