@@ -18,7 +18,7 @@ Module SqlText
         Return c
     End Function
 
-    ' Builds the SQLite file from the T-SQL script: batches split at GO, dates stored as the stand-in writes them.
+    ' Builds the SQLite file from the T-SQL script, dates stored as the stand-in writes them.
     Sub CreateDatabase(script As String, path As String)
         Dim text = File.ReadAllText(script)
         Using c = Open(path)
@@ -27,19 +27,16 @@ Module SqlText
                 cmd.ExecuteNonQuery()
             End Using
             Using tx = c.BeginTransaction()
-                For Each batch In Regex.Split(text, "^\s*GO\s*$", RegexOptions.Multiline Or Ic)
-                    For Each stmt In Statements(batch, True)
-                        If IsNoOp(stmt) Then Continue For
-                        Using cmd = c.CreateCommand()
-                            cmd.Transaction = tx
-                            cmd.CommandText = Translate(stmt)
-                            Try
-                                cmd.ExecuteNonQuery()
-                            Catch ex As SqliteException
-                                Throw New InvalidDataException(ex.Message & " in: " & cmd.CommandText, ex)
-                            End Try
-                        End Using
-                    Next
+                For Each stmt In Statements(text)
+                    Using cmd = c.CreateCommand()
+                        cmd.Transaction = tx
+                        cmd.CommandText = Translate(stmt)
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Catch ex As SqliteException
+                            Throw New InvalidDataException(ex.Message & " in: " & cmd.CommandText, ex)
+                        End Try
+                    End Using
                 Next
                 For Each table In Query(c, tx, "SELECT name FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite%'")
                     For Each col In Query(c, tx, "SELECT name FROM pragma_table_info('" & table & "') WHERE type LIKE '%date%'")
@@ -70,11 +67,6 @@ Module SqlText
         Return list
     End Function
 
-    ' SET options, USE and PRINT, and CREATE DATABASE change nothing here.
-    Private Function IsNoOp(stmt As String) As Boolean
-        Return Regex.IsMatch(stmt, "^\s*(SET|USE|PRINT)\b|^\s*(CREATE|ALTER)\s+DATABASE\b", Ic)
-    End Function
-
     ' Index just past the quoted text (a 'literal', [name] or "name") that starts at i.
     Private Function EndOfQuoted(s As String, i As Integer) As Integer
         Dim close = If(s(i) = "["c, "]"c, s(i))
@@ -89,9 +81,8 @@ Module SqlText
         Return s.Length
     End Function
 
-    ' Splits a batch at semicolons outside quotes and parentheses, dropping comments; a script also
-    ' starts a statement at each line that begins with a statement's first word.
-    Function Statements(sql As String, script As Boolean) As List(Of String)
+    ' Splits a batch at semicolons outside quotes and parentheses, dropping comments.
+    Function Statements(sql As String) As List(Of String)
         Dim list = New List(Of String)
         Dim cur = New StringBuilder()
         Dim flush = Sub()
@@ -100,7 +91,6 @@ Module SqlText
                         cur.Clear()
                     End Sub
         Dim depth = 0
-        Dim lineStart = True
         Dim i = 0
         While i < sql.Length
             Dim c = sql(i)
@@ -108,7 +98,7 @@ Module SqlText
             If c = "'"c OrElse c = "["c OrElse c = """"c Then
                 Dim j = EndOfQuoted(sql, i)
                 cur.Append(sql, i, j - i)
-                i = j : lineStart = False
+                i = j
                 Continue While
             ElseIf c = "-"c AndAlso nxt = "-"c Then
                 While i < sql.Length AndAlso sql(i) <> ControlChars.Lf
@@ -126,13 +116,6 @@ Module SqlText
             End If
             If c = "("c Then depth += 1
             If c = ")"c Then depth -= 1
-            If script AndAlso lineStart AndAlso depth = 0 AndAlso
-               Regex.IsMatch(sql.Substring(i, Math.Min(12, sql.Length - i)), "^(CREATE|INSERT|SET|ALTER|DROP|UPDATE|DELETE|USE|PRINT)\b", Ic) Then flush()
-            If c = ControlChars.Lf Then
-                lineStart = True
-            ElseIf Not Char.IsWhiteSpace(c) Then
-                lineStart = False
-            End If
             cur.Append(c)
             i += 1
         End While
@@ -170,10 +153,7 @@ Module SqlText
                               End Function)
         Dim top = Regex.Match(s, "^\s*SELECT\s+(DISTINCT\s+)?TOP\s*\(?\s*(\d+)\s*\)?\s", Ic)
         If top.Success Then s = "SELECT " & top.Groups(1).Value & s.Substring(top.Length) & " LIMIT " & top.Groups(2).Value
-        If Regex.IsMatch(s, "^\s*CREATE\s", Ic) Then
-            s = Regex.Replace(s, "\b(NON)?CLUSTERED\b|\bWITH\s*\([^)]*\)|\b(TEXTIMAGE_)?ON\s+\[?PRIMARY\]?", " ", Ic)
-            If Regex.IsMatch(s, "^\s*CREATE\s+TABLE\s", Ic) Then s = CreateTable(s)
-        End If
+        If Regex.IsMatch(s, "^\s*CREATE\s+TABLE\s", Ic) Then s = CreateTable(s)
         Return s
     End Function
 
@@ -212,13 +192,13 @@ Module SqlText
             Dim m = Regex.Match(p, "^\s*(\[[^\]]+\]|""[^""]+""|\w+)\s+\[?(\w+)\]?\s*(\([\w\s,]*\))?(.*)$", RegexOptions.Singleline)
             If Not m.Success Then cols.Add(p) : Continue For
             Dim type = m.Groups(2).Value
-            Dim size = If(m.Groups(3).Value.ToLowerInvariant().Contains("max"), "", m.Groups(3).Value)
-            Dim rest = Regex.Replace(m.Groups(4).Value, "\bCOLLATE\s+\w+", "", Ic)
+            Dim size = m.Groups(3).Value
+            Dim rest = m.Groups(4).Value
             If identity Then rest = Regex.Replace(rest, "\bPRIMARY\s+KEY\b", "", Ic)
             If Regex.IsMatch(rest, "\bIDENTITY\b", Ic) Then
                 cols.Add(m.Groups(1).Value & " INTEGER PRIMARY KEY AUTOINCREMENT " & Regex.Replace(rest, "\bIDENTITY\s*(\(\s*\d+\s*,\s*\d+\s*\))?", "", Ic))
             Else
-                Dim nocase = If(Regex.IsMatch(type, "^n?(var)?char$|^n?text$|^sysname$", Ic), " COLLATE NOCASE", "")
+                Dim nocase = If(Regex.IsMatch(type, "^n?(var)?char$|^n?text$", Ic), " COLLATE NOCASE", "")
                 cols.Add(m.Groups(1).Value & " " & type & size & nocase & " " & rest)
             End If
         Next
@@ -231,15 +211,11 @@ Module SqlText
         Dim doneToken As Byte = If(inProc, &HFF, &HFD)
         Dim final = If(inProc OrElse Not last, 1, 0)
         Dim failed = False
-        Dim stmts = Statements(sql, False)
+        Dim stmts = Statements(sql)
         For i = 0 To stmts.Count - 1
             Dim more = If(i < stmts.Count - 1, 1, final)
             Dim verb = Regex.Match(stmts(i), "^\s*(\w+)").Groups(1).Value.ToUpperInvariant()
             Try
-                If IsNoOp(stmts(i)) Then
-                    t.Done(doneToken, more, 0, 0)
-                    Continue For
-                End If
                 Using cmd = db.CreateCommand()
                     cmd.CommandText = Translate(stmts(i))
                     If pars IsNot Nothing Then Bind(cmd, pars)
