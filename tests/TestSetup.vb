@@ -7,8 +7,8 @@ Imports Xunit.Sdk
 
 ''' <summary>
 ''' Runs once before the tests. Mono's settings provider reads no config file when the process has
-''' no entry assembly, as in the test host, so the parts' connection strings are taken from Tests.dll.config (the program's App.config)
-''' here, as the program takes them from its App.config. Forms are made one test at a time.
+''' no entry assembly, as in the test host, so the parts' connection strings are taken here from
+''' Tests.dll.config, which is the program's App.config. Forms are made one test at a time.
 ''' </summary>
 Public Class TestSetup
     Inherits XunitTestFramework
