@@ -43,9 +43,9 @@ Public Class Dislist
             DataGridView1.Enabled = False
         Else
             DataGridView1.Enabled = True
-            ' b is the DischargeID of the first row and a is its OPD ID. c keeps the row count, so
-            ' the first selection must come from devent.
+            ' b is the DischargeID of the first row, c its AdmitID and a its OPD ID.
             b = CInt(DataGridView1.Item(0, 0).Value)
+            c = CInt(DataGridView1.Item(1, 0).Value)
             a = CInt(DataGridView1.Item(2, 0).Value)
             G.od = b
         End If

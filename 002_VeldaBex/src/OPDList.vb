@@ -265,7 +265,7 @@ Public Class OPDList
     End Sub
 
     Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
-        sFunctions.setReportViewer("Opdview")
+        sFunctions.setReportViewer("OPDListview")
     End Sub
     Private Sub deleter()
         Dim U As Integer

@@ -37,7 +37,9 @@ Public Class ReportView
             Case "Disreport"
                 SetDes()
             Case "Opdview"
-                opdviereport()
+                opdviereport(OPDO.DS.OPDDis.DefaultView)
+            Case "OPDListview"
+                opdviereport(OPDList.DS.OPDDis.DefaultView)
             Case "CrPH"
                 setPH()
             Case "Crtreatidreport"
@@ -138,11 +140,11 @@ Public Class ReportView
         CrystalReportViewer.ReportSource = rptdoc
     End Sub
 
-    Private Sub opdviereport()
+    Private Sub opdviereport(ByVal dv As DataView)
         Dim rptdoc As New CRopd
         ' Binding to DefaultView prints only the rows passing that view's current filter, in its
-        ' current sort. The other form's dataset must already be filled.
-        rptdoc.SetDataSource(OPDO.DS.OPDDis.DefaultView)
+        ' current sort. The asking form's dataset must already be filled.
+        rptdoc.SetDataSource(dv)
         CrystalReportViewer.ReportSource = rptdoc
     End Sub
 
@@ -153,6 +155,7 @@ Public Class ReportView
     End Sub
     Private Sub Setadmit()
         Dim rptdoc As New CRAdmitlist
+        rptdoc.SetDataSource(Admit.DS.Admitview.DefaultView)
         CrystalReportViewer.ReportSource = rptdoc
     End Sub
     Private Sub SetPatientreport()

@@ -913,6 +913,7 @@ SELECT i.InvoiceID, i.LastModifiedDate, i.LedID, p.PName, i.Amount, i.Discount, 
 FROM dbo.Invoice i
 LEFT JOIN dbo.PatientDB p ON p.LedgerID = i.LedID;
 
+-- An IPD bill's admission: the patient's latest admission on or before the bill's date.
 CREATE VIEW dbo.AdmitReportviewforprint AS
 SELECT i.InvoiceID, a.AdmitID, o.OPDID, p.Title, p.PName, p.Address, p.City, p.Phonep, d.DocName,
        a.AdmitDate, a.Time, a.BedID, a.Ward, a.wcharge
@@ -920,7 +921,9 @@ FROM dbo.Invoice i
 INNER JOIN dbo.PatientDB p ON p.LedgerID = i.LedID
 INNER JOIN dbo.OPDDB o ON o.PatientID = p.PatientID
 INNER JOIN dbo.Admit a ON a.OPDID = o.OPDID
-LEFT JOIN dbo.DocDB d ON d.DoctID = o.DoctID;
+LEFT JOIN dbo.DocDB d ON d.DoctID = o.DoctID
+WHERE a.AdmitID = (SELECT MAX(a2.AdmitID) FROM dbo.Admit a2 INNER JOIN dbo.OPDDB o2 ON o2.OPDID = a2.OPDID
+                   WHERE o2.PatientID = p.PatientID AND SUBSTRING(a2.AdmitDate, 1, 10) <= SUBSTRING(i.LastModifiedDate, 1, 10));
 
 -- Day book: one row a voucher (its first line's ledger and amounts), in a date range chosen by the Fill.
 CREATE VIEW dbo.DayBook AS
