@@ -922,7 +922,7 @@ INNER JOIN dbo.PatientDB p ON p.LedgerID = i.LedID
 INNER JOIN dbo.OPDDB o ON o.PatientID = p.PatientID
 INNER JOIN dbo.Admit a ON a.OPDID = o.OPDID
 LEFT JOIN dbo.DocDB d ON d.DoctID = o.DoctID
-WHERE a.AdmitID = (SELECT MAX(a2.AdmitID) FROM dbo.Admit a2 INNER JOIN dbo.OPDDB o2 ON o2.OPDID = a2.OPDID
+WHERE a.AdmitDate = (SELECT MAX(a2.AdmitDate) FROM dbo.Admit a2 INNER JOIN dbo.OPDDB o2 ON o2.OPDID = a2.OPDID
                    WHERE o2.PatientID = p.PatientID AND SUBSTRING(a2.AdmitDate, 1, 10) <= SUBSTRING(i.LastModifiedDate, 1, 10));
 
 -- Day book: one row a voucher (its first line's ledger and amounts), in a date range chosen by the Fill.
