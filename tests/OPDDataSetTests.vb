@@ -71,4 +71,37 @@ Public Class OPDDataSetTests
         Assert.Equal("Cert Patient", row.Cells(2).Value)
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub TreatmentListsTheChosenCategorysDrugsAndTheChosenDrugsTypes()
+        ' ptreat: picking a category lists its drugs, picking a drug its types, and Add takes both.
+        Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES ('Dr Rx', 1, @p0, 0)", Date.Today)
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', 'Rx', @p0, 0)", Date.Today)
+            VeldaBex.glob.od = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, '10:00', 0)", patient, doc, Date.Today)
+            For Each c In {"A", "B"}
+                Dim cat = Insert(cn, "INSERT INTO FDrugCategary (Categary) VALUES (@p0)", c & tag)
+                For Each d In {"1", "2"}
+                    Dim drug = Insert(cn, "INSERT INTO FDDrugHead (DrugName, CatID) VALUES (@p0, @p1)", c & d & tag, cat)
+                    For Each t In {"x", "y"}
+                        Insert(cn, "INSERT INTO FDTDrugType (DrugID, DrugName, Dose, Method, Days, Instruction, DtypeID) VALUES (@p0, @p1, @p2, 'Oral', '5', 'After food', 0)", drug, c & d & t, "dose " & c & d & t)
+                    Next
+                Next
+            Next
+        End Using
+        Dim f As New VeldaBex.ptreat
+        f.Show()
+        f.ComboBox1.SelectedIndex = f.ComboBox1.FindStringExact("B" & tag)
+        Assert.Equal({"B1" & tag, "B2" & tag}, f.FDName.Items.Cast(Of Object).Select(Function(i) f.FDName.GetItemText(i)))
+        f.FDName.SelectedIndex = 1
+        Assert.Equal({"B2x", "B2y"}, f.DType.Items.Cast(Of Object).Select(Function(i) f.DType.GetItemText(i)))
+        f.DType.SelectedIndex = 1
+        Assert.Equal("dose B2y", f.txtDoes.Text)
+        Press(f.Button7)
+        Dim line = f.DS.DrugsTreatDB.Rows(f.DS.DrugsTreatDB.Rows.Count - 1)
+        Assert.Equal({"B2" & tag, "B2y", "dose B2y"}, {line(2), line(3), line(4)})
+        f.Dispose()
+    End Sub
 End Class

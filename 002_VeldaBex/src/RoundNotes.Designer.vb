@@ -57,6 +57,7 @@ Partial Class RoundNotes
         Me.APviewTableAdapter = New VeldaBex.OPDDataSetTableAdapters.APviewTableAdapter()
         Me.Dign = New System.Windows.Forms.Label()
         Me.FDrugCategaryTableAdapter = New VeldaBex.OPDDataSetTableAdapters.FDrugCategaryTableAdapter()
+        Me.BindingSource6 = New System.Windows.Forms.BindingSource(Me.components)
         Me.BindingSource1 = New System.Windows.Forms.BindingSource(Me.components)
         Me.FDDrugHeadTableAdapter = New VeldaBex.OPDDataSetTableAdapters.FDDrugHeadTableAdapter()
         Me.BindingSource7 = New System.Windows.Forms.BindingSource(Me.components)
@@ -414,10 +415,14 @@ Partial Class RoundNotes
         '
         Me.FDrugCategaryTableAdapter.ClearBeforeFill = True
         '
+        'BindingSource6
+        '
+        Me.BindingSource6.DataMember = "FDrugCategary"
+        Me.BindingSource6.DataSource = Me.DS
+        '
         'BindingSource1
         '
-        Me.BindingSource1.DataMember = "FDDrugHead"
-        Me.BindingSource1.DataSource = Me.DS
+        Me.BindingSource1.DataMember = "FK_FDDrugHead_FDrugCategary"
         '
         'FDDrugHeadTableAdapter
         '
@@ -425,8 +430,7 @@ Partial Class RoundNotes
         '
         'BindingSource7
         '
-        Me.BindingSource7.DataMember = "FDTDrugType"
-        Me.BindingSource7.DataSource = Me.DS
+        Me.BindingSource7.DataMember = "FK_FDTDrugType_FDDrugHead"
         '
         'FDTDrugTypeTableAdapter
         '
@@ -958,7 +962,7 @@ Partial Class RoundNotes
         '
         Me.ComboBox1.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.ComboBox1.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.ComboBox1.DataSource = Me.DS.FDrugCategary
+        Me.ComboBox1.DataSource = Me.BindingSource6
         Me.ComboBox1.DisplayMember = "Categary"
         Me.ComboBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ComboBox1.FormattingEnabled = True
@@ -1107,6 +1111,7 @@ Partial Class RoundNotes
     Friend WithEvents APviewTableAdapter As VeldaBex.OPDDataSetTableAdapters.APviewTableAdapter
     Friend WithEvents Dign As System.Windows.Forms.Label
     Friend WithEvents FDrugCategaryTableAdapter As VeldaBex.OPDDataSetTableAdapters.FDrugCategaryTableAdapter
+    Friend WithEvents BindingSource6 As System.Windows.Forms.BindingSource
     Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents FDDrugHeadTableAdapter As VeldaBex.OPDDataSetTableAdapters.FDDrugHeadTableAdapter
     Friend WithEvents BindingSource7 As System.Windows.Forms.BindingSource

@@ -41,6 +41,10 @@ Public Class RoundNotes
         Me.FDrugCategaryTableAdapter.Fill(Me.DS.FDrugCategary)
         Me.FDDrugHeadTableAdapter.Fill(Me.DS.FDDrugHead)
         Me.FDTDrugTypeTableAdapter.Fill(Me.DS.FDTDrugType)
+        ' The drugs follow the chosen category and the types the chosen drug, through the relations the
+        ' designer names. They are joined after the Fill: Mono drops those while the list above is empty.
+        Me.BindingSource1.DataSource = Me.BindingSource6
+        Me.BindingSource7.DataSource = Me.BindingSource1
 
         pviews()
 

@@ -264,8 +264,7 @@ Partial Class ptreat
         '
         'BindingSource5
         '
-        Me.BindingSource5.DataMember = "FDDrugHead"
-        Me.BindingSource5.DataSource = Me.DS
+        Me.BindingSource5.DataMember = "FK_FDDrugHead_FDrugCategary"
         '
         'FDDrugHeadTableAdapter
         '
@@ -273,8 +272,7 @@ Partial Class ptreat
         '
         'BindingSource1
         '
-        Me.BindingSource1.DataMember = "FDTDrugType"
-        Me.BindingSource1.DataSource = Me.DS
+        Me.BindingSource1.DataMember = "FK_FDTDrugType_FDDrugHead"
         '
         'FDTDrugTypeTableAdapter
         '

@@ -25,6 +25,10 @@ Public Class ptreat
         Me.FDDrugHeadTableAdapter.Fill(Me.DS.FDDrugHead)
 
         Me.FDTDrugTypeTableAdapter.Fill(Me.DS.FDTDrugType)
+        ' The drugs follow the chosen category and the types the chosen drug, through the relations the
+        ' designer names. They are joined after the Fill: Mono drops those while the list above is empty.
+        Me.BindingSource5.DataSource = Me.BindingSource4
+        Me.BindingSource1.DataSource = Me.BindingSource5
 
         pviews()
 		Me.TreatDBTableAdapter.Fill(Me.DS.TreatDB, G.od)
