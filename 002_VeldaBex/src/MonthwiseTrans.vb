@@ -19,10 +19,10 @@ Public Class MonthwiseTrans
         Obal.Width = Ctot.Width
 
         With Me.VeldaBexViewDataSet.Balance
-            DTot.Text = Format(CDbl(.Compute("Sum(DR)", " ")), "F")
-            Ctot.Text = Format(CDbl(.Compute("Sum(CR)", " ")), "F")
+            DTot.Text = Format(CDbl(IIf(.Rows.Count = 0, 0, .Compute("Sum(DR)", " "))), "F")
+            Ctot.Text = Format(CDbl(IIf(.Rows.Count = 0, 0, .Compute("Sum(CR)", " "))), "F")
             ' This total sums the hidden VAL column, not OBal or CBal.
-            Obal.Text = Format(CDbl(.Compute("Sum(VAL)", " ")), "F")
+            Obal.Text = Format(CDbl(IIf(.Rows.Count = 0, 0, .Compute("Sum(VAL)", " "))), "F")
         End With
     End Sub
 
