@@ -60,8 +60,8 @@ Public Class DoctorsEntry
             rd(21) = Wcountry.Text.ToString
             rd(22) = Wphonep.Text.ToString
             rd(23) = Wphonea.Text.ToString
-            rd(24) = web.Text.ToString
-            rd(25) = Email.Text.ToString
+            rd(24) = Wweb.Text.ToString
+            rd(25) = Wemail.Text.ToString
             rd(26) = Addinfo.Text.ToString
             ' An empty picture leaves rd(27) untouched, so clearing the photo does not remove the
             ' stored one.
@@ -142,8 +142,8 @@ Public Class DoctorsEntry
             rd(21) = Wcountry.Text.ToString
             rd(22) = Wphonep.Text.ToString
             rd(23) = Wphonea.Text.ToString
-            rd(24) = web.Text.ToString
-            rd(25) = Email.Text.ToString
+            rd(24) = Wweb.Text.ToString
+            rd(25) = Wemail.Text.ToString
             rd(26) = Addinfo.Text.ToString
             If PictureBox1.Image Is Nothing Then
             Else
@@ -196,8 +196,8 @@ Public Class DoctorsEntry
         Wcountry.SelectedIndex = St.Country
         Wphonep.Text = String.Empty
         Wphonea.Text = String.Empty
-        web.Text = String.Empty
-        Email.Text = String.Empty
+        Wweb.Text = String.Empty
+        Wemail.Text = String.Empty
         Addinfo.Text = String.Empty
         PictureBox1.Image = Nothing
     End Sub
@@ -253,8 +253,8 @@ Public Class DoctorsEntry
             Wcountry.Text = rd(21).ToString
             Wphonep.Text = rd(22).ToString
             Wphonea.Text = rd(23).ToString
-            web.Text = rd(24).ToString
-            Email.Text = rd(25).ToString
+            Wweb.Text = rd(24).ToString
+            Wemail.Text = rd(25).ToString
             Addinfo.Text = rd(26).ToString
             ' The photo is optional, so a DBNull column leaves the picture box empty.
             If rd(27) Is System.DBNull.Value Then

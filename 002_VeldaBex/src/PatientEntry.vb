@@ -60,10 +60,9 @@ Public Class PatientEntry
             Wcountry.Text = R(21).ToString
             Wphonep.Text = R(22).ToString
             Wphonea.Text = R(23).ToString
-            ' Save writes web and Email into both 12/13 and 24/25, so reading 24/25 again here
-            ' gives the same values.
-            web.Text = R(24).ToString
-            Email.Text = R(25).ToString
+            ' Columns 24/25 hold the Work tab's web and e-mail, apart from the personal 12/13.
+            Wweb.Text = R(24).ToString
+            Wemail.Text = R(25).ToString
 
             Addinfo.Text = R(26).ToString
 
@@ -200,8 +199,8 @@ Public Class PatientEntry
             Pr(21) = Wcountry.Text.ToString
             Pr(22) = Wphonep.Text.ToString
             Pr(23) = Wphonea.Text.ToString
-            Pr(24) = web.Text.ToString
-            Pr(25) = Email.Text.ToString
+            Pr(24) = Wweb.Text.ToString
+            Pr(25) = Wemail.Text.ToString
             Pr(26) = Addinfo.Text.ToString
             ' The photo is stored as JPEG bytes, and with no picture column 27 stays null.
             If (PictureBox1.Image Is Nothing = False) Then
@@ -288,8 +287,8 @@ Public Class PatientEntry
             Pr(21) = Wcountry.Text.ToString
             Pr(22) = Wphonep.Text.ToString
             Pr(23) = Wphonea.Text.ToString
-            Pr(24) = web.Text.ToString
-            Pr(25) = Email.Text.ToString
+            Pr(24) = Wweb.Text.ToString
+            Pr(25) = Wemail.Text.ToString
             Pr(26) = Addinfo.Text.ToString
             If (PictureBox1.Image Is Nothing = False) Then
                 Dim img As Image = PictureBox1.Image
@@ -341,8 +340,8 @@ Public Class PatientEntry
         Wcountry.SelectedIndex = St.Country
         Wphonep.Text = String.Empty
         Wphonea.Text = String.Empty
-        web.Text = String.Empty
-        Email.Text = String.Empty
+        Wweb.Text = String.Empty
+        Wemail.Text = String.Empty
 
 
         Addinfo.Text = String.Empty
