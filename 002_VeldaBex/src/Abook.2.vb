@@ -177,12 +177,11 @@ Partial Public Class Abook
             row(26) = Note.Text.ToString
             ' Without a picture, column 27 is left unset on the new row.
             If PictureBox1.Image IsNot Nothing Then
-                Using bimg As Image = PictureBox1.Image
-                    Using mstream As New IO.MemoryStream
-                        bimg.Save(mstream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                        Dim bytes As Byte() = mstream.GetBuffer
-                        row(27) = bytes
-                    End Using
+                Dim bimg As Image = PictureBox1.Image
+                Using mstream As New IO.MemoryStream
+                    bimg.Save(mstream, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    Dim bytes As Byte() = mstream.GetBuffer
+                    row(27) = bytes
                 End Using
             End If
             ' The row must be added to the table before Update, or the adapter has no insert to
@@ -232,12 +231,11 @@ Partial Public Class Abook
             row(25) = Wemail.Text.ToString
             row(26) = Note.Text.ToString
             If PictureBox1.Image IsNot Nothing Then
-                Using bimg As Image = PictureBox1.Image
-                    Using mstream As New IO.MemoryStream
-                        bimg.Save(mstream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                        Dim bytes As Byte() = mstream.GetBuffer
-                        row(27) = bytes
-                    End Using
+                Dim bimg As Image = PictureBox1.Image
+                Using mstream As New IO.MemoryStream
+                    bimg.Save(mstream, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    Dim bytes As Byte() = mstream.GetBuffer
+                    row(27) = bytes
                 End Using
             End If
 

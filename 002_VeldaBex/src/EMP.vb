@@ -196,13 +196,12 @@ Par2:
             R(20) = HW.Text.ToString
             R(21) = Note.Text.ToString
             If PictureBox1.Image IsNot Nothing Then
-                Using imgage As Image = Me.PictureBox1.Image
-                    Using ms As New System.IO.MemoryStream()
-                        imgage.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
-                        Dim buffer As Byte() = ms.GetBuffer()
-                        R(22) = buffer
-                        ms.Dispose()
-                    End Using
+                Dim imgage As Image = Me.PictureBox1.Image
+                Using ms As New System.IO.MemoryStream()
+                    imgage.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    Dim buffer As Byte() = ms.GetBuffer()
+                    R(22) = buffer
+                    ms.Dispose()
                 End Using
             End If
             R(23) = Now
@@ -268,13 +267,12 @@ Par2:
             dr(21) = Note.Text.ToString
             ' When there is no picture, the stored photo is left as it was.
             If PictureBox1.Image IsNot Nothing Then
-                Using imgage As Image = Me.PictureBox1.Image
-                    Using ms As New System.IO.MemoryStream()
-                        imgage.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
-                        Dim buffer As Byte() = ms.GetBuffer()
-                        dr(22) = buffer
-                        ms.Dispose()
-                    End Using
+                Dim imgage As Image = Me.PictureBox1.Image
+                Using ms As New System.IO.MemoryStream()
+                    imgage.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    Dim buffer As Byte() = ms.GetBuffer()
+                    dr(22) = buffer
+                    ms.Dispose()
                 End Using
             End If
             Employeelist.EmployeeDBTableAdapter.Update(Employeelist.DS.EmployeeDB)
