@@ -30,7 +30,7 @@ Public Class Appointments
         Else
             ' The table is filled first so GenerateID works from the current rows.
             Appointmentlist.AppointmentTableAdapter.Fill(Appointmentlist.DS.Appointment)
-            EID.Text = Appointmentlist.DS.GenerateID("Appointment", "AppointmentlistID")
+            EID.Text = Appointmentlist.DS.GenerateID("Appointment", "AppointmentID")
             Adate.Value = Now
             ' In new-entry mode, G.od preselects the person rather than naming an appointment.
             Aname.SelectedValue = G.od
