@@ -161,7 +161,7 @@ Public Class PatientEntry
             Me.VeldaBexDataSet.Ledgers.Rows.Add(UDbr)
 
             LedgersTableAdapter.Update(Me.VeldaBexDataSet.Ledgers)
-            ' Read after Update, so LID holds whatever column 0 contains once the save has run.
+            ' Read after Update, which refreshes column 0 with the key the database gave the ledger.
             LID = UDbr(0)
 
         Catch ex As Exception

@@ -135,7 +135,7 @@ Namespace VeldaBexDataSetTableAdapters
                 Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"VALUES     (@DocNo,@EnrollmentDate,@LedType,@"& _ 
                 "LedgerName,@LedGroupID,@Remarks,@Name,@Address,@City,@State,@PinCode,@Phone_P,@P"& _ 
                 "hone_A,@Fax,@Web,@Email,@ContactPerson,@BankAccount,@BranchName,@BSRCode,@PAN,@T"& _ 
-                "IN,@Picture,@PreDefined)"
+                "IN,@Picture,@PreDefined);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT LedgerID FROM Ledgers WHERE (LedgerID = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@DocNo", Global.System.Data.SqlDbType.NVarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "DocNo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@EnrollmentDate", Global.System.Data.SqlDbType.SmallDateTime, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "EnrollmentDate", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
