@@ -53,4 +53,23 @@ Public Class AccountsJobs2Tests
         Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionDetailsTableAdapter().Fill(lines, bills.Select("VouType = 'OPD_Bill'", "TransID DESC")(0)("TransID"))
         Assert.Equal(2, lines.Count)
     End Sub
+
+    ' A ledger with no vouchers opens its months with zero totals.
+    <Fact>
+    Public Sub LedgerWithoutVouchersShowsZeroTotals()
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            VeldaBex.GlobAttributes.LedgerID = Insert(cn, "INSERT INTO Ledgers (LedgerName, LedGroupID) VALUES ('No vouchers', 1)")
+        End Using
+        ' Mono hands an exception thrown in Load to Application.ThreadException, not to Show.
+        Dim failure As Exception = Nothing
+        Dim handler As Threading.ThreadExceptionEventHandler = Sub(s, e) failure = e.Exception
+        AddHandler Application.ThreadException, handler
+        Dim f As New VeldaBex.MonthwiseTrans
+        f.Show()
+        RemoveHandler Application.ThreadException, handler
+        Assert.Null(failure)
+        Assert.Equal("0.00", f.Obal.Text)
+        f.Dispose()
+    End Sub
 End Class

@@ -1,3 +1,4 @@
+Imports System.Data.SqlClient
 Imports System.Reflection
 Imports VeldaBex.OPDDataSetTableAdapters
 
@@ -47,6 +48,41 @@ Public Class RecordFormsTests
         adapter.Fill(table)
         Dim row As DataRow = table.Select("LedgerName = 'Led " & Tag & "'").Single()
         Assert.Equal(1, row("LedGroupID"))
+    End Sub
+
+    ' A new patient is linked to the ledger saved with him, though a ledger number was skipped, and the
+    ' Work tab's web and e-mail are saved and shown again apart from the personal ones.
+    <Fact>
+    Public Sub PatientKeepsHisLedgerAndWorkContacts()
+        FormsOpenTests.SignIn()
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Call New SqlCommand("DELETE FROM Ledgers WHERE LedgerID = " & Insert(cn, "INSERT INTO Ledgers (LedgerName, LedGroupID) VALUES ('Skipped', 1)"), cn).ExecuteNonQuery()
+        End Using
+        Dim G As New VeldaBex.glob
+        G.FD = 0
+        Dim f As New VeldaBex.PatientEntry
+        f.Show()
+        f.pname.Text = "Pat " & Tag
+        f.web.Text = "home.example"
+        f.Wweb.Text = "work.example"
+        Press(f.Button3)
+        f.Dispose()
+        Dim list = VeldaBex.My.MyProject.Forms.Patientslist
+        list.PatientDBTableAdapter.Fill(list.DS.PatientDB)
+        Dim p As DataRow = list.DS.PatientDB.Select("PName = 'Pat " & Tag & "'").Single()
+        Assert.Equal("work.example", p("Cweb"))
+        Dim ledgers As New VeldaBex.VeldaBexDataSet.LedgersDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.LedgersTableAdapter().Fill(ledgers)
+        Assert.Equal("Pat " & Tag, ledgers.FindByLedgerID(p("LedgerID"))?.LedgerName)
+
+        G.FD = 1
+        G.od = p("PatientID")
+        Dim f2 As New VeldaBex.PatientEntry
+        f2.Show()
+        Assert.Equal("home.example", f2.web.Text)
+        Assert.Equal("work.example", f2.Wweb.Text)
+        f2.Dispose()
     End Sub
 
     <Fact>
