@@ -41,7 +41,7 @@ Public Class NewOPDEntry
             ' Columns are read by position and must match the order Newenntry and Editentry write.
             Dim DR As DataRow
             DR = OPDList.DS.OPDDB.Rows.Find(G.od)
-            Me.cmbMRN.SelectedValue = DR(1)
+            Me.cmbMRN.SelectedValue = DR(6)
             Me.Idoc.SelectedValue = DR(2)
             Me.Desc.Text = DR(3).ToString
             Me.Adate.Value = DR(4)
