@@ -67,8 +67,8 @@ Public Class PHistory
             Else
                 Try
                     Dim dr As DataRow = DS.Particular.NewRow
-                    'OPDID
-                    dr(1) = G.od
+                    'PHistoryID
+                    dr(1) = RN
                     'heading
                     dr(2) = PHeading.Text
                     'title
@@ -230,6 +230,8 @@ Public Class PHistory
         ' is True. Unsaved entries there are dropped.
         Me.ParticularTableAdapter.Fill(Me.DS.Particular, RN)
         PHnote.Text = hrow(2)
+        ' A picked entry is edited, also after a delete has put the form back to a new entry.
+        Button3.Text = "Update"
     End Sub
     Private Sub GEVisitHistory_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles GEVisitHistory.LostFocus
     End Sub
@@ -257,10 +259,12 @@ Public Class PHistory
                 Dim row As DataRow = DS.PHistoryDB.Rows.Find(RN)
                 row.Delete()
                 PHistoryDBTableAdapter.Update(DS.PHistoryDB)
-                ' The tree is rebuilt from the remaining rows before both tables are cleared.
+                ' The tree is rebuilt from the remaining rows and the shown entries are cleared; the
+                ' form goes back to a new entry.
                 filltree()
                 Button7.Text = "Add"
-                DS.PHistoryDB.Clear()
+                Button3.Text = "Save"
+                PHnote.Text = String.Empty
                 DS.Particular.Clear()
                 resets()
                 PHeading.Focus()
