@@ -3,7 +3,8 @@ Imports System.Data.SqlClient
 Public Class PatientJobsTests
     Private Shared ReadOnly Tag As String = Guid.NewGuid().ToString("N").Substring(0, 8)
 
-    ' A visit's history is updated on the history row chosen in the visit tree, whose number is not the OPD number.
+    ' A visit's history is updated on the history row chosen in the visit tree, whose number is not the OPD number,
+    ' with a particular added there; after Delete Entry the next save makes a new entry.
     <Fact>
     Public Sub PatientHistoryUpdateIsSavedOnTheChosenVisit()
         Dim opd, hid As Integer
@@ -19,16 +20,60 @@ Public Class PatientJobsTests
         ' OPDO has put the visit's tree into the main window, where the saved history is shown.
         VeldaBex.My.MyProject.Forms.MDIParent1.TreeView1.Nodes.Add("patient").Nodes.Add("visit").Nodes.Add("history")
         VeldaBex.glob.od = opd
+        VeldaBex.Permission.A = 1
         VeldaBex.Permission.E = 1
+        VeldaBex.Permission.D = 1
         Dim f As New VeldaBex.PHistory
         f.Show()
         f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes.Cast(Of TreeNode).Single(Function(n) n.Tag = hid)
+        f.PHeading.Text = "Allergy"
+        f.Ptitle.Text = "Dust"
+        f.PDesc.Text = "Since " & Tag
+        Press(f.Button7)
         f.PHnote.Text = "After"
         Press(f.Button3)
         Dim t As New AdminPassControle.OPDDataSet.PHistoryDBDataTable
         Call New VeldaBex.OPDDataSetTableAdapters.PHistoryDBTableAdapter().Fill(t, opd)
         Assert.Equal("After", t.Select("PHistoryID = " & hid).Single()("Note"))
+        Dim p As New AdminPassControle.OPDDataSet.ParticularDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.ParticularTableAdapter().Fill(p, hid)
+        Assert.Equal("Since " & Tag, p.Select().Single()("Des"))
+        Press(AddressOf f.DeleteEntryToolStripMenuItem.PerformClick, True)
+        f.PHnote.Text = "Again"
+        Press(f.Button3)
+        Call New VeldaBex.OPDDataSetTableAdapters.PHistoryDBTableAdapter().Fill(t, opd)
+        Assert.Single(t.Select("Note = 'Again'"))
         f.Dispose()
+    End Sub
+
+    ' Modify on a visit keeps its patient and medical record: the MRN box holds MRN numbers, not patient ids.
+    <Fact>
+    Public Sub OPDModifyKeepsTheVisitsRecord()
+        Dim patient, mrn, opd As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES ('Dr Rao', 1, @p0, 0)", Date.Today)
+            patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Address, City, Phonep, Entrydate, LedgerID) VALUES ('Mr', @p0, '', 'Pune', '1', @p1, 0)", "OM " & Tag, Date.Today)
+            ' Another patient's record comes first in the box.
+            Insert(cn, "INSERT INTO MedicalRecord (Date, Time, PatID, Status, PName) VALUES (@p0, '10:00', 0, 'Active', 'Other')", Date.Today)
+            Do
+                mrn = Insert(cn, "INSERT INTO MedicalRecord (Date, Time, PatID, Status, PName) VALUES (@p0, '10:00', @p1, 'Work in OPD', @p2)", Date.Today, patient, "OM " & Tag)
+            Loop While mrn = patient
+            opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, @p3, @p4)", patient, doc, Date.Today, Date.Now.ToLongTimeString(), mrn)
+        End Using
+        Dim list = VeldaBex.My.MyProject.Forms.OPDList
+        list.OPDDBTableAdapter.Fill(list.DS.OPDDB)
+        VeldaBex.glob.FD = 1
+        VeldaBex.glob.od = opd
+        Dim f As New VeldaBex.NewOPDEntry
+        f.Show()
+        f.Desc.Text = "Checked " & Tag
+        Press(f.Save)
+        list.OPDDBTableAdapter.Fill(list.DS.OPDDB)
+        Assert.Equal("Checked " & Tag, list.DS.OPDDB.FindByOPDID(opd).Details)
+        Assert.Equal(patient, list.DS.OPDDB.FindByOPDID(opd).PatientID)
+        Assert.Equal(mrn, list.DS.OPDDB.FindByOPDID(opd).MRNID)
+        list.Dispose()
     End Sub
 
     ' An edited drug is written back to the database.
