@@ -83,10 +83,14 @@ Public Class Dcert
             Dim namerow As DataRow = DS.Popdview1.Rows(0)
             MDIParent1.L1.Text = namerow(1) & ". " & namerow(2)
             MDIParent1.L2.Text = namerow(3)
-            Dim imgByte() As Byte = namerow(4)
-            Dim imgMemoryStream As New System.IO.MemoryStream(imgByte)
+            If namerow(4) Is DBNull.Value Then
+                MDIParent1.Mpic1.Image = My.Resources.Hospital_icon
+            Else
+                Dim imgByte() As Byte = namerow(4)
+                Dim imgMemoryStream As New System.IO.MemoryStream(imgByte)
 
-            MDIParent1.Mpic1.Image = Image.FromStream(imgMemoryStream)
+                MDIParent1.Mpic1.Image = Image.FromStream(imgMemoryStream)
+            End If
             MDIParent1.TreeView1.Nodes.Clear()
 
             MDIParent1.TreeView1.ImageList = ImageList1
