@@ -118,6 +118,7 @@ Public Class wbedlist
     End Sub
     Private Sub NewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripButton.Click
         G.FD = 0
+        G.od = RN
         Wbedentry.ShowDialog()
     End Sub
 
