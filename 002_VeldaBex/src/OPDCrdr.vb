@@ -21,7 +21,7 @@ Public Class OPDCrdr
         Invoice.Show()
     End Sub
 
-    Private Sub DataGridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DataGridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.DoubleClick
         Dim SI As Object
         SI = DataGridView1.CurrentRow.Index
         ' Column 0 is OPDID; reordering the grid columns changes what this reads.
