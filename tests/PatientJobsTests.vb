@@ -4,15 +4,19 @@ Public Class PatientJobsTests
     Private Shared ReadOnly Tag As String = Guid.NewGuid().ToString("N").Substring(0, 8)
 
     ' A visit's history is updated on the history row chosen in the visit tree, whose number is not the OPD number,
-    ' with a particular added there; after Delete Entry the next save makes a new entry.
+    ' with a particular of the chosen heading added there; after Delete Entry the next save makes a new entry.
     <Fact>
     Public Sub PatientHistoryUpdateIsSavedOnTheChosenVisit()
-        Dim opd, hid As Integer
+        Dim opd, hid, head As Integer
         Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
             cn.Open()
             Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES ('Dr Rao', 1, @p0, 0)", Date.Today)
             Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Address, City, Phonep, Entrydate, LedgerID) VALUES ('Mr', @p0, '', 'Pune', '1', @p1, 0)", "PH " & Tag, Date.Today)
             opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, '10:00', 0)", patient, doc, Date.Today)
+            For Each h In {"Illness", "Allergy"}
+                head = Insert(cn, "INSERT INTO FHdesign (HName, Description, TypeID) VALUES (@p0, '', 0)", h)
+                Insert(cn, "INSERT INTO FTdesign (FHHeadID, FTName, TDesc) VALUES (@p0, @p1, @p2)", head, h & " title", h & " since " & Tag)
+            Next
             Do
                 hid = Insert(cn, "INSERT INTO PHistoryDB (OPDID, Note, Edate) VALUES (@p0, 'before', @p1)", opd, Date.Today)
             Loop While hid = opd
@@ -26,9 +30,8 @@ Public Class PatientJobsTests
         Dim f As New VeldaBex.PHistory
         f.Show()
         f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes.Cast(Of TreeNode).Single(Function(n) n.Tag = hid)
-        f.PHeading.Text = "Allergy"
-        f.Ptitle.Text = "Dust"
-        f.PDesc.Text = "Since " & Tag
+        ' The heading's titles and their descriptions fill the particular's boxes.
+        f.PHeading.SelectedValue = head
         Press(f.Button7)
         f.PHnote.Text = "After"
         Press(f.Button3)
@@ -37,7 +40,7 @@ Public Class PatientJobsTests
         Assert.Equal("After", t.Select("PHistoryID = " & hid).Single()("Note"))
         Dim p As New AdminPassControle.OPDDataSet.ParticularDataTable
         Call New VeldaBex.OPDDataSetTableAdapters.ParticularTableAdapter().Fill(p, hid)
-        Assert.Equal("Since " & Tag, p.Select().Single()("Des"))
+        Assert.Equal({"Allergy title", "Allergy since " & Tag}, {p.Select().Single()("Title"), p.Select().Single()("Des")})
         Press(AddressOf f.DeleteEntryToolStripMenuItem.PerformClick, True)
         f.PHnote.Text = "Again"
         Press(f.Button3)

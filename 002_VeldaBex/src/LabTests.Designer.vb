@@ -129,8 +129,7 @@ Partial Class LabTests
         '
         'FHdesignFTdesignBindingSource
         '
-        Me.FHdesignFTdesignBindingSource.DataMember = "FHdesign_FTdesign"
-        Me.FHdesignFTdesignBindingSource.DataSource = Me.BindingSource1
+        Me.FHdesignFTdesignBindingSource.DataMember = "FK_FTdesign_FHdesign"
         '
         'BindingSource1
         '

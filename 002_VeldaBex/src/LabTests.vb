@@ -17,6 +17,9 @@ Public Class LabTests
         InvLABTableAdapter.Fill(DS.InvLAB, G.od)
         FTdesignTableAdapter.Fill(DS.FTdesign)
         FHdesignTableAdapter.Fill(DS.FHdesign)
+        ' The titles follow the chosen heading through the relation the designer names; joined after
+        ' the Fill, as Mono drops the relation while the headings are empty.
+        FHdesignFTdesignBindingSource.DataSource = BindingSource1
         DataGridView1.AutoGenerateColumns = False
         DataGridView1.DataSource = BindingSource3
         ' Heading and sub-title each take a quarter of the grid width. Result takes the rest of

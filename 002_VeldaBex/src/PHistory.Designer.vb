@@ -147,8 +147,7 @@ Partial Class PHistory
         '
         'FHdesignFTdesignBindingSource
         '
-        Me.FHdesignFTdesignBindingSource.DataMember = "FHdesign_FTdesign"
-        Me.FHdesignFTdesignBindingSource.DataSource = Me.BindingSource1
+        Me.FHdesignFTdesignBindingSource.DataMember = "FK_FTdesign_FHdesign"
         '
         'FTdesignTableAdapter
         '

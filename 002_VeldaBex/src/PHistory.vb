@@ -15,6 +15,9 @@ Public Class PHistory
         pviews()
         FTdesignTableAdapter.Fill(DS.FTdesign)
         FHdesignTableAdapter.Fill(DS.FHdesign)
+        ' The titles follow the chosen heading through the relation the designer names; joined after
+        ' the Fill, as Mono drops the relation while the headings are empty.
+        FHdesignFTdesignBindingSource.DataSource = BindingSource1
         PHistoryDBTableAdapter.Fill(DS.PHistoryDB, G.od)
         DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.DataSource = Me.BindingSource3

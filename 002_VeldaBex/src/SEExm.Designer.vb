@@ -135,8 +135,7 @@ Partial Class SEExm
         '
         'FHdesignFTdesignBindingSource
         '
-        Me.FHdesignFTdesignBindingSource.DataMember = "FHdesign_FTdesign"
-        Me.FHdesignFTdesignBindingSource.DataSource = Me.BindingSource1
+        Me.FHdesignFTdesignBindingSource.DataMember = "FK_FTdesign_FHdesign"
         '
         'BindingSource1
         '

@@ -8,6 +8,9 @@ Public Class SEExm
         pviews()
         Me.FTdesignTableAdapter.Fill(Me.DS.FTdesign)
         Me.FHdesignTableAdapter.Fill(Me.DS.FHdesign)
+        ' The titles follow the chosen heading through the relation the designer names; joined after
+        ' the Fill, as Mono drops the relation while the headings are empty.
+        Me.FHdesignFTdesignBindingSource.DataSource = Me.BindingSource1
         Me.SEHistoryDBTableAdapter.Fill(Me.DS.SEHistoryDB, G.od)
 
         DataGridView1.AutoGenerateColumns = False
