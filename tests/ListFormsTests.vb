@@ -24,4 +24,21 @@ Public Class ListFormsTests
         Assert.True(list.DataGridView1.Enabled)
         list.Close()
     End Sub
+
+    ' A form in the main window's panel stays in front of the panel's own controls after another
+    ' panel form closes (Mono then stacks them in their order): the panel's bottom strip, where the
+    ' Cash/Bank Book's Close button sits, does not cover the book, so it can be closed and reopened.
+    <Fact>
+    Public Sub PanelFormStaysInReachAfterAnotherPanelFormCloses()
+        FormsOpenTests.SignIn()
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.MDIParent1.CashBankBookToolStripMenuItem.PerformClick()
+        forms.MDIParent1.DisplayTransactionsToolStripMenuItem.PerformClick()
+        forms.TransactionList.Close()
+        Dim book As VeldaBex.BankAc = forms.BankAc
+        Dim panel As Panel = forms.MDIParent1.SplitContainer1.Panel2
+        Dim bottom As Control = forms.MDIParent1.PanelBottom
+        Assert.Same(book, panel.GetChildAtPoint(New Drawing.Point(bottom.Left + bottom.Width \ 2, bottom.Top + bottom.Height \ 2)))
+        book.Close()
+    End Sub
 End Class

@@ -27,6 +27,9 @@ Partial Public Class MDIParent1
             AccountsToolStripMenuItem.Visible = True
         End If
         UNL.Text = Pr.UN
+        ' A form shown in the right panel goes in front of the panel's links; under Mono a form
+        ' left at the back is stacked behind them (out of reach) once another panel form closes.
+        AddHandler SplitContainer1.Panel2.ControlAdded, Sub(s, a) a.Control.BringToFront()
 
     End Sub
     ''' <summary>
