@@ -98,7 +98,12 @@ Public Class RecordFormsTests
             beds.Update(ds.Bed)
         Next
         Dim bedA As Integer = ds.Bed(0).BedID, bedB As Integer = ds.Bed(1).BedID
-        Dim opd As Integer = New Random().Next(100000, 999999)
+        Dim opd As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', 'Shifted', @p0, 0)", Date.Today)
+            opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, 0, @p1, '10:00', 0)", patient, Date.Today)
+        End Using
 
         Dim bs As New VeldaBex.bedstatus
         bs.OPDid.Text = opd
