@@ -32,6 +32,38 @@ Public Class AccountsJobsTests
         VeldaBex.GlobAttributes.FrmStatus = 0 ' as the menus leave it for the next new voucher
     End Sub
 
+    ' A journal typed line by line into its grid keeps each line, and DR 500 against CR 300 is refused.
+    <Fact>
+    Public Sub JournalTypedIntoTheGridKeepsItsLinesAndRefusesAnImbalance()
+        FormsOpenTests.SignIn()
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.Journal.Close()
+        VeldaBex.GlobAttributes.FrmStatus = 0
+        Dim journal As VeldaBex.Journal = forms.Journal
+        journal.Show()
+        Dim grid As DataGridView = journal.DataGridView1
+        Type(grid, 3, 0, "OPD Charges") : Type(grid, 4, 0, "500")
+        Type(grid, 2, 1, "CR") : Type(grid, 3, 1, "IPD Charges") : Type(grid, 5, 1, "300")
+        grid.CurrentCell = grid(2, 2)
+
+        Dim lines = journal.VeldaBexDataSet.TransactionDetails
+        Assert.Equal(2, lines.Count)
+        Assert.Equal({"DR", "CR"}, {lines(0).TranType, lines(1).TranType})
+        Assert.Equal({1, 2}, {lines(0).LedgerID, lines(1).LedgerID})
+        Assert.Equal({"500.00", "300.00"}, {journal.txtDebit.Text, journal.txtCredit.Text})
+        Assert.Equal(1, Press(AddressOf journal.btnSave.PerformClick))
+        Assert.Equal(2, lines.Count)
+        journal.Close()
+    End Sub
+
+    ''' <summary>Types the text into the grid's cell as the user does: enters the cell, edits it, leaves the edit.</summary>
+    Private Shared Sub Type(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer, ByVal text As String)
+        grid.CurrentCell = grid(column, row)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+    End Sub
+
     ' A new ledger group takes its primary group, level and nature from the group it is put under,
     ' also when the group list has not been opened before.
     <Fact>

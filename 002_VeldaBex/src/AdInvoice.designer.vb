@@ -89,7 +89,7 @@ Partial Class AdInvoice
         Me.Label27 = New System.Windows.Forms.Label
         Me.Label28 = New System.Windows.Forms.Label
         Me.Label29 = New System.Windows.Forms.Label
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView
+        Me.DataGridView1 = New LinesGrid
         Me.Particulars = New System.Windows.Forms.DataGridViewComboBoxColumn
         Me.Rate = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Tax = New System.Windows.Forms.DataGridViewTextBoxColumn

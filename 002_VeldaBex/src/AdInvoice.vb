@@ -78,6 +78,8 @@ Public Class AdInvoice
             ' edits those rows in place.
             Me.TransactionDetailsTableAdapter.Fill(Me.VeldaBexDataSet.TransactionDetails, GAtr.TransactionID)
         End If
+        ' New items take the bill's InvoiceID by default.
+        VeldaBexDataSet.InvItems.InvoiceIDColumn.DefaultValue = GAtr.InvoiceID
 
     End Sub
 
@@ -331,8 +333,7 @@ Public Class AdInvoice
 
     End Sub
 
-    ' Mono's grid raises no DataBindingComplete for added or changed items; their list's ListChanged follows them there.
-    Private Sub DataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.DataBindingComplete, BindingSource5.ListChanged
+    Private Sub DataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridView1.DataBindingComplete
         ' With no items, the totals keep the zeros set by RefereshForm.
         If VeldaBexDataSet.InvItems.Rows.Count = 0 Then Exit Sub
         Compute()

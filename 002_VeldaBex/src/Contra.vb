@@ -160,6 +160,8 @@ Public Class Contra
         ' The remaining difference is put into the last grid row. For example, debit 1500.00 and
         ' credit 1000.00 give Diff 500, so that row becomes a CR line of 500.
         Dim row As Integer = DataGridView1.Rows.Count - 1
+        ' Mono's empty last row has no line to hold the value yet; .NET keeps it in the row's cells.
+        If DataGridView1.Rows(row).DataBoundItem Is Nothing Then Exit Sub
         If Diff > 0 Then
             DataGridView1(2, row).Value = "CR"
             DataGridView1(4, row).Value = 0

@@ -171,6 +171,8 @@ Public Class CreditNote
         Dim rwCnt As Integer
         Diff = CDbl(txtDebit.Text) - CDbl(txtCredit.Text)
         rwCnt = DataGridView1.Rows.Count - 1
+        ' Mono's empty last row has no line to hold the value yet; .NET keeps it in the row's cells.
+        If DataGridView1.Rows(rwCnt).DataBoundItem Is Nothing Then Exit Sub
         ' The last grid row takes the balancing amount. For example, DR 1500.00 and CR 1200.00
         ' give Diff 300, so the last row becomes CR 300.00. The reverse gives DR 300.00.
         If Diff > 0 Then

@@ -174,6 +174,8 @@ Public Class DebitNote
         Diff = txtDebit.Text - txtCredit.Text
         Dim Index As Integer
         Index = DataGridView1.Rows.Count - 1
+        ' Mono's empty last row has no line to hold the value yet; .NET keeps it in the row's cells.
+        If DataGridView1.Rows(Index).DataBoundItem Is Nothing Then Exit Sub
         If Diff > 0 Then
             DataGridView1(2, Index).Value = "CR"
             DataGridView1(4, Index).Value = 0

@@ -172,6 +172,8 @@ Public Class Journal
 
 
         Dim RowIndex As Integer = DataGridView1.Rows.Count - 1
+        ' Mono's empty last row has no line to hold the value yet; .NET keeps it in the row's cells.
+        If DataGridView1.Rows(RowIndex).DataBoundItem Is Nothing Then Exit Sub
         ' The last grid row absorbs the difference. A Diff of 200 turns it into a CR line of
         ' 200.00, and a Diff of -150 turns it into a DR line of 150.00.
         If Diff > 0 Then

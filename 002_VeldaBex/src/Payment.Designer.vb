@@ -29,7 +29,7 @@ Partial Class Payment
         Me.Label12 = New System.Windows.Forms.Label
         Me.btnPrint = New System.Windows.Forms.Button
         Me.btnSave = New System.Windows.Forms.Button
-        Me.DataGridView1 = New System.Windows.Forms.DataGridView
+        Me.DataGridView1 = New LinesGrid
         Me.TransDetID = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.TransID = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.TranType = New System.Windows.Forms.DataGridViewComboBoxColumn

@@ -160,6 +160,8 @@ Public Class Payment
         ' The balancing amount always goes into the last grid row. For example, debits 1500.00 and
         ' credits 1000.00 give Diff 500, so that row becomes CR 500.
         Dim R As Integer = DataGridView1.Rows.Count - 1
+        ' Mono's empty last row has no line to hold the value yet; .NET keeps it in the row's cells.
+        If DataGridView1.Rows(R).DataBoundItem Is Nothing Then Exit Sub
         If Diff > 0 Then
             DataGridView1(2, R).Value = "CR"
             DataGridView1(4, R).Value = 0

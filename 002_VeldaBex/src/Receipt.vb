@@ -171,6 +171,8 @@ Public Class Receipt
         Diff = CDbl(txtDebit.Text) - CDbl(txtCredit.Text)
         ' This is the last grid row, which receives the balancing amount.
         Dim ind As Integer = DataGridView1.Rows.Count - 1
+        ' Mono's empty last row has no line to hold the value yet; .NET keeps it in the row's cells.
+        If DataGridView1.Rows(ind).DataBoundItem Is Nothing Then Exit Sub
         If Diff > 0 Then
             DataGridView1.Item(2, ind).Value = "CR"
             DataGridView1.Item(4, ind).Value = 0
