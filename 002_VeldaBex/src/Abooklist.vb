@@ -52,13 +52,13 @@ Public Class Abooklist
     Private Sub devent()
         Try
 
-            ' If the grid has no current row, the error is swallowed and a keeps its previous
-            ' value, which right after load is the row count, not an ID.
+            ' If the grid has no current row, nothing is shown, because a may still hold its
+            ' previous value, which right after load is the row count, not an ID.
             rind = Me.DataGridView1.CurrentRow.Index
             a = Me.DataGridView1(0, rind).Value
 
         Catch ex As Exception
-
+            Exit Sub
         End Try
 
         G.od = a
@@ -132,6 +132,8 @@ Public Class Abooklist
 
             ' Find searches on the Abook primary key, so a must hold the selected ID. A missing
             ' row or a failed update throws to the caller's Catch.
+            rind = Me.DataGridView1.CurrentRow.Index
+            a = Me.DataGridView1(0, rind).Value
             Dim p As DataRow = DS.Abook.Rows.Find(Me.a)
 
             p.Delete()
@@ -247,8 +249,9 @@ Public Class Abooklist
             Dim resultval As Long
             ' MaxLength 10 keeps the typed digits within Long range; "42" gives the filter
             ' "AbookID =42".
-            resultval = Me.ToolStripTextBox2.Text
-            DS.Abook.DefaultView.RowFilter = "AbookID =" & resultval
+            If Long.TryParse(Me.ToolStripTextBox2.Text, resultval) Then
+                DS.Abook.DefaultView.RowFilter = "AbookID =" & resultval
+            End If
         End If
     End Sub
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
