@@ -228,6 +228,8 @@ Public Class AdInvoice
                     aRecs = Me.TransactionDetailsTableAdapter.Synchronize(Me.VeldaBexDataSet.TransactionDetails, iSqlResult)
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    Me.VeldaBexDataSet.TransactionDetails.RejectChanges()
+                    Exit Sub
                 End Try
 
 
@@ -292,6 +294,8 @@ Public Class AdInvoice
                     aRecs = Me.TransactionDetailsTableAdapter.Synchronize(Me.VeldaBexDataSet.TransactionDetails, iSqlResult)
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    Me.VeldaBexDataSet.TransactionDetails.RejectChanges()
+                    Exit Sub
                 End Try
 
                 InvDet = Me.VeldaBexDataSet.Invoice.Rows.Find(GAtr.InvoiceID)
