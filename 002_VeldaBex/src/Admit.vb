@@ -89,7 +89,9 @@ Public Class Admit
         Else
             mo = dr(6)
             p = New System.IO.MemoryStream(mo)
+            Dim oldImg As Image = MDIParent1.Mpic1.Image
             MDIParent1.Mpic1.Image = Image.FromStream(p)
+            If oldImg IsNot Nothing Then oldImg.Dispose()
         End If
         MDIParent1.TreeView1.ImageList = ImageList1
 
@@ -387,16 +389,16 @@ Public Class Admit
         Dim msgg As Object
         msgg = MsgBox("Delete Record, YES, continue!!", msgstyle, "")
         If (msgg = MsgBoxResult.Yes) Then
-            ' The bed is marked vacant and saved before the admission row is deleted.
-            Dim drr As DataRow = DS.Bed.Rows.Find(bed)
-            drr(5) = "Vacant"
-            drr(6) = 0
-            BedTableAdapter.Update(DS.Bed)
+            ' The bed is marked vacant and saved after the admission row is deleted.
             Dim dr As DataRow = DS.Admit.Rows.Find(b)
 
             dr.Delete()
 
             Me.AdmitTableAdapter.Update(Me.DS.Admit)
+            Dim drr As DataRow = DS.Bed.Rows.Find(bed)
+            drr(5) = "Vacant"
+            drr(6) = 0
+            BedTableAdapter.Update(DS.Bed)
             MsgBox("Record Succsesfully Deleted....")
             ' The view is refilled so the grid drops the deleted admission before the row count is
             ' checked.
