@@ -81,7 +81,7 @@ Public Class AdmitCrdr
 
         Else
             Dim ss As Long
-            ss = ToolStripTextBox2.Text
+            If Not Long.TryParse(ToolStripTextBox2.Text, ss) Then Exit Sub
             ' The number goes in unquoted, so the filter compares AdmitID as a number. MaxLength
             ' 10 caps input at 9,999,999,999, which fits in a Long.
             VeldaBexViewDataSet.AdmitCr_Dr.DefaultView.RowFilter = "AdmitID =" & ss
