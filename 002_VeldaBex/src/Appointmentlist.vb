@@ -73,7 +73,9 @@ Public Class Appointmentlist
                 ' so this MemoryStream is left open and not disposed here.
                 Dim data() As Byte = CType(drow(4), Byte())  ' photo from database into data array
                 Dim ms As New System.IO.MemoryStream(data)
+                Dim oldImage As System.Drawing.Image = MDIParent1.Mpic1.Image
                 MDIParent1.Mpic1.Image = System.Drawing.Image.FromStream(ms)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
             MDIParent1.TreeView1.Nodes.Clear()
             MDIParent1.TreeView1.ImageList = ImageList1
@@ -151,15 +153,18 @@ Public Class Appointmentlist
         result = MsgBox("Delete Record, YES, continue!!", mgc, "")
         If (result = MsgBoxResult.Yes) Then
             ' Rows.Find works only if DS.Appointment has a primary key, and it needs the Fill done
-            ' in Load. Deleting here changes the Appointment table, not the AppointmentView table
+            ' just above. Deleting here changes the Appointment table, not the AppointmentView table
             ' the grid shows.
+            Me.AppointmentTableAdapter.Fill(Me.DS.Appointment)
             Dim drow As DataRow = DS.Appointment.Rows.Find(a)
-            drow.Delete()
-            AppointmentTableAdapter.Update(DS.Appointment)
-            MsgBox("Record Successfully Deleted....")
+            If drow IsNot Nothing Then
+                drow.Delete()
+                AppointmentTableAdapter.Update(DS.Appointment)
+                MsgBox("Record Successfully Deleted....")
+            End If
+            Me.AppointmentViewTableAdapter.Fill(Me.DS.AppointmentView)
         End If
-        ' The grid still holds the deleted row at this point, because the view is refilled only
-        ' after deleter returns.
+        ' The view is refilled above, so the grid no longer holds the deleted row at this point.
         If Me.DataGridView1.Rows.Count = 0 Then
             G.FD = 0
             MDIParent1.TreeView1.Nodes.Clear()
