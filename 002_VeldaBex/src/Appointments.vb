@@ -1,5 +1,6 @@
 Public Class Appointments
     Dim G As New glob
+    Private saveFailed As Boolean
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()
     End Sub
@@ -54,6 +55,7 @@ Public Class Appointments
             Appointmentlist.AppointmentViewTableAdapter.Fill(Appointmentlist.DS.AppointmentView)
 
         Catch ex As Exception
+            saveFailed = True
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -73,6 +75,7 @@ Public Class Appointments
             Appointmentlist.AppointmentViewTableAdapter.Fill(Appointmentlist.DS.AppointmentView)
 
         Catch ex As Exception
+            saveFailed = True
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -88,12 +91,15 @@ Public Class Appointments
             Asubject.Focus()
             Exit Sub
         End If
+        saveFailed = False
         If G.FD = 1 Then
             Editentry()
+            If saveFailed Then Exit Sub
             MsgBox("Record Updated")
             Me.Close() : Me.Dispose()
         Else
             Newenntry()
+            If saveFailed Then Exit Sub
             MsgBox("Record Successfully saved")
             ' VB adds numerically here, so "01" becomes "2". The label is display only, because
             ' Newenntry never writes it into the row.
