@@ -79,7 +79,7 @@ Partial Class BankAc
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(241, 17)
         Me.Label3.TabIndex = 1172
-        Me.Label3.Text = "31-Apr-2011 To 31-Mar-2012"
+        Me.Label3.Text = "01-Apr-2011 To 31-Mar-2012"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'DataGridView1
