@@ -11,16 +11,16 @@ Public Class BankAc
         ' Format rounds to two decimals, so 10.456 becomes 10.46. With no rows, Sum returns DBNull
         ' and CDbl throws.
         CashTot = Format(CDbl(Ds.Compute("Sum(Cashvw)", " ")), "F")
-        cashinhand.Text = CashTot
+        cashinhand.Text = Format(CashTot, "F")
 
         Dim Ds1 As DataTable
         Ds1 = VeldaBexViewDataSet.BanBookBankAccs
         BTotals = Format(CDbl(Ds1.Compute("Sum(BTot)", " ")), "F")
-        Btotal.Text = BTotals
+        Btotal.Text = Format(BTotals, "F")
 
-        ' The Double sum is turned into text, so "F" padding is lost: 1200.50 + 300.00 shows
-        ' "1500.5".
-        GT.Text = CashTot + BTotals
+        ' The Double sum is formatted with "F", so 1200.50 + 300.00 shows
+        ' "1500.50".
+        GT.Text = Format(CashTot + BTotals, "F")
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
