@@ -14,13 +14,13 @@ Public Class BusInfo
     ''' numeric throws InvalidCastException.
     ''' </summary>
     Private Shared _BusInfo As Integer
-    Private Shared _BusAddress As Integer
-    Private Shared _BusCity As Integer
+    Private Shared _BusAddress As String
+    Private Shared _BusCity As String
     Private Shared _BusZip As Integer
-    Private Shared _BusState As Integer
-    Private Shared _BusCountry As Integer
-    Private Shared _BusWeb As Integer
-    Private Shared _BusMail As Integer
+    Private Shared _BusState As String
+    Private Shared _BusCountry As String
+    Private Shared _BusWeb As String
+    Private Shared _BusMail As String
     ''' <summary>
     ''' String fields stay Nothing until set, so readers must handle Nothing.
     ''' </summary>
