@@ -56,7 +56,7 @@ Public Class ClinicInformation
                 Dim img As Image = Mpic1.Image
                 Using ms As New System.IO.MemoryStream
                     img.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    Dim bytes As Byte() = ms.GetBuffer
+                    Dim bytes As Byte() = ms.ToArray
                     dr(13) = bytes
                     ms.Dispose()
                 End Using
