@@ -171,7 +171,7 @@ Public Class Contra
 
         If Diff < 0 Then
             DataGridView1(2, row).Value = "DR"
-            DataGridView1(4, row).Value = 0
+            DataGridView1(5, row).Value = 0
             DataGridView1(5, row).ReadOnly = True
             DataGridView1(4, row).Value = Math.Abs(Diff)
         End If
@@ -249,7 +249,7 @@ Public Class Contra
 
                 Case "Update"
                     tRow = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
-                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, txtChkNo.Text.ToString, txtChkDate.Text, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
+                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
                     SyncData()
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
 
