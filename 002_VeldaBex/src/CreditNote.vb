@@ -245,7 +245,7 @@ Public Class CreditNote
                     Dh.Update(12)
                 Case "Update"
                     Dim RowCur As DataRow = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
-                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, txtChkNo.Text.ToString, txtChkDate.Text, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
+                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
                     Call SyncData()
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
             End Select
