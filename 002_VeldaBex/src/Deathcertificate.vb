@@ -4,6 +4,7 @@ Option Explicit On
 Public Class Deathcertificate
 Dim G As New glob
 Dim rcount As Integer
+Dim saved As Boolean
 
     Private Sub Deathcertificate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' ClearBeforeFill is set, so only this visit's rows remain loaded.
@@ -48,7 +49,10 @@ Dim rcount As Integer
 
             DS.DeathCertificate.Rows.Add(DR)
             DT.Update(DS.DeathCertificate)
+            saved = True
         Catch ex As Exception
+            saved = False
+            DS.DeathCertificate.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -63,7 +67,9 @@ Dim rcount As Integer
             DR.Item(7) = DateTimePicker1.Value.Date
             DR.Item(8) = Atime.Text
             DT.Update(DS.DeathCertificate)
+            saved = True
         Catch ex As Exception
+            saved = False
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -72,11 +78,13 @@ Dim rcount As Integer
         ' click edits that row instead of adding a duplicate.
         If Button3.Text = "Save" Then
             Newenntry()
+            If Not saved Then Exit Sub
             MsgBox("Record Successfully saved")
             ResA.Focus()
             Button3.Text = "Update"
         Else
             Editentry()
+            If Not saved Then Exit Sub
             MsgBox("Record Updated")
             Close() : Dispose()
         End If
