@@ -186,7 +186,7 @@ Public Class DebitNote
         ' for 200.
         If Diff < 0 Then
             DataGridView1(2, Index).Value = "DR"
-            DataGridView1(4, Index).Value = 0
+            DataGridView1(5, Index).Value = 0
             DataGridView1(5, Index).ReadOnly = True
             DataGridView1(4, Index).Value = Math.Abs(Diff)
         End If
@@ -253,7 +253,7 @@ Public Class DebitNote
                     Case "Update"
                         Dim r As DataRow
                         r = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
-                        .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, CStr(GAtr.VouType), txtChkNo.Text.ToString, txtChkDate.Text, txtAddress.Text, CType(GAtr.TransactionID, Integer), CType(GAtr.TransactionID, Integer))
+                        .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, CStr(GAtr.VouType), ChkNo, ChkDate, txtAddress.Text, CType(GAtr.TransactionID, Integer), CType(GAtr.TransactionID, Integer))
                         SyncData()
                         .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
                 End Select
