@@ -110,6 +110,10 @@ Public Class Doctorlist
 
     Private Sub DataGridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.DoubleClick
         ' Sets the same edit flag as Modify and relies on G.od from the last devent.
+        If Pr.E = 0 Then
+            MsgBox("User Doesnot Allowed")
+            Exit Sub
+        End If
         G.FD = 1
         DoctorsEntry.ShowDialog()
     End Sub
@@ -125,7 +129,9 @@ Public Class Doctorlist
         m = MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2
         x1 = MsgBox("Delete Record, YES, continue!!", m, "")
         If x1 = MsgBoxResult.Yes Then
-            ' Find searches by the DocDB primary key, using the id from the last devent.
+            ' Find searches by the DocDB primary key, using the id of the current row.
+            rind = DataGridView1.CurrentRow.Index
+            docNo = DataGridView1.Item(0, rind).Value
             Rs1 = Me.DS.DocDB.Rows.Find(docNo)
             Rs1.Delete()
             Me.DocDBTableAdapter.Update(Me.DS.DocDB)
@@ -205,7 +211,7 @@ Public Class Doctorlist
             Me.DS.DocDB.DefaultView.RowFilter = Nothing
         Else
             Dim F As Long
-            F = ToolStripTextBox2.Text
+            If Not Long.TryParse(ToolStripTextBox2.Text, F) Then Exit Sub
             Me.DS.DocDB.DefaultView.RowFilter = "DoctID =" & F
 
         End If
