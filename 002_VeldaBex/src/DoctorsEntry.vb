@@ -6,6 +6,7 @@ Public Class DoctorsEntry
     Dim PLedgstring As String
     Dim Dh As New DocHandler
     Dim LedType As String = "DOC"
+    Private saveFailed As Boolean
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
@@ -71,7 +72,7 @@ Public Class DoctorsEntry
                 Dim bmp As Image = PictureBox1.Image
                 Using memstream As New System.IO.MemoryStream
                     bmp.Save(memstream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    Dim imgData As Byte() = memstream.GetBuffer
+                    Dim imgData As Byte() = memstream.ToArray
                     rd(27) = imgData
                     memstream.Dispose()
                 End Using
@@ -111,6 +112,8 @@ Public Class DoctorsEntry
             LID = r(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+            saveFailed = True
+            Exit Sub
         Finally
             ' Runs whether or not the ledger insert succeeded.
             Dh.Update(20)
@@ -151,7 +154,7 @@ Public Class DoctorsEntry
                 Dim bmp As Image = PictureBox1.Image
                 Using memstream As New System.IO.MemoryStream
                     bmp.Save(memstream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    Dim imgData As Byte() = memstream.GetBuffer
+                    Dim imgData As Byte() = memstream.ToArray
                     rd(27) = imgData
                     memstream.Dispose()
                 End Using
@@ -304,7 +307,9 @@ Public Class DoctorsEntry
             MsgBox("Record Updated")
             Me.Close()
         Else
+            saveFailed = False
             Newenntry()
+            If saveFailed Then Exit Sub
             MsgBox("Record Successfully saved")
             clrf()
             pname.Focus()
