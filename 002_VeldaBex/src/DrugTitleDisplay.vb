@@ -79,6 +79,10 @@ Public Class DrugTitleDisplay
     Private Sub DataGridView1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.DoubleClick
         ' FD 1 opens DrugType for editing the row whose ID is in G.od. newentry sets FD 0 and
         ' passes the head ID instead.
+        If Pr.E = 0 Then
+            MsgBox("User Doesnot Allowed")
+            Exit Sub
+        End If
         G.FD = 1
         DrugType.ShowDialog()
     End Sub
@@ -128,6 +132,8 @@ Public Class DrugTitleDisplay
         ' the DrugID one, so matches come from every head.
         Me.BindingSource2.Filter = "DrugName like '" & Me.ToolStripTextBox1.Text.Replace("'", "''") & "%'"
         DataGridView1.DataSource = BindingSource2
+        a = DataGridView1.Rows.Count
+        asetup()
     End Sub
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
