@@ -81,6 +81,7 @@ Public Class DrugType
 
         Else
             Newenntry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Successfully saved")
             clrf()
             ' The next ID is the saved one plus one, so "41" becomes "42" without calling
@@ -99,7 +100,9 @@ Public Class DrugType
         Desc.Text = String.Empty
         Dname.Focus()
     End Sub
+    Dim Saved As Boolean
     Private Sub Newenntry()
+        Saved = False
         Try
             ' Column 1 is not set here.
             Dim nr As DataRow = DrugTitleDisplay.DS.FDTDrugType.NewRow()
@@ -113,8 +116,10 @@ Public Class DrugType
             nr(8) = DT.SelectedValue
             DrugTitleDisplay.DS.FDTDrugType.Rows.Add(nr)
             DrugTitleDisplay.FDTDrugTypeTableAdapter.Update(DrugTitleDisplay.DS.FDTDrugType)
+            Saved = True
         Catch ex As Exception
             MsgBox(ex.Message)
+            DrugTitleDisplay.DS.FDTDrugType.RejectChanges()
         End Try
     End Sub
     Private Sub Editentry()
