@@ -44,7 +44,7 @@ Public Class Drugs
     Private Sub DataGridView1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.Click
         Try
             rind = DataGridView1.CurrentRow.Index
-            selID = DS.FDDrugHead.Rows(rind).Item(0)
+            selID = DataGridView1.Item(0, rind).Value
         Catch ex As Exception
 
         End Try
@@ -73,12 +73,12 @@ Public Class Drugs
             RowToDelete.Delete()
             DT.Update(DS.FDDrugHead)
             MsgBox("Record Succsesfully Deleted....")
-        End If
 
-        ' The count is read again after the delete so asetup() can disable the buttons when the
-        ' list is empty.
-        selID = DataGridView1.Rows.Count
-        asetup()
+            ' The count is read again after the delete so asetup() can disable the buttons when the
+            ' list is empty.
+            selID = DataGridView1.Rows.Count
+            asetup()
+        End If
     End Sub
     Private Sub ToolStripTextBox1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBox1.KeyUp
         Dim filterText As New System.Text.StringBuilder
