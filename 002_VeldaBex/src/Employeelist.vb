@@ -50,12 +50,11 @@ Public Class Employeelist
     End Sub
     Private Sub devent()
         Try
-            ' With no current row the exception is swallowed, and selEmp keeps its earlier value,
-            ' which after Load is the row count.
+            ' With no current row the exception is swallowed and the details are left as they are.
             rind = DataGridView1.CurrentRow.Index
             selEmp = DataGridView1.Item(0, rind).Value
         Catch ex As Exception
-
+            Exit Sub
 
         End Try
         G.od = selEmp
@@ -141,6 +140,7 @@ Public Class Employeelist
 
                 ' Find needs a primary key on EmployeeDB. If no row matches, r is Nothing and
                 ' Delete throws into the caller's Catch.
+                selEmp = DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value
                 Dim r As DataRow = DS.EmployeeDB.Rows.Find(selEmp)
                 r.Delete()
                 EmployeeDBTableAdapter.Update(Me.DS.EmployeeDB)
@@ -222,7 +222,7 @@ Public Class Employeelist
             Dim Snumber As Long
             ' MaxLength is 10, so the largest input, 9999999999, fits in a Long but would overflow
             ' an Integer.
-            Snumber = ToolStripTextBox2.Text
+            If Not Long.TryParse(ToolStripTextBox2.Text, Snumber) Then Exit Sub
             DS.EmployeeDB.DefaultView.RowFilter = "EmployeeID =" & Snumber
         End If
 
