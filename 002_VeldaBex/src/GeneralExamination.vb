@@ -53,7 +53,11 @@ Public Class GeneralExamination
                 MsgBox("User Doesnot Allowed")
                 Exit Sub
             End If
-            Newenntry()
+            Try
+                Newenntry()
+            Catch
+                Exit Sub
+            End Try
             MsgBox("Record Successfully saved")
             rts()
             GEHeight.Focus()
@@ -62,7 +66,11 @@ Public Class GeneralExamination
                 MsgBox("User Doesnot Allowed")
                 Exit Sub
             End If
-            Editentry()
+            Try
+                Editentry()
+            Catch
+                Exit Sub
+            End Try
             MsgBox("Record Updated")
         End If
     End Sub
@@ -110,7 +118,9 @@ Public Class GeneralExamination
             DS.GExamDB.Rows.Add(t)
             DT.Update(DS.GExamDB)
         Catch ex As Exception
+            DS.GExamDB.RejectChanges()
             MsgBox(ex.Message)
+            Throw
         End Try
         filltree()
     End Sub
@@ -118,7 +128,7 @@ Public Class GeneralExamination
     Private Sub Editentry()
         Try
             Dim t As DataRow = DS.GExamDB.Rows.Find(RN)
-            t(2) = DateTimePicker1.Value.Date
+            ' The visit keeps its date: changing the picker clears the fields and returns to Save.
             t(3) = GEHeight.Text
             t(4) = GEWeight.Text
             t(5) = GEBuild.Text
@@ -134,7 +144,9 @@ Public Class GeneralExamination
             t(15) = Resp.Text
             DT.Update(DS.GExamDB)
         Catch ex As Exception
+            DS.GExamDB.RejectChanges()
             MsgBox(ex.Message)
+            Throw
         End Try
         filltree()
     End Sub
