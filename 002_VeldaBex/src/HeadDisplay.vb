@@ -72,8 +72,8 @@ Public Class HeadDisplay
             ans = MsgBox("Delete Record, YES, continue!!", ans, "")
             If ans = MsgBoxResult.Yes Then
                 Dim dr As DataRow
-                ' Find looks up the primary key using a, which is either the last clicked ID or
-                ' the first row's ID.
+                ' Find looks up the primary key of the row shown as current in the grid.
+                a = DataGridView1.Item(0, DataGridView1.CurrentRow.Index).Value
                 dr = Me.DS.FHdesign.Rows.Find(a)
                 dr.Delete()
                 Call Me.FHdesignTableAdapter.Update(Me.DS.FHdesign)
@@ -130,10 +130,10 @@ Public Class HeadDisplay
             deleter()
         Catch ex As Exception
             MsgBox("Record Is Used in another process ... !")
-            ' The table is reloaded after a failed update, and the group filter is applied again.
-            ' RN is 0 if no group was chosen.
+            ' The table is reloaded after a failed update, and the filter in use is applied again.
+            Dim f As String = BindingSource1.Filter
             Me.FHdesignTableAdapter.Fill(Me.DS.FHdesign)
-            BindingSource1.Filter = "TypeID =" & RN
+            BindingSource1.Filter = f
         End Try
     End Sub
     Private Sub ModifyToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModifyToolStripButton.Click
