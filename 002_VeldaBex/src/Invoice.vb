@@ -4,6 +4,7 @@ Public Class Invoice
     Dim Dh As New DocHandler
     Private new_TransID As Integer
     Private dv As DataView
+    Private syncFailed As Boolean
     Dim G As New glob
     Dim sFunctions As New ClsFunctions
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -140,19 +141,23 @@ Public Class Invoice
     End Sub
     ''' <summary>
     ''' Final is the total plus the Other/Medicine charge, shown with two decimals. Example: 945 +
-    ''' 55 gives 1000.00. If either box does not parse, Final keeps its previous text.
+    ''' 55 gives 1000.00. If either box does not parse, Final is cleared.
     ''' </summary>
     Private Sub GenerateFinal()
         Try
             txtFinal.Text = Format(CDbl(CDbl(txtTotalAmount.Text) + CDbl(txtFreight.Text)), "F")
         Catch ex As Exception
-
+            txtFinal.Text = String.Empty
         End Try
 
 
     End Sub
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim ButtonText = btnSave.Text
+        If Not IsNumeric(txtFinal.Text) Then
+            MsgBox("Enter a valid Other/Medicine amount.")
+            Exit Sub
+        End If
         Select Case ButtonText
             Case "Save"
                 ' The new transaction id links both ledger rows and the invoice row.
@@ -188,6 +193,7 @@ Public Class Invoice
                 inRow.Item(10) = cmbSalesReg.SelectedValue
                 VeldaBexDataSet.Invoice.Rows.Add(inRow)
                 SyncData()
+                If syncFailed Then Exit Sub
                 Dh.Update(5)
                 MsgBox("Bill Dispatch Successfully..")
 
@@ -215,6 +221,7 @@ Public Class Invoice
                 inrow.Item(9) = cmbOPD.SelectedValue
                 inrow.Item(10) = cmbSalesReg.SelectedValue
                 SyncData()
+                If syncFailed Then Exit Sub
                 ' This reloads the transaction list so it shows the updated row.
                 TransactionList.TransactionsTableAdapter.Fill(TransactionList.VeldaBexDataSet.Transactions)
                 MsgBox("Bill Updated Successfully..")
@@ -225,12 +232,16 @@ Public Class Invoice
     End Sub
     Private Sub SyncData()
         Dim rowaffected As Integer = 0
+        syncFailed = False
         Try
             Dim TransactionDetResults As IDictionary = TransactionDetailsTableAdapter.Synchronize(VeldaBexDataSet.TransactionDetails, rowaffected)
+            InvoiceTableAdapter.Update(VeldaBexDataSet.Invoice)
         Catch ex As Exception
+            syncFailed = True
+            VeldaBexDataSet.TransactionDetails.RejectChanges()
+            VeldaBexDataSet.Invoice.RejectChanges()
             MsgBox(ex.Message)
         End Try
-        InvoiceTableAdapter.Update(VeldaBexDataSet.Invoice)
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
