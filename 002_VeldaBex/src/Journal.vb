@@ -256,7 +256,7 @@ Public Class Journal
                     Dh.Update(11)
                 Case "Update"
                     Dim drTran As DataRow = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
-                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, txtChkNo.Text.ToString, txtChkDate.Text, txtAddress.Text, CInt(GAtr.TransactionID), CInt(GAtr.TransactionID))
+                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, CInt(GAtr.TransactionID), CInt(GAtr.TransactionID))
                     Call SyncData()
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
             End Select
@@ -295,7 +295,9 @@ Public Class Journal
         save.Filter = "(*.jpeg)|*.jpeg"
         save.RestoreDirectory = True
         If save.ShowDialog = Windows.Forms.DialogResult.OK Then
-            bmp.Save(save.FileName)
+            bmp.Save(save.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
+        save.Dispose()
+        bmp.Dispose()
     End Sub
 End Class
