@@ -44,6 +44,7 @@ Public Class LABTestHeading
             labdisplay.FHdesignTableAdapter.Update(labdisplay.DS.FHdesign)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
     Private Sub Editentry()
@@ -55,6 +56,7 @@ Public Class LABTestHeading
             labdisplay.FHdesignTableAdapter.Update(labdisplay.DS.FHdesign)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
 
@@ -67,11 +69,19 @@ Public Class LABTestHeading
         End If
 
         If G.FD = 1 Then
-            Editentry()
+            Try
+                Editentry()
+            Catch
+                Exit Sub
+            End Try
             MsgBox("Record Updated")
             Me.Close() : Me.Dispose()
         Else
-            Newenntry()
+            Try
+                Newenntry()
+            Catch
+                Exit Sub
+            End Try
             MsgBox("Record Successfully saved")
             THeading.Text = String.Empty
             Detail.Text = String.Empty
