@@ -28,10 +28,12 @@ Public Class LHistory
         If ToolStripTextBox2.Text = String.Empty Then
             DataSet1.LHview.DefaultView.RowFilter = Nothing
         Else
-            ' KeyPress lets only digits and control keys through and MaxLength is 10, so the text
-            ' fits a Long, at most 9,999,999,999.
-            Dim D As Long = ToolStripTextBox2.Text
-            DataSet1.LHview.DefaultView.RowFilter = "Lhistory =" & D
+            ' KeyPress lets only digits and control keys through, but pasted text does not pass
+            ' through it, so the text is parsed first; MaxLength is 10, at most 9,999,999,999.
+            Dim D As Long
+            If Long.TryParse(ToolStripTextBox2.Text, D) Then
+                DataSet1.LHview.DefaultView.RowFilter = "Lhistory =" & D
+            End If
         End If
     End Sub
 
