@@ -70,7 +70,8 @@ Public Class LabTests
         End If
         ' Button7's text is the mode. "Add" adds to an unsaved entry, "Update" edits the grid row
         ' found by pid, and "Add_N" adds to the loaded entry RN. The "Add" check comes before
-        ' "Update", so resetting the text to "Add" after an update cannot also add a row.
+        ' "Update", and "Add_N" shares the "Update" If, so resetting the text after an update
+        ' cannot also add a row.
         If Button7.Text = "Add" Then
             Try
                 Dim r As DataRow
@@ -93,9 +94,12 @@ Public Class LabTests
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
-            Button7.Text = "Add"
-        End If
-        If Button7.Text = "Add_N" Then
+            If Button3.Text = "Save" Then
+                Button7.Text = "Add"
+            Else
+                Button7.Text = "Add_N"
+            End If
+        ElseIf Button7.Text = "Add_N" Then
             Try
                 Dim r As DataRow
                 r = DS.Labparticulars.NewRow
