@@ -1,6 +1,7 @@
 Public Class Labsubtest
     Dim G As New glob
     Dim HID As Integer
+    Dim Saved As Boolean
     Private Sub Labsubtest_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         G.FD = 0
         Me.Dispose()
@@ -42,11 +43,13 @@ Public Class Labsubtest
         End If
         If G.FD = 1 Then
             Editentry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Updated", MsgBoxStyle.OkOnly)
             ' Edit mode closes after one save; new-entry mode stays open for more entries.
             Close() : Dispose()
         Else
             Newenntry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Successfully saved", MsgBoxStyle.OkOnly)
             Tname.Text = String.Empty
             Ingroup.SelectedIndex = -1
@@ -61,7 +64,8 @@ Public Class Labsubtest
         HID = Ingroup.SelectedValue
     End Sub
     Private Sub Newenntry()
-        Dim DR As DataRow
+        Dim DR As DataRow = Nothing
+        Saved = False
         Try
             DR = LABTitleDisplay.DS.FTdesign.NewRow
             DR(0) = HID
@@ -69,19 +73,23 @@ Public Class Labsubtest
             DR(3) = Me.Detail.Text
             LABTitleDisplay.DS.FTdesign.Rows.Add(DR)
             LABTitleDisplay.FTdesignTableAdapter.Update(LABTitleDisplay.DS.FTdesign)
+            Saved = True
         Catch p As Exception
+            If DR IsNot Nothing AndAlso DR.RowState = DataRowState.Added Then DR.Delete()
             MsgBox(p.Message)
         End Try
     End Sub
 
     Private Sub Editentry()
         Dim DR As DataRow
+        Saved = False
         Try
             DR = LABTitleDisplay.DS.FTdesign.Rows.Find(G.od)
             DR(0) = HID
             DR(2) = Me.Tname.Text
             DR(3) = Me.Detail.Text
             LABTitleDisplay.FTdesignTableAdapter.Update(LABTitleDisplay.DS.FTdesign)
+            Saved = True
         Catch p As Exception
             MsgBox(p.Message)
         End Try
