@@ -1,17 +1,22 @@
 Public Class LeaveLetter
     Dim G As glob = New glob
     Dim rcount As Integer
+    Dim failed As Boolean
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' The button caption doubles as the mode flag: "Save" inserts a row, any other caption
         ' updates it. Switching it after a save makes a second click edit that row rather than add
         ' another.
         If Button3.Text = "Save" Then
+            failed = False
             Newenntry()
+            If failed Then Exit Sub
             MsgBox("Record Successfully saved")
             Ltxt.Focus()
             Button3.Text = "Update"
         Else
+            failed = False
             Editentry()
+            If failed Then Exit Sub
             MsgBox("Record Updated")
             Me.Close() : Me.Dispose()
         End If
@@ -64,6 +69,8 @@ Public Class LeaveLetter
             DT.Update(DS.LeavCertificate)
 
         Catch ex As Exception
+            DS.LeavCertificate.RejectChanges()
+            failed = True
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -81,6 +88,7 @@ Public Class LeaveLetter
             DT.Update(DS.LeavCertificate)
 
         Catch ex As Exception
+            failed = True
             MsgBox(ex.Message)
         End Try
     End Sub
