@@ -81,6 +81,7 @@ Public Class LedgerGroup
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim ctrlText As String = btnSave.Text
+        Dim Saved As Boolean = False
         With LedgerGroupList
             ' The button caption is the mode switch, so "Save" and "Update" must match the texts
             ' set elsewhere.
@@ -91,7 +92,7 @@ Public Class LedgerGroup
                     Try
                         LdgDr(1) = txtDocNo.Text
                         LdgDr(2) = txtGroupName.Text
-                        LdgDr(3) = cmbGroupUnder.SelectedValue
+                        LdgDr(3) = If(cmbGroupUnder.SelectedIndex >= 0, cmbGroupUnder.SelectedValue, 0)
                         LdgDr(4) = PriGroupID
                         LdgDr(5) = GroupLevel
                         LdgDr(6) = NatureID
@@ -100,7 +101,9 @@ Public Class LedgerGroup
                         LdgDr(9) = lblNature.Text
                         .VeldaBexDataSet.LedgerGroups.Rows.Add(LdgDr)
                         .LedgerGroupsTableAdapter.Update(.VeldaBexDataSet.LedgerGroups)
+                        Saved = True
                     Catch ex As Exception
+                        If LdgDr.RowState = DataRowState.Added Then LdgDr.RejectChanges()
                         MsgBox(ex.Message)
                     Finally
                         ' Runs in Finally, so it happens even when the insert fails.
@@ -112,7 +115,7 @@ Public Class LedgerGroup
                     Try
                         LdgDr(1) = txtDocNo.Text
                         LdgDr(2) = txtGroupName.Text
-                        LdgDr(3) = cmbGroupUnder.SelectedValue
+                        LdgDr(3) = If(cmbGroupUnder.SelectedIndex >= 0, cmbGroupUnder.SelectedValue, 0)
                         LdgDr(4) = PriGroupID
                         LdgDr(5) = GroupLevel
                         LdgDr(6) = NatureID
@@ -120,14 +123,16 @@ Public Class LedgerGroup
                         LdgDr(8) = PreDefined
                         LdgDr(9) = lblNature.Text
                         .LedgerGroupsTableAdapter.Update(.VeldaBexDataSet.LedgerGroups)
+                        Saved = True
                     Catch ex As Exception
+                        LdgDr.RejectChanges()
                         MsgBox(ex.Message)
                     Finally
-                        btnSave.Text = "Save"
+                        If Saved Then btnSave.Text = "Save"
                     End Try
             End Select
-            ' Both branches end by resetting the form for a new group.
-            FormReferesh()
+            ' Both branches reset the form for a new group once the change is stored.
+            If Saved Then FormReferesh()
         End With
     End Sub
 
