@@ -50,9 +50,9 @@ Public Class LedgerGroupList
             Id = e.Node.Tag
             Me.BndSrcLedGroups.Filter = "GroupUnder =" & Id
         Else
-            ' The root "All Groups" has no Tag and lands here, so every row shows, including
-            ' LedGroupID <= 0.
-            Me.BndSrcLedGroups.Filter = Nothing
+            ' The root "All Groups" has no Tag and lands here, so every row with
+            ' LedGroupID > 0 shows.
+            Me.BndSrcLedGroups.Filter = "LedGroupID>0"
         End If
     End Sub
 
