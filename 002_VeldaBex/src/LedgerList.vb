@@ -19,8 +19,8 @@ Public Class LedgerList
         ' handler relies on. Column indexes stay fixed even when users reorder columns.
         DataGridView1.Columns(0).Visible = False
         DataGridView1.DataSource = BndSrcLedgers
-        TreeView1.ExpandAll()
         crettree()
+        TreeView1.ExpandAll()
     End Sub
 
     ''' <summary>
