@@ -69,9 +69,13 @@ Partial Public Class MDIParent1
             ' The target path goes in as a parameter, not into the SQL text. SQL Server writes the
             ' file itself, so its process needs write access to the chosen folder.
             cmd.Parameters.AddWithValue("@disk", Saver.FileName)
-            con.Open()
-            cmd.ExecuteNonQuery()
-            con.Dispose()
+            Try
+                con.Open()
+                cmd.ExecuteNonQuery()
+            Finally
+                cmd.Dispose()
+                con.Dispose()
+            End Try
         End If
     End Sub
 
