@@ -2,6 +2,7 @@ Imports AdminPassControle.OPDDataSet
 
 Public Class MRNEntry
     Dim G As New glob
+    Dim saveFailed As Boolean
 
 #Region " events"
    
@@ -32,13 +33,16 @@ Public Class MRNEntry
     End Sub
 
     Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save.Click
+        saveFailed = False
         If G.FD = 1 Then
             Editentry()
+            If saveFailed Then Exit Sub
             MsgBox("Record Updated")
             Me.Close()
             MRNList.MedicalRecordTableAdapter.Fill(MRNList.DS.MedicalRecord)
         Else
             Newenntry()
+            If saveFailed Then Exit Sub
             MsgBox("Record Successfully saved")
             Me.Close()
             MRNList.MedicalRecordTableAdapter.Fill(MRNList.DS.MedicalRecord)
@@ -73,6 +77,8 @@ Public Class MRNEntry
             MRNList.MedicalRecordTableAdapter.Update(MRNList.DS.MedicalRecord)
         Catch ex As Exception
             MsgBox(ex.Message)
+            MRNList.DS.MedicalRecord.RejectChanges()
+            saveFailed = True
         End Try
     End Sub
 
@@ -89,6 +95,8 @@ Public Class MRNEntry
             MRNList.MedicalRecordTableAdapter.Update(MRNList.DS.MedicalRecord)
         Catch ex As Exception
             MsgBox(ex.Message)
+            MRNList.DS.MedicalRecord.RejectChanges()
+            saveFailed = True
         End Try
     End Sub
 #End Region
