@@ -1,6 +1,7 @@
 Public Class MedicalCertificate
     Dim G As New glob
     Dim rcount As Integer
+    Dim saved As Boolean
 
     Private Sub MedicalCertificate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DT.Fill(Me.DS.MedCertificate, G.od)
@@ -41,8 +42,11 @@ Public Class MedicalCertificate
 
             DS.MedCertificate.Rows.Add(dtr)
             DT.Update(DS.MedCertificate)
+            saved = True
 
         Catch ex As Exception
+            saved = False
+            DS.MedCertificate.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -57,8 +61,11 @@ Public Class MedicalCertificate
             dtr.Item(5) = Atime.Text
 
             DT.Update(DS.MedCertificate)
+            saved = True
 
         Catch ex As Exception
+            saved = False
+            DS.MedCertificate.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -67,6 +74,7 @@ Public Class MedicalCertificate
         ' and in Load must match exactly.
         If Button3.Text = "Save" Then
             Newenntry()
+            If Not saved Then Exit Sub
             MsgBox("Record Successfully saved")
             MTxt.Focus()
             ' Switching the caption makes a second click edit the same row instead of adding
@@ -74,6 +82,7 @@ Public Class MedicalCertificate
             Button3.Text = "Update"
         Else
             Editentry()
+            If Not saved Then Exit Sub
             MsgBox("Record Updated")
             Me.Close() : Me.Dispose()
         End If
