@@ -62,7 +62,7 @@ Public Class OPDCrdr
 
     Private Sub ToolStripTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ToolStripTextBox2.KeyPress
         e.Handled = False
-        ' Only digits and control keys such as Backspace get through, so CLng below normally
+        ' Only digits and control keys such as Backspace get through, so the parse below normally
         ' receives a numeric string; MaxLength 10 keeps it within Long.
         If Not Char.IsNumber(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then e.Handled = True
     End Sub
@@ -72,8 +72,10 @@ Public Class OPDCrdr
             ' Nothing removes the filter and shows every row.
             Me.VeldaBexViewDataSet.OPD_Cr_Dr.DefaultView.RowFilter = Nothing
         Else
-            Dim pid As Long = CLng(ToolStripTextBox2.Text)
-            Me.VeldaBexViewDataSet.OPD_Cr_Dr.DefaultView.RowFilter = "OPDID =" & pid
+            Dim pid As Long
+            If Long.TryParse(ToolStripTextBox2.Text, pid) Then
+                Me.VeldaBexViewDataSet.OPD_Cr_Dr.DefaultView.RowFilter = "OPDID =" & pid
+            End If
         End If
     End Sub
 
