@@ -253,8 +253,9 @@ Public Class OPDList
             Exit Sub
         Else
             Dim T1Main As Int64
-            T1Main = CLng(Me.ToolStripTextBox2.Text)
-            DS.OPDDis.DefaultView.RowFilter = "OPDID =" & T1Main
+            If Int64.TryParse(Me.ToolStripTextBox2.Text, T1Main) Then
+                DS.OPDDis.DefaultView.RowFilter = "OPDID =" & T1Main
+            End If
         End If
 
     End Sub
