@@ -148,8 +148,8 @@ Public Class OPDO
         rind = Me.DataGridView1.CurrentRow.Index
         ' Column 6 is the hidden AdmitID. A null value means the visit has no bed yet.
         If DataGridView1.Item(6, rind).Value Is DBNull.Value Then
-            ' G.od is the OPD ID last loaded by devent.
-            bedstatus.OPDid.Text = G.od
+            ' Column 0 is the OPD ID of the selected row.
+            bedstatus.OPDid.Text = DataGridView1.Item(0, rind).Value
             bedstatus.LBedID.Text = String.Empty
             bedstatus.Lward.Text = String.Empty
             bedstatus.wchar.Text = String.Empty
@@ -327,7 +327,7 @@ Public Class OPDO
             DS.OPDDis.DefaultView.RowFilter = Nothing
         Else
             Dim fe As Long
-            fe = ToolStripTextBox2.Text
+            If Not Long.TryParse(ToolStripTextBox2.Text, fe) Then Exit Sub
             DS.OPDDis.DefaultView.RowFilter = "OPDID =" & fe
         End If
     End Sub
