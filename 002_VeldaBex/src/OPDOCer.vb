@@ -89,14 +89,15 @@ Public Class OPDOCer
     End Sub
     Private Sub devent()
         Try
-            ' CurrentRow can be Nothing. Any failure here leaves a, lpn and ldi at their previous
-            ' values, so the tree shows the last visit read.
+            ' CurrentRow can be Nothing. Any failure here leaves the tree, labels and G.od as they
+            ' were and nothing is rebuilt.
             rind = DataGridView1.CurrentRow.Index
             a = DataGridView1(0, rind).Value
-            lpn = DataGridView1(1, rind).Value
-            ldi = DataGridView1(2, rind).Value
             G.od = a
+            lpn = Convert.ToString(DataGridView1(1, rind).Value)
+            ldi = Convert.ToString(DataGridView1(2, rind).Value)
         Catch ex As Exception
+            Exit Sub
         End Try
         ' The tree is cleared first so each selection does not add a second copy.
         MDIParent1.TreeView1.Nodes.Clear()
@@ -116,7 +117,9 @@ Public Class OPDOCer
             ' instead.
             Dim data = CType(dr(6), Byte())
             Dim ms = New System.IO.MemoryStream(data)
+            Dim oldImage = MDIParent1.Mpic1.Image
             MDIParent1.Mpic1.Image = Image.FromStream(ms)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
         ' Each ImageIndex below points into ImageList1, for example 0 is patient.gif and 6 is
         ' Pills.png.
@@ -249,7 +252,7 @@ Public Class OPDOCer
             Dim AdmNo As Long
             ' MaxLength 10 allows up to 9999999999, which is past Integer's 2147483647, so the
             ' value is held as Long.
-            AdmNo = CLng(ToolStripTextBox2.Text)
+            If Not Long.TryParse(ToolStripTextBox2.Text, AdmNo) Then Exit Sub
             DS.OPDDis.DefaultView.RowFilter = "OPDID =" & AdmNo
         End If
     End Sub
