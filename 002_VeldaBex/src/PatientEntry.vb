@@ -108,11 +108,13 @@ Public Class PatientEntry
 
         If (G.FD = 1) Then
             Editentry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Updated")
             Me.Close()
         Else
 
             Newenntry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Successfully saved")
             clrf()
 
@@ -126,12 +128,14 @@ Public Class PatientEntry
     End Sub
     Dim St As New SetingA
     Private LID As Integer
+    Private Saved As Boolean
     Private PLedgstring As String
     ''' <summary>
     ''' Saves the ledger row first so that its key, held in LID, can be written into column 29 of
     ''' the new patient row.
     ''' </summary>
     Private Sub Newenntry()
+        Saved = True
 
         Try
             Dim UDbr As DataRow = Me.VeldaBexDataSet.Ledgers.NewRow()
@@ -165,6 +169,8 @@ Public Class PatientEntry
             LID = UDbr(0)
 
         Catch ex As Exception
+            Saved = False
+            Me.VeldaBexDataSet.Ledgers.RejectChanges()
             MsgBox(ex.Message)
         Finally
             ' Runs even if the ledger save fails, so generator 19 moves on and that document
@@ -173,6 +179,7 @@ Public Class PatientEntry
         End Try
 
         Try
+            If Not Saved Then Exit Try
             Dim Pr As DataRow = VeldaBex.Patientslist.DS.PatientDB.NewRow
             Pr(1) = pname.Text.ToString
             Pr(2) = BOD.Value
@@ -224,6 +231,8 @@ Public Class PatientEntry
             VeldaBex.Patientslist.PatientDBTableAdapter.Update(VeldaBex.Patientslist.DS.PatientDB)
 
         Catch ex As Exception
+            Saved = False
+            VeldaBex.Patientslist.DS.PatientDB.RejectChanges()
             MsgBox(ex.Message)
 
         End Try
@@ -236,6 +245,7 @@ Public Class PatientEntry
     ''' field values.
     ''' </summary>
     Private Sub Editentry()
+        Saved = True
 
         Try
 
@@ -305,6 +315,7 @@ Public Class PatientEntry
             VeldaBex.Patientslist.PatientDBTableAdapter.Update(VeldaBex.Patientslist.DS.PatientDB)
 
         Catch ex As Exception
+            Saved = False
             MsgBox(ex.Message)
 
         End Try
