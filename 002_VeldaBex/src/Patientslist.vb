@@ -53,10 +53,11 @@ Public Class Patientslist
     Private Sub devent()
         Try
             rind = DataGridView1.CurrentRow.Index
-            ' If there is no current row, the Try leaves a as it was, so the previous value
-            ' (possibly the row count set in Load) is used as the ID below.
+            ' If there is no current row, nothing is shown, so a stale value in a
+            ' (possibly the row count set in Load) is never used as the ID below.
             a = DataGridView1.Item(0, rind).Value
         Catch ex As Exception
+            Exit Sub
         End Try
         G.od = a
         lblSelRec.Text = a
@@ -68,6 +69,7 @@ Public Class Patientslist
         MDIParent1.L2.Text = row.Item(3)
         Dim b() As Byte
         Dim sr As System.IO.MemoryStream
+        Dim oldImg As System.Drawing.Image = MDIParent1.Mpic1.Image
         If row.Item(4) Is DBNull.Value Then
             MDIParent1.Mpic1.Image = My.Resources.Hospital_icon
         Else
@@ -75,6 +77,9 @@ Public Class Patientslist
             sr = New System.IO.MemoryStream(b)
             ' The stream stays open because GDI+ needs it for as long as the Image is in use.
             MDIParent1.Mpic1.Image = System.Drawing.Image.FromStream(sr)
+        End If
+        If oldImg IsNot Nothing AndAlso oldImg IsNot MDIParent1.Mpic1.Image Then
+            oldImg.Dispose()
         End If
 
         MDIParent1.TreeView1.Nodes.Clear()
@@ -122,7 +127,9 @@ Public Class Patientslist
         j = MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2
         i = MsgBox("Delete Record, YES, continue!!", j, "")
         If i = MsgBoxResult.Yes Then
-            ' Find needs a primary key on PatientDB. a is the ID last set by devent or editentry.
+            ' Find needs a primary key on PatientDB. a is the ID of the row that is current now.
+            rind = DataGridView1.CurrentRow.Index
+            a = DataGridView1.Item(0, rind).Value
             Dim rm As DataRow = DS.PatientDB.Rows.Find(a)
             rm.Delete()
             ' If Update throws, the caller shows a message and refills the table. ClearBeforeFill
@@ -163,8 +170,22 @@ Public Class Patientslist
         Dim findstring As String = ToolStripTextBox1.Text
         ' Doubling quotes keeps a name such as O'Neil from breaking the filter expression. This
         ' filter replaces any enrollment-number filter, since both use the same RowFilter.
-        DS.PatientDB.DefaultView.RowFilter = "PName like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        DS.PatientDB.DefaultView.RowFilter = "PName like '" & EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
+
+    Private Function EscapeLike(ByVal s As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In s
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("[").Append(c).Append("]")
+            ElseIf c = "'"c Then
+                sb.Append("''")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
         If ToolStripComboBox1.SelectedIndex = 0 Then 'ALL Selected in combo box
@@ -194,7 +215,8 @@ Public Class Patientslist
             DS.PatientDB.DefaultView.RowFilter = Nothing
             Exit Sub
         Else
-            Dim myNumb As Long = CLng(ToolStripTextBox2.Text)
+            Dim myNumb As Long
+            If Not Long.TryParse(ToolStripTextBox2.Text, myNumb) Then Exit Sub
             DS.PatientDB.DefaultView.RowFilter = "PatientID =" & myNumb
         End If
     End Sub
