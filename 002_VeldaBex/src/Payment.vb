@@ -171,7 +171,7 @@ Public Class Payment
         ' Debits 800.00 and credits 1000.00 give Diff -200, so the last row becomes DR 200.
         If Diff < 0 Then
             DataGridView1(2, R).Value = "DR"
-            DataGridView1(4, R).Value = 0
+            DataGridView1(5, R).Value = 0
             DataGridView1(5, R).ReadOnly = True
             DataGridView1(4, R).Value = Math.Abs(Diff)
         End If
@@ -242,7 +242,7 @@ Public Class Payment
 
                 Case "Update"
                     Dim rowIndex As DataRow = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
-                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, txtChkNo.Text.ToString, txtChkDate.Text, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
+                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
                     SyncData()
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
 
