@@ -30,6 +30,10 @@ Public Class Period
         Dispose()
     End Sub
 
+    Private Sub Period_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.KeyPreview = True
+    End Sub
+
     Private Sub Period_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         If e.KeyCode = Keys.Escape Then Close()
     End Sub
