@@ -8,10 +8,17 @@ Public Class RInput
             MsgBox("Please enter OPD Noumber")
             Exit Sub
         End If
+        ' Only digits can be typed, but pasted text or a number above 2147483647 would make CInt
+        ' throw, so the entry is rejected.
+        Dim id As Integer
+        If Not Integer.TryParse(Ename.Text, id) Then
+            MsgBox("Please enter a valid OPD Noumber")
+            Ename.Focus()
+            Exit Sub
+        End If
 
         ' Any FD value other than 1, 2 or 3 just closes the form.
         If G.FD = 1 Then
-            ' Only digits reach here, but a number above 2147483647 makes CInt throw.
             G.od = CInt(Ename.Text)
             ' ClearBeforeFill is True, so the whole table is reloaded before each lookup.
             ' Rows.Find needs the table's primary key to be the entered ID.
