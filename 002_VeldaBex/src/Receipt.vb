@@ -181,7 +181,7 @@ Public Class Receipt
         End If
         If Diff < 0 Then
             DataGridView1.Item(2, ind).Value = "DR"
-            DataGridView1.Item(4, ind).Value = 0
+            DataGridView1.Item(5, ind).Value = 0
             DataGridView1.Item(5, ind).ReadOnly = True
             DataGridView1.Item(4, ind).Value = Math.Abs(Diff)
         End If
@@ -241,9 +241,8 @@ Public Class Receipt
                     Dh.Update(10) 'Set Generator for TransactionsTable
                 Case "Update"
                     row = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
-                    ' This passes the cheque boxes as they are, whether or not the panel is
-                    ' visible.
-                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, CStr(GAtr.VouType), txtChkNo.Text.ToString, txtChkDate.Text, txtAddress.Text, CInt(GAtr.TransactionID), CInt(GAtr.TransactionID))
+                    ' This passes the cheque values set above, empty when the panel is hidden.
+                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, CStr(GAtr.VouType), ChkNo, ChkDate, txtAddress.Text, CInt(GAtr.TransactionID), CInt(GAtr.TransactionID))
                     SyncData()
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
             End Select
