@@ -5,6 +5,7 @@ Imports System.Data.SqlClient
 Public Class RefLetter
     Dim G As New glob
     Dim rcount As Integer
+    Dim saved As Boolean
     Private Sub RefLetter_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fill passes the visit code, and ClearBeforeFill drops rows left from an earlier load.
         DT.Fill(DS.RefLetter, G.od)
@@ -44,7 +45,10 @@ Public Class RefLetter
 
             DS.RefLetter.Rows.Add(newRow)
             DT.Update(DS.RefLetter)
+            saved = True
         Catch ex As Exception
+            saved = False
+            DS.RefLetter.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -57,7 +61,9 @@ Public Class RefLetter
             row(3) = DateTimePicker1.Value.Date
             row(4) = Atime.Text
             DT.Update(DS.RefLetter)
+            saved = True
         Catch ex As Exception
+            saved = False
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -68,6 +74,7 @@ Public Class RefLetter
         ' The button caption doubles as the mode flag and must match "Save" exactly.
         If Button3.Text = "Save" Then
             Newenntry()
+            If Not saved Then Exit Sub
             MsgBox("Record Successfully saved")
             Desc.Focus()
             ' After an insert the caption changes, so the next click edits that row instead of
@@ -76,6 +83,7 @@ Public Class RefLetter
 
         Else
             Editentry()
+            If Not saved Then Exit Sub
             MsgBox("Record Updated")
             Me.Close() : Me.Dispose()
         End If
