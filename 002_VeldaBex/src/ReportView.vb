@@ -193,4 +193,13 @@ Public Class ReportView
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
+
+    Private Sub ReportView_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        Dim rptdoc As ReportDocument = TryCast(CrystalReportViewer.ReportSource, ReportDocument)
+        CrystalReportViewer.ReportSource = Nothing
+        If rptdoc IsNot Nothing Then
+            rptdoc.Close()
+            rptdoc.Dispose()
+        End If
+    End Sub
 End Class

@@ -20,6 +20,11 @@ Namespace CrystalDecisions.CrystalReports.Engine
             _dataSource = dataSource
         End Sub
 
+        ''' <summary>Releases the report: it keeps no data after this.</summary>
+        Public Sub Close()
+            _dataSource = Nothing
+        End Sub
+
         Friend ReadOnly Property DataSource() As Object
             Get
                 Return _dataSource
