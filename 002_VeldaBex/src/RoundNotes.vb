@@ -116,9 +116,9 @@ Public Class RoundNotes
         End If
 
 
-        ' These three checks are separate Ifs, so their order matters. Update resets the caption
-        ' to "Add" only after the Add check has run. Moving the Add block below the Update block
-        ' would add a duplicate row.
+        ' These checks run in order, so their order matters. Update resets the caption only after
+        ' the Add check has run, and the Add_N check is its ElseIf. Moving the Add block below the
+        ' Update block would add a duplicate row.
         If Button7.Text = "Add" Then
 
             Dim NewRow As DataRow
@@ -160,10 +160,12 @@ Public Class RoundNotes
                 MsgBox(ex.Message)
             End Try
 
-            Button7.Text = "Add"
-        End If
-
-        If Button7.Text = "Add_N" Then
+            If Button3.Text = "Update" Then
+                Button7.Text = "Add_N"
+            Else
+                Button7.Text = "Add"
+            End If
+        ElseIf Button7.Text = "Add_N" Then
             Dim NewRow As DataRow
             Try
                 NewRow = DS.Adrugtreat.NewRow
@@ -277,6 +279,7 @@ Public Class RoundNotes
     Private Sub Newenntry()
         Dim NewRow As DataRow
         Dim NewRow2 As DataRow
+        Dim stored As Boolean = False
         Try
 
 
@@ -309,13 +312,16 @@ Public Class RoundNotes
             For Each NewRow2 In DS.Adrugtreat
                 NewRow2(1) = SED
             Next
+            stored = True
 
 
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            ' Drug changes are pushed whether or not the visit row was stored.
-            Sync()
+            ' Drug changes are pushed only once the visit row is stored and its key is set on them.
+            If stored Then
+                Sync()
+            End If
         End Try
 
     End Sub
