@@ -103,18 +103,20 @@ Public Class SEExm
             ' The key is read only after Update, so each queued particular gets the key of the
             ' saved visit row.
             SED = ro(0)
+            RN = SED
             Dim r As DataRow
             ' Every row in SEParticular is stamped, which is why Button5 and the delete handler
             ' clear the table before a new visit.
             For Each r In DS.SEParticular
                 r(1) = SED
             Next
+            ' Sync runs only once the visit row was saved.
+            Sync()
+            Button3.Text = "Update"
+            Button7.Text = "Add_N"
 
         Catch ex As Exception
             MsgBox(ex.Message)
-        Finally
-            ' Sync sits in Finally, so it runs whether or not the visit row was saved.
-            Sync()
         End Try
 
     End Sub
@@ -216,9 +218,12 @@ Public Class SEExm
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try
-            Button7.Text = "Add"
-        End If
-        If Button7.Text = "Add_N" Then
+            If Button3.Text = "Update" Then
+                Button7.Text = "Add_N"
+            Else
+                Button7.Text = "Add"
+            End If
+        ElseIf Button7.Text = "Add_N" Then
             Try
                 Dim r1 As DataRow = DS.SEParticular.NewRow
                 ' RN comes from the selected tree node, so this row is linked to that visit at
