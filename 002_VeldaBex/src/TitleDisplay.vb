@@ -115,6 +115,8 @@ Public Class TitleDisplay
         If flag = vbYes Then
             ' Find looks up by primary key, so currentId must be a title ID here, not a row count.
             ' Any failure ends in the caller's catch.
+            rind = DataGridView1.CurrentRow.Index
+            currentId = DataGridView1.Item(0, rind).Value
             Dim XX As DataRow = DS.FTdesign.Rows.Find(currentId)
             XX.Delete()
             Me.FTdesignTableAdapter.Update(Me.DS.FTdesign)
