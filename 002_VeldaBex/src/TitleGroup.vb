@@ -1,6 +1,7 @@
 Public Class TitleGroup
     Dim HID As Integer
     Dim filt As Integer
+    Dim SaveOK As Boolean
     Dim G As New glob
 
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
@@ -71,10 +72,12 @@ Public Class TitleGroup
 
         If G.FD = 1 Then
             Editentry()
+            If Not SaveOK Then Exit Sub
             MsgBox("Record Updated")
             Me.Close() : Me.Dispose()
         Else
             Newenntry()
+            If Not SaveOK Then Exit Sub
             MsgBox("Record Successfully saved")
             TName.Text = String.Empty
             Details.Text = String.Empty
@@ -103,28 +106,36 @@ Public Class TitleGroup
         HID = Ingroup.SelectedValue
     End Sub
     Private Sub Newenntry()
+        SaveOK = False
+        Dim NewRow As DataRow = Nothing
         Try
-            Dim NewRow As DataRow = TitleDisplay.DS.FTdesign.NewRow()
+            NewRow = TitleDisplay.DS.FTdesign.NewRow()
             NewRow(0) = HID
             NewRow(2) = TName.Text
             NewRow(3) = Details.Text
 
             TitleDisplay.DS.FTdesign.Rows.Add(NewRow)
             TitleDisplay.FTdesignTableAdapter.Update(TitleDisplay.DS.FTdesign)
+            SaveOK = True
         Catch ex As Exception
+            If NewRow IsNot Nothing AndAlso NewRow.RowState = DataRowState.Added Then NewRow.RejectChanges()
             MsgBox(ex.Message)
         End Try
 
     End Sub
 
     Private Sub Editentry()
+        SaveOK = False
+        Dim NR As DataRow = Nothing
         Try
-            Dim NR As DataRow = TitleDisplay.DS.FTdesign.Rows.Find(G.od)
+            NR = TitleDisplay.DS.FTdesign.Rows.Find(G.od)
             NR(2) = TName.Text
             NR(3) = Details.Text
 
             TitleDisplay.FTdesignTableAdapter.Update(TitleDisplay.DS.FTdesign)
+            SaveOK = True
         Catch ex As Exception
+            If NR IsNot Nothing Then NR.RejectChanges()
             MsgBox(ex.Message)
         End Try
 
