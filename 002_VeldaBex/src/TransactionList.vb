@@ -197,6 +197,7 @@ Public Class TransactionList
                 ' error is shown instead of thrown.
                 TransactionsTableAdapter.Update(VeldaBexDataSet.Transactions)
             Catch ex As Exception
+            If YourObj IsNot Nothing Then YourObj.RejectChanges()
             MsgBox(ex.Message)
             End Try
         End If
@@ -217,8 +218,10 @@ Public Class TransactionList
         OpenFile.RestoreDirectory = True
 
         If OpenFile.ShowDialog() = DialogResult.OK Then
-            bmp.Save(OpenFile.FileName)
+            bmp.Save(OpenFile.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
         End If
+        OpenFile.Dispose()
+        bmp.Dispose()
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
