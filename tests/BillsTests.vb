@@ -8,7 +8,7 @@ Public Class BillsTests
     Public Sub IPDBillChargesItsItemsTotal()
         Dim lines As New VeldaBex.VeldaBexDataSet.TransactionDetailsDataTable
         Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionDetailsTableAdapter().Fill(lines, SaveIPDBill())
-        Assert.Equal(949.5D, CDec(lines.Select("TranType = 'DR'")(0)("DR")))
+        Assert.Equal(945D, CDec(lines.Select("TranType = 'DR'")(0)("DR")))
     End Sub
 
     ' Deleting an IPD bill's voucher from the transaction list takes its invoice and items with it.

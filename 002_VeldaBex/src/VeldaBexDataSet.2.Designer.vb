@@ -185,10 +185,10 @@ Partial Public Class VeldaBexDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitExpressions()
-        Me.InvoiceAbillparticular.TaxAmountColumn.Expression = "((Rate - Discount)/100)*Tax"
+        Me.InvoiceAbillparticular.TaxAmountColumn.Expression = "((Rate - DiscountAmt)/100)*Tax"
         Me.InvoiceAbillparticular.DiscountAmtColumn.Expression = "(Rate/100)*Discount"
         Me.InvoiceAbillparticular.LineTotalColumn.Expression = "Rate - DiscountAmt + TaxAmount"
-        Me.InvItems.TaxAmountColumn.Expression = "((Rate - Discount)/100)*Tax"
+        Me.InvItems.TaxAmountColumn.Expression = "((Rate - DiscountAmt)/100)*Tax"
         Me.InvItems.DiscountAmtColumn.Expression = "(Rate/100)*Discount"
         Me.InvItems.LineTotalColumn.Expression = "Rate - DiscountAmt + TaxAmount"
     End Sub
