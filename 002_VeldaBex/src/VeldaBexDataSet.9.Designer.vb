@@ -280,7 +280,7 @@ Partial Public Class VeldaBexDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitExpressions()
-            Me.TaxAmountColumn.Expression = "((Rate - Discount)/100)*Tax"
+            Me.TaxAmountColumn.Expression = "((Rate - DiscountAmt)/100)*Tax"
             Me.DiscountAmtColumn.Expression = "(Rate/100)*Discount"
             Me.LineTotalColumn.Expression = "Rate - DiscountAmt + TaxAmount"
         End Sub
