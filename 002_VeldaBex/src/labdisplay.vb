@@ -56,6 +56,8 @@ Public Class labdisplay
 
                 ' Find looks up by the table's primary key, so recordId must hold a Test ID from
                 ' column 0. Any exception here or in Update goes to the caller's Catch.
+                rind = DataGridView1.CurrentRow.Index
+                recordId = DataGridView1.Item(0, rind).Value
                 Dim row As DataRow = DS.FHdesign.Rows.Find(recordId)
                 row.Delete()
                 FHdesignTableAdapter.Update(DS.FHdesign)
@@ -71,9 +73,21 @@ Public Class labdisplay
         ' The designer filter "TypeID=2" is restated here because assigning Filter replaces it.
         ' Doubling quotes keeps a typed apostrophe from ending the literal: O'Br becomes 'O''Br%',
         ' a prefix match.
-        BindingSource1.Filter = "TypeID=2 AND HName like '" + ToolStripTextBox1.Text.Replace("'", "''") + "%'"
+        BindingSource1.Filter = "TypeID=2 AND HName like '" + EscapeLikeText(ToolStripTextBox1.Text).Replace("'", "''") + "%'"
         DataGridView1.DataSource = BindingSource1
     End Sub
+
+    Private Function EscapeLikeText(ByVal s As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In s
+            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+                sb.Append("[").Append(c).Append("]")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
         ' "(ALL)" sorts by Test ID. The other two entries sort by name.
