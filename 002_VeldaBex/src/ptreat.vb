@@ -81,7 +81,7 @@ Public Class ptreat
 		End If
 		' Button7's caption is the drug-line mode: "Add" for an unsaved visit, "Update" to edit
 		' the row keyed by pid, "Add_N" to add to the selected visit RN. The Add check must stay
-		' before Update, because Update sets the caption back to "Add".
+		' before Update, because Update sets the caption back to an add mode.
 		If Button7.Text = "Add" Then
 			Try
 				Dim Nr As DataRow
@@ -113,9 +113,8 @@ Public Class ptreat
 			Catch ex As Exception
 				MsgBox(ex.Message)
 			End Try
-			Button7.Text = "Add"
-		End If
-		If Button7.Text = "Add_N" Then
+			Button7.Text = If(Button3.Text = "Update", "Add_N", "Add")
+		ElseIf Button7.Text = "Add_N" Then
 			Try
 				Dim Nr As DataRow
 				Nr = DS.DrugsTreatDB.NewRow
@@ -201,12 +200,10 @@ Public Class ptreat
 			For Each Rr In Me.DS.DrugsTreatDB
 				Rr(1) = SED
 			Next
+			Sync()
 
 		Catch ex As Exception
 			MsgBox(ex.Message)
-		Finally
-			' Drug lines are synchronized even when saving the visit row failed.
-			Sync()
 		End Try
 	End Sub
 	Private Sub Editentry()
@@ -248,6 +245,7 @@ Public Class ptreat
 		Me.DrugsTreatDBTableAdapter.Fill(Me.DS.DrugsTreatDB, CType(RN, Integer?))
 		Me.DataGridView1.DataSource = Me.BindingSource3
 		Me.Dnote.Text = RW(2)
+		Me.DtEntryDate.Value = CDate(RW(3))
 		Me.Dig.Text = RW(4)
 		' These captions switch both buttons to editing the chosen visit.
 		Me.Button3.Text = "Update"
