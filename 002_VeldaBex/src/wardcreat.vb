@@ -1,5 +1,6 @@
 Public Class wardcreat
     Dim G As New glob
+    Dim saved As Boolean
 
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
         Me.Close()
@@ -50,7 +51,10 @@ Public Class wardcreat
             dr(4) = TextBox1.Text
             wardmanage.DS.Ward.Rows.Add(dr)
             wardmanage.WardTableAdapter.Update(wardmanage.DS.Ward)
+            saved = True
         Catch ex As Exception
+            saved = False
+            If dr IsNot Nothing AndAlso dr.RowState = DataRowState.Added Then wardmanage.DS.Ward.Rows.Remove(dr)
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -64,7 +68,9 @@ Public Class wardcreat
             dr(3) = EDate.Value.Date
             dr(4) = TextBox1.Text
             wardmanage.WardTableAdapter.Update(wardmanage.DS.Ward)
+            saved = True
         Catch ex As Exception
+            saved = False
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -82,11 +88,13 @@ Public Class wardcreat
         End If
         If G.FD = 1 Then
             Editentry()
+            If Not saved Then Exit Sub
             MsgBox("Record Updated")
             ' After an update the form closes; after a new entry it stays open for another one.
             Me.Close() : Me.Dispose()
         Else
             Newenntry()
+            If Not saved Then Exit Sub
             MsgBox("Record Successfully saved")
             THeading.Text = String.Empty
             Detail.Text = String.Empty
