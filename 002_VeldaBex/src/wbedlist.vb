@@ -95,6 +95,7 @@ Public Class wbedlist
         End If
 
         rind = DataGridView1.CurrentRow.Index
+        a = DataGridView1.Item(0, rind).Value
         ' Only a bed whose hidden Status reads "Vacant" may be deleted.
         If DataGridView1.Item(3, rind).Value = "Vacant" Then
             ' Define message.
