@@ -15,14 +15,14 @@ Public Class Bsheet
             ' 1234.567 becomes 1234.57. An empty table makes Compute return DBNull, which CDbl
             ' cannot convert.
             TotalLiability = Format(CDbl(.Compute("Sum(TotalLib)", " ")), "F")
-            Tliab.Text = "Net            " & TotalLiability
+            Tliab.Text = "Net            " & Format(TotalLiability, "F")
         End With
         'asset part....>>>>>>>>>>>>
         With VeldaBexViewDataSet.BalsheetAsset
             TotalAsst = Format(CDbl(.Compute("Sum(TA)", " ")), "F")
-            TAss.Text = "Net            " & TotalAsst
+            TAss.Text = "Net            " & Format(TotalAsst, "F")
         End With
-        Grand.Text = "Gross Amount            " & TotalAsst - TotalLiability
+        Grand.Text = "Gross Amount            " & Format(TotalAsst - TotalLiability, "F")
         ' Each grid gets half the form width less 4, with an 8-pixel gap between; an 830-wide form
         ' gives 411.
         w = Me.Size.Width / 2 - 4
