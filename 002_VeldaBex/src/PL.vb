@@ -10,13 +10,13 @@ Public Class PL
         ' "F" formatting rounds each total to two decimals before it is stored as Double, e.g.
         ' 1234.567 becomes 1234.57.
         Me.totalincome = Format(CDbl(totinc.Compute("Sum(ETotalIncome)", " ")), "F")
-        TIncome.Text = "Net            " & totalincome
+        TIncome.Text = "Net            " & Format(totalincome, "F")
         Dim totexp As DataTable
         totexp = Me.VeldaBexViewDataSet.PLExpenses
         Me.totalexpese = Format(CDbl(totexp.Compute("Sum(ETExpense)", " ")), "F")
-        TExpenses.Text = "Net            " & totalexpese
+        TExpenses.Text = "Net            " & Format(totalexpese, "F")
         ' A loss shows as a negative gross amount.
-        Grand.Text = "Gross Amount            " & totalincome - totalexpese
+        Grand.Text = "Gross Amount            " & Format(totalincome - totalexpese, "F")
 
         ' Half the form width less 4; an 830-wide form gives 411.
         Dim nw As Integer = Me.Size.Width / 2 - 4
