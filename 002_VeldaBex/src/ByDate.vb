@@ -18,6 +18,10 @@ Public Class ByDate
             Me.Close()
     End Sub
 
+    Private Sub ByDate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.KeyPreview = True
+    End Sub
+
     Private Sub ByDate_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         If e.KeyCode = Keys.Escape Then
             Me.Close()
