@@ -54,6 +54,30 @@ Public Class AccountsJobs2Tests
         Assert.Equal(2, lines.Count)
     End Sub
 
+    ' An OPD bill whose Other/Medicine box is cleared is refused, so no voucher is posted for it.
+    <Fact>
+    Public Sub OPDBillWithOtherClearedIsRefused()
+        FormsOpenTests.SignIn()
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim cmd As New SqlCommand("INSERT INTO PatientDB (PName, LedgerID, Entrydate) VALUES ('Other Patient', 3, @d); " &
+                "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES ((SELECT MAX(PatientID) FROM PatientDB), 0, @d, '10:00', 0)", cn)
+            cmd.Parameters.AddWithValue("@d", Today)
+            cmd.ExecuteNonQuery()
+            Dim vouchers As New SqlCommand("SELECT COUNT(*) FROM Transactions", cn)
+            Dim before As Integer = CInt(vouchers.ExecuteScalar())
+            VeldaBex.GlobAttributes.FrmStatus = 0
+            Dim bill As New VeldaBex.Invoice
+            bill.Show()
+            bill.txtFreight.Focus()
+            bill.txtFreight.Text = ""
+            bill.txtNarration.Focus() ' leaving the box works the final amount out again
+            Assert.Equal(1, Press(AddressOf bill.btnSave.PerformClick, True))
+            bill.Close()
+            Assert.Equal(before, CInt(vouchers.ExecuteScalar()))
+        End Using
+    End Sub
+
     ' A ledger with no vouchers opens its months with zero totals.
     <Fact>
     Public Sub LedgerWithoutVouchersShowsZeroTotals()
