@@ -32,6 +32,37 @@ Public Class AccountsJobsTests
         VeldaBex.GlobAttributes.FrmStatus = 0 ' as the menus leave it for the next new voucher
     End Sub
 
+    ' A payment reopened on cash ledgers hides its cheque fields, and updating it stores no cheque.
+    <Fact>
+    Public Sub PaymentUpdatedWithoutBankLedgerStoresNoCheque()
+        FormsOpenTests.SignIn()
+        Dim vouchers As New VeldaBex.VeldaBexDataSetTableAdapters.TransactionsTableAdapter()
+        Dim transID As Integer = CInt(vouchers.InsertQuery("PV-CHQ", Today, "Payment", "CHQ-7", "01/04/2024", "paid in cash"))
+        Dim ds As New VeldaBex.VeldaBexDataSet
+        For Each side As String In {"DR", "CR"}
+            Dim line As VeldaBex.VeldaBexDataSet.TransactionDetailsRow = ds.TransactionDetails.NewTransactionDetailsRow()
+            line.TransID = transID : line.TranType = side : line.LedgerID = If(side = "DR", 1, 3)
+            line.DR = If(side = "DR", 60D, 0D) : line.CR = If(side = "CR", 60D, 0D)
+            ds.TransactionDetails.AddTransactionDetailsRow(line)
+        Next
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionDetailsTableAdapter().Synchronize(ds.TransactionDetails, 0)
+
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.TransactionList.Close() : forms.Payment.Close() ' reopened, they load afresh
+        VeldaBex.GlobAttributes.TransactionID = transID
+        VeldaBex.GlobAttributes.FrmStatus = 1 ' as Modify on the transaction list sets it
+        Dim payment As VeldaBex.Payment = forms.Payment
+        payment.Show()
+        Assert.False(payment.PnlTranMode.Visible)
+        Press(payment.btnSave)
+        payment.Close()
+        VeldaBex.GlobAttributes.FrmStatus = 0
+
+        Dim saved As New VeldaBex.VeldaBexDataSet.TransactionsDataTable
+        vouchers.Fill(saved)
+        Assert.Equal("", saved.FindByTransID(transID).ChequeNo)
+    End Sub
+
     ' A journal typed line by line into its grid keeps each line, and DR 500 against CR 300 is refused.
     <Fact>
     Public Sub JournalTypedIntoTheGridKeepsItsLinesAndRefusesAnImbalance()
