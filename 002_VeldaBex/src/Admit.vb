@@ -247,9 +247,10 @@ Public Class Admit
     Private Sub ToolStripTextBox1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBox1.KeyUp
         Dim dun As String = ToolStripTextBox1.Text
         ' Quotes are doubled so a name like O'Neil gives PName like 'O''Neil%' instead of a broken
-        ' filter. The trailing % makes it a prefix match. Each filter replaces the previous one,
-        ' so name, ID and date searches never combine.
-        DS.Admitview.DefaultView.RowFilter = "PName like '" & Replace(ToolStripTextBox1.Text, "'", "''") & "%'"
+        ' filter, and [, ], * and % are bracketed so they match themselves. The trailing % makes it
+        ' a prefix match. Each filter replaces the previous one, so name, ID and date searches
+        ' never combine.
+        DS.Admitview.DefaultView.RowFilter = "PName like '" & Replace(System.Text.RegularExpressions.Regex.Replace(ToolStripTextBox1.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
     End Sub
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
