@@ -328,8 +328,8 @@ Public Class Admit
 
     Private Sub ToolStripTextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ToolStripTextBox2.KeyPress
         e.Handled = False
-        ' Only digits and control keys such as Backspace reach the box, so the ID filter below
-        ' gets a number.
+        ' Only digits and control keys such as Backspace reach the box; a paste comes through as
+        ' a control key, so the ID filter below still checks for a number.
         If Char.IsNumber(e.KeyChar) = False And Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
         End If
@@ -341,7 +341,7 @@ Public Class Admit
             ' MaxLength is 10, so up to 9999999999 can be typed, which exceeds the Integer limit
             ' of 2147483647; hence Long.
             Dim idd As Long
-            idd = ToolStripTextBox2.Text
+            If Not Long.TryParse(ToolStripTextBox2.Text, idd) Then Exit Sub
             DS.Admitview.DefaultView.RowFilter = "AdmitID =" & idd
         End If
 
