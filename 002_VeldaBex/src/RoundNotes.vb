@@ -367,6 +367,8 @@ Public Class RoundNotes
         tgna.Text = String.Empty
         tasses.Text = String.Empty
         tplan.Text = String.Empty
+        ' A chosen visit put its date in the picker; a new visit starts on today.
+        DateTimePicker1.Value = Now
         Label18.Text = DateTimePicker1.Text
         Button7.Text = "Add"
         TabControl1.SelectedIndex = 0
@@ -406,6 +408,7 @@ Public Class RoundNotes
         DataGridView1.DataSource = BindingSource3
 
         Dnote.Text = Drow(2)
+        DateTimePicker1.Value = CDate(Drow(3))
         tsym.Text = Drow(4)
         texm.Text = Drow(5)
         tgna.Text = Drow(6)
@@ -612,6 +615,7 @@ Public Class RoundNotes
                 tgna.Text = String.Empty
                 tasses.Text = String.Empty
                 tplan.Text = String.Empty
+                DateTimePicker1.Value = Now
                 Label18.Text = DateTimePicker1.Text
                 Button7.Text = "Add"
                 TabControl1.SelectedIndex = 0
