@@ -104,4 +104,35 @@ Public Class OPDDataSetTests
         Assert.Equal({"B2" & tag, "B2y", "dose B2y"}, {line(2), line(3), line(4)})
         f.Dispose()
     End Sub
+
+    <Fact>
+    Public Sub TreatmentVisitChosenKeepsItsDateAndItsLines()
+        ' ptreat on an earlier visit: a line is edited, then one added, and the notes are saved.
+        Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim visit As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES ('Dr Rx', 1, @p0, 0)", Date.Today)
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', 'Rx', @p0, 0)", Date.Today)
+            VeldaBex.glob.od = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, '10:00', 0)", patient, doc, Date.Today)
+            visit = Insert(cn, "INSERT INTO TreatDB (OPDID, Note, Edate, Dignosis) VALUES (@p0, 'Rest', @p1, 'Fever')", VeldaBex.glob.od, Date.Today.AddDays(-10))
+            Insert(cn, "INSERT INTO DrugsTreatDB (TreatID, DurgName, DrugType, Dose, Method, Days, Instructions) VALUES (@p0, @p1, 'Tab', '1', 'Oral', '5', 'After Food')", visit, "Drug" & tag)
+        End Using
+        VeldaBex.Permission.E = 1
+        Dim f As New VeldaBex.ptreat
+        f.Show()
+        f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes(0)
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {EventArgs.Empty})
+        f.txtDoes.Text = "2"
+        Press(f.Button7)
+        f.txtInstructions.Text = "At Night"
+        Press(f.Button7)
+        Press(f.Button3)
+        f.Dispose()
+        Dim ds As New OPDDataSet()
+        Assert.Equal(2, New VeldaBex.OPDDataSetTableAdapters.DrugsTreatDBTableAdapter().Fill(ds.DrugsTreatDB, visit))
+        Call New TreatDBTableAdapter().Fill(ds.TreatDB, VeldaBex.glob.od)
+        Assert.Equal(Date.Today.AddDays(-10), ds.TreatDB.FindByTreatID(visit).Edate)
+    End Sub
 End Class
