@@ -143,6 +143,39 @@ Public Class RecordFormsTests
         Assert.Equal("Vacant", BedRow(bedB)("Status"))
     End Sub
 
+    ' Ward rounds on an earlier visit: a drug row is edited, then one added, and the notes are saved.
+    <Fact>
+    Public Sub RoundVisitChosenKeepsItsDateAndItsDrugs()
+        Dim visit As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES ('Dr Round', 1, @p0, 0)", Date.Today)
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', 'Round', @p0, 0)", Date.Today)
+            Dim opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, '10:00', 0)", patient, doc, Date.Today)
+            VeldaBex.glob.od = Insert(cn, "INSERT INTO Admit (OPDID, BedID, AdmitDate, Time, Dignosis, Ward, wcharge) VALUES (@p0, '1', @p1, '11:00', 'Fever', 'General', 0)", opd, Date.Today)
+            visit = Insert(cn, "INSERT INTO AtreatDB (AdmitID, Note, Edate, symptom, Examination, Gnadvace, Assessment, Planning, Drvisit) VALUES (@p0, 'Rest', @p1, 'Cough', 'Clear', 'Fluids', 'Better', 'Home', 'Dr Round')", VeldaBex.glob.od, Date.Today.AddDays(-10))
+            Insert(cn, "INSERT INTO Adrugtreat (ATreatID, DurgName, DrugType, Dose, Method, Days, Instructions) VALUES (@p0, 'Paracetamol', 'Tab', '1', 'Oral', '5', 'After Food')", visit)
+        End Using
+        VeldaBex.Permission.E = 1
+        Dim f As New VeldaBex.RoundNotes
+        f.Show()
+        f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes(0)
+        f.TabControl1.SelectedIndex = 1
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.DataGridView1, {EventArgs.Empty})
+        f.Dosee.Text = "2"
+        Press(f.Button7)
+        f.FDName.Text = "Paracetamol"
+        f.Instructionse.Text = "At Night"
+        Press(f.Button7)
+        Press(f.Button3)
+        f.Dispose()
+        Dim ds As New AdminPassControle.OPDDataSet
+        Assert.Equal(2, New AdrugtreatTableAdapter().Fill(ds.Adrugtreat, visit))
+        Call New AtreatDBTableAdapter().Fill(ds.AtreatDB, VeldaBex.glob.od)
+        Assert.Equal(Date.Today.AddDays(-10), ds.AtreatDB.FindByATreatID(visit).Edate)
+    End Sub
+
     Private Shared Function BedRow(ByVal id As Integer) As DataRow
         Dim t As New AdminPassControle.OPDDataSet.BedDataTable
         Call New BedTableAdapter().Fill(t)
