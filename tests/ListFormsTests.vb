@@ -41,4 +41,31 @@ Public Class ListFormsTests
         Assert.Same(book, panel.GetChildAtPoint(New Drawing.Point(bottom.Left + bottom.Width \ 2, bottom.Top + bottom.Height \ 2)))
         book.Close()
     End Sub
+
+    ' In the bed list a bed chosen by keyboard (no click) and deleted is the one removed, not the
+    ' busy bed listed first.
+    <Fact>
+    Public Sub BedListDeletesTheBedMovedTo()
+        Dim ds As New AdminPassControle.OPDDataSet
+        Dim w As DataRow = ds.Ward.NewRow
+        w(1) = "Ward " & Guid.NewGuid().ToString("N").Substring(0, 8) : w(2) = "" : w(3) = Now : w(4) = 100
+        ds.Ward.Rows.Add(w)
+        Call New VeldaBex.OPDDataSetTableAdapters.WardTableAdapter().Update(ds.Ward)
+        Dim beds As New VeldaBex.OPDDataSetTableAdapters.BedTableAdapter
+        ds.Bed.Rows.Add(Nothing, w(0), "Busy", "", Now, "Busy with OPDID:  1", 1)
+        beds.Update(ds.Bed)
+        ds.Bed.Rows.Add(Nothing, w(0), "Free", "", Now, "Vacant", 0)
+        beds.Update(ds.Bed)
+        Dim busy As Integer = ds.Bed(0).BedID, free As Integer = ds.Bed(1).BedID
+
+        Dim f As New VeldaBex.wbedlist
+        f.Show()
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes(0).Nodes.Cast(Of TreeNode).Single(Function(n) n.Tag = w(0))
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(0).Value = free).Cells(0)
+        Press(AddressOf f.DeleteToolStripButton.PerformClick, answerYes:=True)
+        f.Dispose()
+        beds.Fill(ds.Bed)
+        Assert.NotNull(ds.Bed.FindByBedID(busy))
+        Assert.Null(ds.Bed.FindByBedID(free))
+    End Sub
 End Class
