@@ -1,3 +1,5 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
 Imports Xunit
 
 Public Class ListFormsTests
@@ -67,5 +69,31 @@ Public Class ListFormsTests
         beds.Fill(ds.Bed)
         Assert.NotNull(ds.Bed.FindByBedID(busy))
         Assert.Null(ds.Bed.FindByBedID(free))
+    End Sub
+
+    ' A certificate is made for the visit clicked in the certificates list, also when that visit has
+    ' no doctor (an empty doctor cell).
+    <Fact>
+    Public Sub CertificateListPicksTheClickedVisitWithoutDoctor()
+        FormsOpenTests.SignIn()
+        Dim noDoctor As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES ('Dr Rao', 1, @p0, 0)", Date.Today)
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', 'No doctor', @p0, 0)", Date.Today)
+            noDoctor = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, 0, @p1, '10:00', 0)", patient, Date.Today)
+            ' A later visit with a doctor heads the list, so it is the one chosen when the list opens.
+            Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, '10:00', 0)", patient, doc, Date.Today)
+        End Using
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.MDIParent1.MedicalCertificateToolStripMenuItem.PerformClick()
+        Dim list As VeldaBex.OPDOCer = forms.OPDOCer
+        list.DataGridView1.CurrentCell = list.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = noDoctor).Cells(0)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list.DataGridView1, {EventArgs.Empty})
+        Dim f As New VeldaBex.MedicalCertificate
+        f.Show()
+        Assert.Equal(CStr(noDoctor), f.OPDID.Text)
+        f.Dispose()
+        list.Close()
     End Sub
 End Class
