@@ -155,4 +155,28 @@ Public Class PatientJobsTests
         Assert.True(owner.Enabled)
         owner.Dispose()
     End Sub
+
+    ' A medical certificate whose note is too long for the database is not reported saved; with the
+    ' note shortened it is saved.
+    <Fact>
+    Public Sub MedicalCertificateIsSavedAfterATooLongNote()
+        Dim opd As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', @p0, @p1, 0)", "MC " & Tag, Date.Today)
+            opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, 0, @p1, '10:00', 0)", patient, Date.Today)
+        End Using
+        VeldaBex.glob.od = opd
+        Dim f As New VeldaBex.MedicalCertificate
+        f.Show()
+        f.Illness.Text = "Fever"
+        f.MTxt.Text = "Advised complete bed rest for two weeks from the date of this visit"
+        Press(f.Button3)
+        f.MTxt.Text = "Rest for two weeks"
+        Press(f.Button3)
+        Dim t As New AdminPassControle.OPDDataSet.MedCertificateDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.MedCertificateTableAdapter().Fill(t, opd)
+        Assert.Equal("Rest for two weeks", t.Select("CerID = " & opd).Single()("Text"))
+        f.Dispose()
+    End Sub
 End Class
