@@ -85,6 +85,27 @@ Public Class RecordFormsTests
         f2.Dispose()
     End Sub
 
+    ' A new patient whose job is too long for the database stays on the form, not reported saved; with
+    ' the job shortened he is saved once.
+    <Fact>
+    Public Sub PatientWithATooLongJobIsKeptUntilSaved()
+        FormsOpenTests.SignIn()
+        Dim G As New VeldaBex.glob
+        G.FD = 0
+        Dim f As New VeldaBex.PatientEntry
+        f.Show()
+        f.pname.Text = "Job " & Tag
+        f.Job.Text = "Senior assistant to the deputy head of the municipal works department"
+        Press(f.Button3)
+        Assert.Equal("Job " & Tag, f.pname.Text)
+        f.Job.Text = "Clerk"
+        Press(f.Button3)
+        f.Dispose()
+        Dim list = VeldaBex.My.MyProject.Forms.Patientslist
+        list.PatientDBTableAdapter.Fill(list.DS.PatientDB)
+        Assert.Equal("Clerk", list.DS.PatientDB.Select("PName = 'Job " & Tag & "'").Single()("Job"))
+    End Sub
+
     <Fact>
     Public Sub PatientIsAdmittedShiftedAndDischarged()
         Dim ds As New AdminPassControle.OPDDataSet
