@@ -103,9 +103,9 @@ Public Class DrugTitleDisplay
             ind.Delete()
             FDTDrugTypeTableAdapter.Update(Me.DS.FDTDrugType)
             MsgBox("Record Succsesfully Deleted....")
+            a = DataGridView1.Rows.Count
+            asetup()
         End If
-        a = DataGridView1.Rows.Count
-        asetup()
     End Sub
     Private Sub DeleteToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripButton.Click
         Try
