@@ -95,6 +95,8 @@ Public Class Drugs
             End If
         Next
         DS.FDDrugHead.DefaultView.RowFilter = "DrugName like '" & filterText.ToString() & "%'"
+        selID = DataGridView1.Rows.Count
+        asetup()
 
     End Sub
 
