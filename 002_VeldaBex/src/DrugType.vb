@@ -76,6 +76,7 @@ Public Class DrugType
         End If
         If G.FD = 1 Then
             Editentry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Updated")
             Me.Close() : Me.Dispose()
 
@@ -123,6 +124,7 @@ Public Class DrugType
         End Try
     End Sub
     Private Sub Editentry()
+        Saved = False
         Try
             Dim nr As DataRow = DrugTitleDisplay.DS.FDTDrugType.Rows.Find(G.od)
             nr(0) = Dname.SelectedValue
@@ -134,8 +136,10 @@ Public Class DrugType
             nr(7) = Desc.Text
             nr(8) = DT.SelectedValue
             DrugTitleDisplay.FDTDrugTypeTableAdapter.Update(DrugTitleDisplay.DS.FDTDrugType)
+            Saved = True
         Catch ex As Exception
             MsgBox(ex.Message)
+            DrugTitleDisplay.DS.FDTDrugType.RejectChanges()
         End Try
     End Sub
     Dim FDID As Integer
