@@ -103,6 +103,61 @@ Public Class PatientJobsTests
         VeldaBex.My.MyProject.Forms.Drugs.Close()
     End Sub
 
+    ' Delete in a drug list sorted by name removes the drug whose row was clicked.
+    <Fact>
+    Public Sub DrugDeletedIsTheClickedOneInASortedList()
+        Dim m, z, a As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            m = Insert(cn, "INSERT INTO FDDrugHead (DrugName, CatID) VALUES (@p0, 0)", "MMM " & Tag)
+            z = Insert(cn, "INSERT INTO FDDrugHead (DrugName, CatID) VALUES (@p0, 0)", "ZZZ " & Tag)
+            a = Insert(cn, "INSERT INTO FDDrugHead (DrugName, CatID) VALUES (@p0, 0)", "AAA " & Tag)
+        End Using
+        VeldaBex.Permission.D = 1
+        Dim f As New VeldaBex.Drugs
+        f.Show()
+        f.ToolStripComboBox1.SelectedIndex = 2
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(0).Value = z).Cells(0)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {EventArgs.Empty})
+        Press(AddressOf f.DeleteToolStripButton.PerformClick, True)
+        f.Dispose()
+        Dim t As New AdminPassControle.OPDDataSet.FDDrugHeadDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.FDDrugHeadTableAdapter().Fill(t)
+        Assert.Null(t.FindByDrugID(z))
+        Assert.NotNull(t.FindByDrugID(m))
+        Assert.NotNull(t.FindByDrugID(a))
+    End Sub
+
+    ' A drug type saved without its type is not reported as saved: the entry stays for the type to be chosen.
+    <Fact>
+    Public Sub DrugTypeWithoutATypeIsKeptUntilSaved()
+        Dim drug, dtype As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            drug = Insert(cn, "INSERT INTO FDDrugHead (DrugName, CatID) VALUES (@p0, 0)", "Head " & Tag)
+            dtype = Insert(cn, "INSERT INTO DTypes (Type) VALUES ('Tablet')")
+        End Using
+        VeldaBex.glob.FD = 0
+        VeldaBex.glob.od = drug
+        Dim f As New VeldaBex.DrugType
+        f.Show()
+        f.DTname.Text = "Sub " & Tag
+        f.Dose.Text = "1"
+        f.method.Text = "Oral"
+        f.instruction.Text = "After food"
+        f.Desc.Text = "Pain"
+        Press(f.Button3)
+        Assert.Equal("Sub " & Tag, f.DTname.Text)
+        f.DT.SelectedValue = dtype
+        Press(f.Button3)
+        f.Dispose()
+        Dim t As New AdminPassControle.OPDDataSet.FDTDrugTypeDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.FDTDrugTypeTableAdapter().Fill(t)
+        Dim r As DataRow = t.Select("DrugName = 'Sub " & Tag & "'").Single()
+        Assert.Equal(drug, r("DrugID"))
+        Assert.Equal(dtype, r("DtypeID"))
+    End Sub
+
     ' An appointment is saved for the person chosen in the address book, with the chosen doctor.
     <Fact>
     Public Sub AppointmentIsSavedForTheChosenPerson()
