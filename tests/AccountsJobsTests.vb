@@ -120,4 +120,26 @@ Public Class AccountsJobsTests
         Assert.Equal(2, saved.GroupLevel)
         Assert.Equal(1, saved.NatureID)
     End Sub
+
+    ' A group that cannot be saved keeps what was typed, and is saved once put right.
+    <Fact>
+    Public Sub LedgerGroupNotSavedKeepsTheInput()
+        FormsOpenTests.SignIn()
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.LedgerGroup.Close()
+        VeldaBex.GlobAttributes.FrmStatus = 0
+        Dim dialog As VeldaBex.LedgerGroup = forms.LedgerGroup
+        dialog.Show()
+        Dim name As String = "Advances " & Now.Ticks
+        dialog.txtGroupName.Text = name & New String("x"c, 50)
+        dialog.cmbGroupUnder.SelectedValue = 6
+        Press(dialog.btnSave)
+        Assert.Equal(name & New String("x"c, 50), dialog.txtGroupName.Text)
+        dialog.txtGroupName.Text = name
+        Press(dialog.btnSave)
+        dialog.Close()
+        Dim groups As New VeldaBex.VeldaBexDataSet.LedgerGroupsDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.LedgerGroupsTableAdapter().Fill(groups)
+        Assert.Single(groups.Select("GroupName = '" & name & "'"))
+    End Sub
 End Class
