@@ -180,7 +180,7 @@ Partial Public Class Abook
                 Dim bimg As Image = PictureBox1.Image
                 Using mstream As New IO.MemoryStream
                     bimg.Save(mstream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    Dim bytes As Byte() = mstream.GetBuffer
+                    Dim bytes As Byte() = mstream.ToArray
                     row(27) = bytes
                 End Using
             End If
@@ -234,7 +234,7 @@ Partial Public Class Abook
                 Dim bimg As Image = PictureBox1.Image
                 Using mstream As New IO.MemoryStream
                     bimg.Save(mstream, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    Dim bytes As Byte() = mstream.GetBuffer
+                    Dim bytes As Byte() = mstream.ToArray
                     row(27) = bytes
                 End Using
             End If

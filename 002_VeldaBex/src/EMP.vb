@@ -199,7 +199,7 @@ Par2:
                 Dim imgage As Image = Me.PictureBox1.Image
                 Using ms As New System.IO.MemoryStream()
                     imgage.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    Dim buffer As Byte() = ms.GetBuffer()
+                    Dim buffer As Byte() = ms.ToArray()
                     R(22) = buffer
                     ms.Dispose()
                 End Using
@@ -270,7 +270,7 @@ Par2:
                 Dim imgage As Image = Me.PictureBox1.Image
                 Using ms As New System.IO.MemoryStream()
                     imgage.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    Dim buffer As Byte() = ms.GetBuffer()
+                    Dim buffer As Byte() = ms.ToArray()
                     dr(22) = buffer
                     ms.Dispose()
                 End Using

@@ -216,7 +216,7 @@ Public Class PatientEntry
                     ' Save to the memory stream
                     img.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
                     ' Put the memory stream into a byte array
-                    Dim imgData As Byte() = ms.GetBuffer()
+                    Dim imgData As Byte() = ms.ToArray()
                     Pr(27) = imgData
                     ms.Dispose()
                 End Using
@@ -306,7 +306,7 @@ Public Class PatientEntry
                     ' Save to the memory stream
                     img.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
                     ' Put the memory stream into a byte array
-                    Dim imgData As Byte() = ms.GetBuffer()
+                    Dim imgData As Byte() = ms.ToArray()
                     Pr(27) = imgData
                     ms.Dispose()
                 End Using
