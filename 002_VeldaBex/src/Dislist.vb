@@ -257,7 +257,7 @@ Public Class Dislist
             DS.Disview.DefaultView.RowFilter = Nothing
         Else
             Dim s As Long
-            s = CLng(ToolStripTextBox2.Text)
+            If Not Long.TryParse(ToolStripTextBox2.Text, s) Then Exit Sub
             DS.Disview.DefaultView.RowFilter = "DischargeID =" & s
         End If
     End Sub

@@ -81,7 +81,7 @@ Public Class MRNList
             ' An empty box clears the filter and shows every row.
             DS.MedicalRecord.DefaultView.RowFilter = Nothing
         Else
-            prent = CType(ToolStripTextBox2.Text, Long)
+            If Not Long.TryParse(ToolStripTextBox2.Text, prent) Then Exit Sub
             DS.MedicalRecord.DefaultView.RowFilter = "MNR =" & prent
         End If
     End Sub

@@ -144,7 +144,8 @@ Public Class PLforOPD
         Else
             ' Key filtering and MaxLength 10 limit the text to 9,999,999,999 at most, which fits a
             ' Long.
-            Dim id As Long = ToolStripTextBox2.Text
+            Dim id As Long
+            If Not Long.TryParse(ToolStripTextBox2.Text, id) Then Exit Sub
             DS.PatientDB.DefaultView.RowFilter = ("PatientID =" & id)
         End If
         
