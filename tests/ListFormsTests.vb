@@ -96,4 +96,56 @@ Public Class ListFormsTests
         f.Dispose()
         list.Close()
     End Sub
+
+    ' Delete in the address book removes the contact highlighted there, also when the highlight was
+    ' moved without a click (arrow keys), not the contact clicked before.
+    <Fact>
+    Public Sub AddressBookDeletesTheHighlightedContact()
+        FormsOpenTests.SignIn()
+        Dim clicked, highlighted As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            clicked = Insert(cn, "INSERT INTO Abook (Title, Aname) VALUES ('Mr', 'Clicked')")
+            highlighted = Insert(cn, "INSERT INTO Abook (Title, Aname) VALUES ('Mr', 'Highlighted')")
+        End Using
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.MDIParent1.OptionsToolStripMenuItem.PerformClick()
+        Dim list As VeldaBex.Abooklist = forms.Abooklist
+        ClickThenHighlight(list.DataGridView1, clicked, highlighted)
+        Press(AddressOf list.DeleteToolStripButton.PerformClick, True)
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Assert.Equal("Clicked", New SqlCommand("SELECT Aname FROM Abook WHERE AbookID IN (" & clicked & ", " & highlighted & ")", cn).ExecuteScalar())
+        End Using
+        list.Close()
+    End Sub
+
+    ' Admit in the visit list opens the bed screen on the visit highlighted there, also when the
+    ' highlight was moved without a click (a search), not on the visit clicked before.
+    <Fact>
+    Public Sub VisitListAdmitsTheHighlightedVisit()
+        FormsOpenTests.SignIn()
+        Dim clicked, highlighted As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', 'Two visits', @p0, 0)", Date.Today)
+            clicked = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, 0, @p1, '10:00', 0)", patient, Date.Today)
+            highlighted = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, 0, @p1, '11:00', 0)", patient, Date.Today)
+        End Using
+        Dim forms = VeldaBex.My.MyProject.Forms
+        Dim list As VeldaBex.OPDO = forms.OPDO
+        list.Show()
+        ClickThenHighlight(list.DataGridView1, clicked, highlighted)
+        Press(list.Button6)
+        Assert.Equal(CStr(highlighted), forms.bedstatus.OPDid.Text)
+        forms.bedstatus.Close()
+        list.Close()
+    End Sub
+
+    ''' <summary>Clicks the row of the first id, then makes the row of the second current without a click.</summary>
+    Private Shared Sub ClickThenHighlight(ByVal grid As DataGridView, ByVal clicked As Integer, ByVal highlighted As Integer)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = clicked).Cells(0)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = highlighted).Cells(0)
+    End Sub
 End Class
