@@ -106,6 +106,34 @@ Public Class RecordFormsTests
         Assert.Equal("Clerk", list.DS.PatientDB.Select("PName = 'Job " & Tag & "'").Single()("Job"))
     End Sub
 
+    ' A new doctor whose ledger cannot be saved (a web address too long for it) is not linked to the
+    ' ledger of the doctor saved before him; the form keeps him, and once corrected he is saved on his own.
+    <Fact>
+    Public Sub DoctorIsSavedOnHisOwnLedger()
+        FormsOpenTests.SignIn()
+        Dim list = VeldaBex.My.MyProject.Forms.Doctorlist
+        list.DocDBTableAdapter.Fill(list.DS.DocDB)
+        Dim G As New VeldaBex.glob
+        G.FD = 0
+        Dim f As New VeldaBex.DoctorsEntry
+        f.Show()
+        f.pname.Text = "Doc A " & Tag
+        f.phonep.Text = "1"
+        Press(f.Button3)
+        f.pname.Text = "Doc B " & Tag
+        f.phonep.Text = "2"
+        f.web.Text = New String("w"c, 101)
+        Press(f.Button3)
+        f.web.Text = "b.example"
+        Press(f.Button3)
+        f.Dispose()
+        list.DocDBTableAdapter.Fill(list.DS.DocDB)
+        Dim d As DataRow = list.DS.DocDB.Select("DocName = 'Doc B " & Tag & "'").Single()
+        Dim ledgers As New VeldaBex.VeldaBexDataSet.LedgersDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.LedgersTableAdapter().Fill(ledgers)
+        Assert.Equal("Doc B " & Tag, ledgers.FindByLedgerID(d("LedgerID"))?.LedgerName, ignoreCase:=True)
+    End Sub
+
     <Fact>
     Public Sub PatientIsAdmittedShiftedAndDischarged()
         Dim ds As New AdminPassControle.OPDDataSet
