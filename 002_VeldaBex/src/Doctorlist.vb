@@ -69,7 +69,9 @@ Public Class Doctorlist
         Else
             Dim MyDataImage() As Byte = R(4)
             Dim myStream As New MemoryStream(MyDataImage)
+            Dim oldImage As Image = MDIParent1.Mpic1.Image
             MDIParent1.Mpic1.Image = Image.FromStream(myStream)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
         End If
 
         MDIParent1.TreeView1.Nodes.Clear()
