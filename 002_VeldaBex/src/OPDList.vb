@@ -306,7 +306,7 @@ Public Class OPDList
     ''' G.FD is set before the dialog opens: 1 here, 0 for a new entry.
     ''' </summary>
     Private Sub Editentry()
-        If Pr.A = 0 Then
+        If Pr.E = 0 Then
             MsgBox("User Doesnot Allowed")
         Else
             G.FD = 1
@@ -314,7 +314,7 @@ Public Class OPDList
         End If
     End Sub
     Private Sub Newentry()
-        If Pr.E = 0 Then
+        If Pr.A = 0 Then
             MsgBox("User Doesnot Allowed")
         Else
 
