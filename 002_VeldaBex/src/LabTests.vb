@@ -167,15 +167,18 @@ Public Class LabTests
             ' update, and each particular row needs it before Sync sends them.
             InvLABTableAdapter.Update(DS.InvLAB)
             SED = R.Item(0)
+            RN = SED
             ' Every particular row on screen is tagged with the new entry key. Rows added in "Add"
             ' mode have no parent key until this point.
             For Each r1 In DS.Labparticulars
                 r1.Item(1) = SED
             Next
+            ' Sync runs only once the entry row was saved.
+            Sync()
+            Button3.Text = "Update"
+            Button7.Text = "Add_N"
         Catch ex As Exception
             MsgBox(ex.Message)
-        Finally
-            Sync()
         End Try
     End Sub
     Private Sub Editentry()
@@ -200,8 +203,8 @@ Public Class LabTests
     End Sub
 
     ''' <summary>
-    ''' Runs from a Finally block, so pending adds, edits and deletes in Labparticulars are sent
-    ''' even when the parent InvLAB save failed.
+    ''' Sends pending adds, edits and deletes in Labparticulars: after a new entry is saved, and from
+    ''' Editentry's Finally block, where the entry already has its key.
     ''' </summary>
     Private Sub Sync()
         Dim sFailureCount As Integer = 0
