@@ -39,9 +39,9 @@ Public Class LHistory
 
     Private Sub ToolStripTextBox1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBox1.KeyUp
         Dim USNAME As String = ToolStripTextBox1.Text
-        ' Doubling quotes keeps a name with an apostrophe a valid filter literal; the trailing %
-        ' makes a prefix match, so "an" finds "anna".
-        DataSet1.LHview.DefaultView.RowFilter = "UserName like '" & Replace(ToolStripTextBox1.Text, "'", "''") & "%'"
+        ' Doubling quotes and bracketing *, %, [ and ] keeps any typed name a valid filter literal;
+        ' the trailing % makes a prefix match, so "an" finds "anna".
+        DataSet1.LHview.DefaultView.RowFilter = "UserName like '" & System.Text.RegularExpressions.Regex.Replace(Replace(ToolStripTextBox1.Text, "'", "''"), "[\[\]*%]", "[$0]") & "%'"
     End Sub
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
