@@ -139,10 +139,10 @@ Public Class TitleDisplay
             deleter()
         Catch ex As Exception
             MsgBox("Record Is Used in another process ... !")
-            ' Refilling drops the pending deleted row, and the head filter is set again to match
-            ' the tree.
+            ' Refilling drops the pending deleted row, and the filter in use is set again.
+            Dim f As String = BindingSource2.Filter
             Me.FTdesignTableAdapter.Fill(Me.DS.FTdesign)
-            BindingSource2.Filter = "FHHeadID =" & RN
+            BindingSource2.Filter = f
         End Try
     End Sub
 
