@@ -116,6 +116,8 @@ Public Class SEExm
             Button7.Text = "Add_N"
 
         Catch ex As Exception
+            ' The unsaved visit row leaves the table, so the tree does not list it.
+            DS.SEHistoryDB.RejectChanges()
             MsgBox(ex.Message)
         End Try
 
