@@ -178,6 +178,8 @@ Public Class LabTests
             Button3.Text = "Update"
             Button7.Text = "Add_N"
         Catch ex As Exception
+            ' The unsaved entry row leaves the table, so the tree does not list it.
+            DS.InvLAB.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
