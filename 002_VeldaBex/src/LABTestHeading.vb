@@ -43,6 +43,7 @@ Public Class LABTestHeading
             labdisplay.DS.FHdesign.Rows.Add(ROW)
             labdisplay.FHdesignTableAdapter.Update(labdisplay.DS.FHdesign)
         Catch ex As Exception
+            labdisplay.DS.FHdesign.RejectChanges()
             MsgBox(ex.Message)
             Throw
         End Try
@@ -55,6 +56,7 @@ Public Class LABTestHeading
             ROW(2) = Detail.Text
             labdisplay.FHdesignTableAdapter.Update(labdisplay.DS.FHdesign)
         Catch ex As Exception
+            labdisplay.DS.FHdesign.RejectChanges()
             MsgBox(ex.Message)
             Throw
         End Try
