@@ -81,7 +81,7 @@ Public Class Labsubtest
     End Sub
 
     Private Sub Editentry()
-        Dim DR As DataRow
+        Dim DR As DataRow = Nothing
         Saved = False
         Try
             DR = LABTitleDisplay.DS.FTdesign.Rows.Find(G.od)
@@ -91,6 +91,7 @@ Public Class Labsubtest
             LABTitleDisplay.FTdesignTableAdapter.Update(LABTitleDisplay.DS.FTdesign)
             Saved = True
         Catch p As Exception
+            If DR IsNot Nothing Then DR.RejectChanges()
             MsgBox(p.Message)
         End Try
     End Sub
