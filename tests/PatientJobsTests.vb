@@ -49,6 +49,64 @@ Public Class PatientJobsTests
         f.Dispose()
     End Sub
 
+    ' A general examination updated on an older visit chosen in the tree stays on that visit's date.
+    <Fact>
+    Public Sub GeneralExaminationUpdateKeepsTheVisitDate()
+        Dim opd, ge As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES ('Dr Rao', 1, @p0, 0)", Date.Today)
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Address, City, Phonep, Entrydate, LedgerID) VALUES ('Mr', @p0, '', 'Pune', '1', @p1, 0)", "GE " & Tag, Date.Today)
+            opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, '10:00', 0)", patient, doc, Date.Today)
+            ge = Insert(cn, "INSERT INTO GExamDB (OPDID, VisitDate, Height, Weight, Build, Oedema, Lymphadenopathy, Nutritional, Pallar, Stigmata, Appearance, Blood, Tempreture, Pule, Respiration) VALUES (@p0, @p1, '170', '60', '', '', '', '', '', '', '', '', '', '', '')", opd, Date.Today.AddDays(-10))
+        End Using
+        VeldaBex.glob.od = opd
+        VeldaBex.Permission.E = 1
+        Dim f As New VeldaBex.GeneralExamination
+        f.Show()
+        f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes.Cast(Of TreeNode).Single(Function(n) n.Tag = ge)
+        f.GEWeight.Text = "62"
+        Press(f.Button3)
+        Dim t As New AdminPassControle.OPDDataSet.GExamDBDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.GExamDBTableAdapter().Fill(t, opd)
+        Assert.Equal({"62", Date.Today.AddDays(-10)}, {t.Select("GEID = " & ge).Single()("Weight"), t.Select("GEID = " & ge).Single()("VisitDate")})
+        f.Dispose()
+    End Sub
+
+    ' On a visit chosen in the tree, a particular edited from the grid and one added after it are both saved on that visit.
+    <Fact>
+    Public Sub SystemExaminationParticularAddedAfterAnEditStaysOnTheVisit()
+        Dim opd, head, visit As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim doc = Insert(cn, "INSERT INTO DocDB (DocName, Type, Entrydate, LedgerID) VALUES ('Dr Rao', 1, @p0, 0)", Date.Today)
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Address, City, Phonep, Entrydate, LedgerID) VALUES ('Mr', @p0, '', 'Pune', '1', @p1, 0)", "SE " & Tag, Date.Today)
+            opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, @p1, @p2, '10:00', 0)", patient, doc, Date.Today)
+            head = Insert(cn, "INSERT INTO FHdesign (HName, Description, TypeID) VALUES (@p0, '', 1)", "CVS " & Tag)
+            Insert(cn, "INSERT INTO FTdesign (FHHeadID, FTName, TDesc) VALUES (@p0, 'Pulse', 'Regular')", head)
+            visit = Insert(cn, "INSERT INTO SEHistoryDB (OPDID, Note, Edate) VALUES (@p0, 'Seen', @p1)", opd, Date.Today)
+            Insert(cn, "INSERT INTO SEParticular (SEHistoryDB, Heading, Title, Des) VALUES (@p0, @p1, 'Pulse', 'Fast')", visit, "CVS " & Tag)
+        End Using
+        VeldaBex.glob.od = opd
+        VeldaBex.Permission.E = 1
+        Dim f As New VeldaBex.SEExm
+        f.Show()
+        f.GEVisitHistory.SelectedNode = f.GEVisitHistory.Nodes.Cast(Of TreeNode).Single(Function(n) n.Tag = visit)
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(0)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {EventArgs.Empty})
+        f.PDesc.Text = "Regular"
+        Press(f.Button7)
+        f.PHeading.SelectedValue = head
+        f.Ptitle.SelectedIndex = 0
+        f.PDesc.Text = "Weak"
+        Press(f.Button7)
+        Press(f.Button3)
+        Dim p As New AdminPassControle.OPDDataSet.SEParticularDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.SEParticularTableAdapter().Fill(p, visit)
+        Assert.Equal({"Regular", "Weak"}, p.Select("", "SEParticularID").Select(Function(r) CStr(r("Des"))).ToArray())
+        f.Dispose()
+    End Sub
+
     ' Modify on a visit keeps its patient and medical record: the MRN box holds MRN numbers, not patient ids.
     <Fact>
     Public Sub OPDModifyKeepsTheVisitsRecord()
