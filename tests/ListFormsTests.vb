@@ -148,4 +148,24 @@ Public Class ListFormsTests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = highlighted).Cells(0)
     End Sub
+
+    ' Delete in the lab test list removes the row made current in the grid (as the arrow keys do), not the first one.
+    <Fact>
+    Public Sub LabListDeletesTheCurrentRow()
+        Dim first, second As Integer
+        Using cn As New Data.SqlClient.SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            first = Insert(cn, "INSERT INTO FHdesign (HName, Description, TypeID) VALUES ('Blood', '', 2)")
+            second = Insert(cn, "INSERT INTO FHdesign (HName, Description, TypeID) VALUES ('Urine', '', 2)")
+        End Using
+        VeldaBex.Permission.D = 1
+        Dim f As New VeldaBex.labdisplay
+        f.Show()
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = second).Cells(0)
+        Press(AddressOf f.DeleteToolStripButton.PerformClick, True)
+        Dim t As New AdminPassControle.OPDDataSet.FHdesignDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.FHdesignTableAdapter().Fill(t)
+        Assert.Equal({True, False}, {t.FindByFHHeadID(first) IsNot Nothing, t.FindByFHHeadID(second) IsNot Nothing})
+        f.Dispose()
+    End Sub
 End Class
