@@ -178,7 +178,7 @@ Public Class Abooklist
         Dim rawd As String = Me.ToolStripTextBox1.Text
         ' Quotes are doubled so a name with an apostrophe still parses; the trailing % makes this
         ' a prefix match. Setting this filter replaces any ID filter.
-        DS.Abook.DefaultView.RowFilter = "AName like '" & Me.ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        DS.Abook.DefaultView.RowFilter = "AName like '" & ClsFunctions.EscapeLike(Me.ToolStripTextBox1.Text) & "%'"
 
 
     End Sub

@@ -250,7 +250,7 @@ Public Class Admit
         ' filter, and [, ], * and % are bracketed so they match themselves. The trailing % makes it
         ' a prefix match. Each filter replaces the previous one, so name, ID and date searches
         ' never combine.
-        DS.Admitview.DefaultView.RowFilter = "PName like '" & Replace(System.Text.RegularExpressions.Regex.Replace(ToolStripTextBox1.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
+        DS.Admitview.DefaultView.RowFilter = "PName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged

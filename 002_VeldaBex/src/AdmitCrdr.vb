@@ -94,7 +94,7 @@ Public Class AdmitCrdr
         ss = ToolStripTextBox1.Text
         ' Doubling apostrophes keeps a name containing one from breaking the filter. Empty text
         ' gives "like '%'", which matches every row.
-        VeldaBexViewDataSet.AdmitCr_Dr.DefaultView.RowFilter = "PName like '" + ToolStripTextBox1.Text.Replace("'", "''") + "%'"
+        VeldaBexViewDataSet.AdmitCr_Dr.DefaultView.RowFilter = "PName like '" + ClsFunctions.EscapeLike(ToolStripTextBox1.Text) + "%'"
         Exit Sub
     End Sub
 

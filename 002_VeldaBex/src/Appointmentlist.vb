@@ -62,7 +62,7 @@ Public Class Appointmentlist
             Dim drow As DataRow = Me.DS.Docview.Rows(0)
             ' Quotes are doubled so the name stays valid in the filter expression. This filter
             ' replaces any search or date filter.
-            DS.AppointmentView.DefaultView.RowFilter = "DocName like '" & drow(2).ToString().Replace("'", "''") & "%'"
+            DS.AppointmentView.DefaultView.RowFilter = "DocName like '" & ClsFunctions.EscapeLike(drow(2).ToString()) & "%'"
             MDIParent1.L1.Text = drow(1) & ". " & drow(2)
             MDIParent1.L2.Text = drow(5)
 
@@ -200,7 +200,7 @@ Public Class Appointmentlist
     Private Sub ToolStripTextBox1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBox1.KeyUp
         ' Each key press replaces the whole RowFilter with a prefix match on the name, which drops
         ' any doctor or date filter.
-        DS.AppointmentView.DefaultView.RowFilter = ("AName like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'")
+        DS.AppointmentView.DefaultView.RowFilter = ("AName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'")
     End Sub
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged

@@ -12,4 +12,12 @@ Public Class ClsFunctions
             rv.ShowDialog()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Search text made literal inside a quoted LIKE pattern of a row filter: [, ], * and % are
+    ''' bracketed and a quote is doubled, so O'[1] becomes O''[[]1[]].
+    ''' </summary>
+    Public Shared Function EscapeLike(ByVal text As String) As String
+        Return System.Text.RegularExpressions.Regex.Replace(text, "[\[\]*%]", "[$0]").Replace("'", "''")
+    End Function
 End Class

@@ -225,7 +225,7 @@ Public Class Dislist
         ' Quotes are doubled so the name stays inside the filter literal. The filter matches names
         ' that start with the typed text. Only one RowFilter is active, so this replaces any ID or
         ' date filter.
-        DS.Disview.DefaultView.RowFilter = "PName like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        DS.Disview.DefaultView.RowFilter = "PName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
         ' Index 0, "(ALL)", restores DischargeID order. Indexes 1 and 2 sort by patient name.

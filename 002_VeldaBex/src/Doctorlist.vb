@@ -156,7 +156,7 @@ Public Class Doctorlist
         s = ToolStripTextBox1.Text
         ' Quotes are doubled so a name with an apostrophe stays a valid filter. The trailing %
         ' makes it a prefix match, so typing "Sa" keeps names starting with "Sa".
-        Me.DS.DocDB.DefaultView.RowFilter = "DocName like '" & Replace(s, "'", "''") & "%'"
+        Me.DS.DocDB.DefaultView.RowFilter = "DocName like '" & ClsFunctions.EscapeLike(s) & "%'"
 
     End Sub
 

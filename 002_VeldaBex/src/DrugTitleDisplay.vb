@@ -130,7 +130,7 @@ Public Class DrugTitleDisplay
     Private Sub ToolStripTextBox1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBox1.KeyUp
         ' Doubling the quotes keeps the typed text a literal in the filter. This filter replaces
         ' the DrugID one, so matches come from every head.
-        Me.BindingSource2.Filter = "DrugName like '" & Me.ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        Me.BindingSource2.Filter = "DrugName like '" & ClsFunctions.EscapeLike(Me.ToolStripTextBox1.Text) & "%'"
         DataGridView1.DataSource = BindingSource2
         a = DataGridView1.Rows.Count
         asetup()

@@ -167,7 +167,7 @@ Public Class Employeelist
         ' Quotes are doubled for the filter literal, so O'Brien becomes EName like 'O''Brien%'.
         ' The search matches names by prefix.
         DS.EmployeeDB.DefaultView.RowFilter = "EName like '" & _
-                           Replace(ToolStripTextBox1.Text, "'", "''") & "%'"
+                           ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged

@@ -123,7 +123,7 @@ Public Class LABTitleDisplay
     End Sub
 
     Private Sub ToolStripTextBox1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBox1.KeyUp
-        BindingSource2.Filter = "FTName like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        BindingSource2.Filter = "FTName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
         DataGridView1.DataSource = BindingSource2
     End Sub
 

@@ -41,7 +41,7 @@ Public Class LHistory
         Dim USNAME As String = ToolStripTextBox1.Text
         ' Doubling quotes and bracketing *, %, [ and ] keeps any typed name a valid filter literal;
         ' the trailing % makes a prefix match, so "an" finds "anna".
-        DataSet1.LHview.DefaultView.RowFilter = "UserName like '" & System.Text.RegularExpressions.Regex.Replace(Replace(ToolStripTextBox1.Text, "'", "''"), "[\[\]*%]", "[$0]") & "%'"
+        DataSet1.LHview.DefaultView.RowFilter = "UserName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged

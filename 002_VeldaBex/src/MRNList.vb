@@ -49,7 +49,7 @@ Public Class MRNList
         st = ToolStripTextBox1.Text
         ' Prefix match on patient name. Quotes are doubled so a name containing an apostrophe
         ' stays a valid filter expression.
-        DS.MedicalRecord.DefaultView.RowFilter = "PName like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        DS.MedicalRecord.DefaultView.RowFilter = "PName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged

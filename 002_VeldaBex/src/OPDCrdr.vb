@@ -83,7 +83,7 @@ Public Class OPDCrdr
         Dim s As String = ToolStripTextBox1.Text
         ' Quotes are doubled so a name with an apostrophe does not break the filter expression.
         ' The match is by prefix, and this replaces any ID filter.
-        VeldaBexViewDataSet.OPD_Cr_Dr.DefaultView.RowFilter = "PName like '" & Replace(ToolStripTextBox1.Text, "'", "''") & "%'"
+        VeldaBexViewDataSet.OPD_Cr_Dr.DefaultView.RowFilter = "PName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged

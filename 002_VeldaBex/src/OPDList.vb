@@ -206,7 +206,7 @@ Public Class OPDList
         T1Main = ToolStripTextBox1.Text
         ' Quotes are doubled so a name with an apostrophe does not break the filter. It matches
         ' names that begin with the typed text, and it replaces any ID or date filter.
-        DS.OPDDis.DefaultView.RowFilter = "PName like '" & Replace(ToolStripTextBox1.Text, "'", "''") & "%'"
+        DS.OPDDis.DefaultView.RowFilter = "PName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
 
     End Sub
 

@@ -141,7 +141,7 @@ Public Class OPDO
     Private Sub ToolStripTextBox1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBox1.KeyUp
         ' Doubling quotes keeps names with apostrophes valid in the filter. The match is by name
         ' prefix.
-        DS.OPDDis.DefaultView.RowFilter = "PName like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        DS.OPDDis.DefaultView.RowFilter = "PName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click

@@ -70,7 +70,7 @@ Public Class OPDOCer
     Private Sub ToolStripTextBox1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBox1.KeyUp
         ' Apostrophes are doubled so a name such as O'Neil stays a valid filter literal; the
         ' trailing % makes this a prefix match on PName.
-        DS.OPDDis.DefaultView.RowFilter = "PName like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        DS.OPDDis.DefaultView.RowFilter = "PName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
         If ToolStripComboBox1.SelectedIndex = 0 Then

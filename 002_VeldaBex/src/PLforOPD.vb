@@ -110,7 +110,7 @@ Public Class PLforOPD
         Dim search As String = ToolStripTextBox1.Text
         ' Quotes are doubled so a name with an apostrophe still forms a valid filter. This
         ' replaces any ID filter, since both searches share one RowFilter.
-        DS.PatientDB.DefaultView.RowFilter = ("PName like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'")
+        DS.PatientDB.DefaultView.RowFilter = ("PName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'")
 
     End Sub
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged

@@ -170,22 +170,8 @@ Public Class Patientslist
         Dim findstring As String = ToolStripTextBox1.Text
         ' Doubling quotes keeps a name such as O'Neil from breaking the filter expression. This
         ' filter replaces any enrollment-number filter, since both use the same RowFilter.
-        DS.PatientDB.DefaultView.RowFilter = "PName like '" & EscapeLike(ToolStripTextBox1.Text) & "%'"
+        DS.PatientDB.DefaultView.RowFilter = "PName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
-
-    Private Function EscapeLike(ByVal s As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In s
-            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
-                sb.Append("[").Append(c).Append("]")
-            ElseIf c = "'"c Then
-                sb.Append("''")
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
         If ToolStripComboBox1.SelectedIndex = 0 Then 'ALL Selected in combo box

@@ -149,7 +149,7 @@ Public Class TitleDisplay
     Private Sub ToolStripTextBox1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBox1.KeyUp
         ' This replaces the head filter, so a search runs across all heads. Quotes are doubled and
         ' *, %, [ and ] bracketed, so typed text cannot break the filter expression.
-        BindingSource2.Filter = "FTName like '" & System.Text.RegularExpressions.Regex.Replace(ToolStripTextBox1.Text.Replace("'", "''"), "[\[\]*%]", "[$0]") & "%'"
+        BindingSource2.Filter = "FTName like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
         DataGridView1.DataSource = BindingSource2
     End Sub
 

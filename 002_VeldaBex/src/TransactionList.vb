@@ -145,7 +145,7 @@ Public Class TransactionList
         ' Doubled quotes keep the text valid in the filter, and the trailing % makes it a prefix
         ' match. For example, "12" gives "DocNo like '12%'". Setting the filter replaces any
         ' voucher-type filter.
-        BndSrcTransaction.Filter = "DocNo like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        BndSrcTransaction.Filter = "DocNo like '" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
     End Sub
     Private Sub ToolStripTextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ToolStripTextBox1.KeyPress
         e.Handled = False

@@ -73,21 +73,9 @@ Public Class labdisplay
         ' The designer filter "TypeID=2" is restated here because assigning Filter replaces it.
         ' Doubling quotes keeps a typed apostrophe from ending the literal: O'Br becomes 'O''Br%',
         ' a prefix match.
-        BindingSource1.Filter = "TypeID=2 AND HName like '" + EscapeLikeText(ToolStripTextBox1.Text).Replace("'", "''") + "%'"
+        BindingSource1.Filter = "TypeID=2 AND HName like '" + ClsFunctions.EscapeLike(ToolStripTextBox1.Text) + "%'"
         DataGridView1.DataSource = BindingSource1
     End Sub
-
-    Private Function EscapeLikeText(ByVal s As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In s
-            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
-                sb.Append("[").Append(c).Append("]")
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
         ' "(ALL)" sorts by Test ID. The other two entries sort by name.

@@ -91,24 +91,10 @@ Public Class wardmanage
 
         ' Single quotes are doubled so a typed quote cannot end the filter string early; the match
         ' is a prefix match on Type.
-        Me.BindingSource1.Filter = "Type like '" & EscapeLike(Me.ToolStripTextBox1.Text) & "%'"
+        Me.BindingSource1.Filter = "Type like '" & ClsFunctions.EscapeLike(Me.ToolStripTextBox1.Text) & "%'"
         DataGridView1.DataSource = Me.BindingSource1
 
     End Sub
-
-    Private Function EscapeLike(ByVal s As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In s
-            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
-                sb.Append("[").Append(c).Append("]")
-            ElseIf c = "'"c Then
-                sb.Append("''")
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub ToolStripComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.SelectedIndexChanged
 

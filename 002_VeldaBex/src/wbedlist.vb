@@ -138,7 +138,7 @@ Public Class wbedlist
     Private Sub ToolStripTextBox1_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextBox1.KeyUp
         ' Quotes are doubled, so typing O'N gives "BedName like 'O''N%'", a prefix match within
         ' the last chosen ward; [, ], * and % are bracketed so they match themselves.
-        BindingSource2.Filter = "WardID= '" & RN & "' AND " & "BedName like " & "'" & System.Text.RegularExpressions.Regex.Replace(ToolStripTextBox1.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
+        BindingSource2.Filter = "WardID= '" & RN & "' AND " & "BedName like " & "'" & ClsFunctions.EscapeLike(ToolStripTextBox1.Text) & "%'"
         DataGridView1.DataSource = BindingSource2
     End Sub
 
