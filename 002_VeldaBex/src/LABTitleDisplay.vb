@@ -76,6 +76,8 @@ Public Class LABTitleDisplay
         End If
         Dim flag = MsgBox("Delete Record, YES, continue!!", vbYesNo + vbCritical + vbDefaultButton2, "")
         If flag = vbYes Then
+            rind = DataGridView1.CurrentRow.Index
+            currentId = DataGridView1.Item(0, rind).Value
             Dim XX As DataRow = DS.FTdesign.Rows.Find(currentId)
             XX.Delete()
             Me.FTdesignTableAdapter.Update(Me.DS.FTdesign)
