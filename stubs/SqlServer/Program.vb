@@ -3,7 +3,7 @@
 ' another database (the licence server's) is refused.
 ' Command line: SqlServer [port] [scriptPath] [dbFilePath]
 '   port        TCP port on 127.0.0.1 (1433)
-'   scriptPath  T-SQL script that builds the database when the file is absent (002_VeldaBex/src/Data/OPD.sql)
+'   scriptPath  T-SQL script that builds the database when the file is absent (VeldaBex/src/Data/OPD.sql)
 '   dbFilePath  the SQLite file (opd.sqlite in the temporary folder)
 Imports System.IO
 Imports System.Net
@@ -18,7 +18,7 @@ Module Program
     Function Main(args As String()) As Integer
         Encoding.RegisterProvider(CodePagesEncodingProvider.Instance)
         Dim port = If(args.Length > 0, Integer.Parse(args(0)), 1433)
-        Dim script = If(args.Length > 1, args(1), Path.Combine("002_VeldaBex", "src", "Data", "OPD.sql"))
+        Dim script = If(args.Length > 1, args(1), Path.Combine("VeldaBex", "src", "Data", "OPD.sql"))
         DbPath = Path.GetFullPath(If(args.Length > 2, args(2), Path.Combine(Path.GetTempPath(), "opd.sqlite")))
         If Not File.Exists(DbPath) Then
             Try
