@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Stand-in for the capture device behind the webcam dialog. A camera is a device that can't be
 ''' had here, so this class hands back a blank black frame of the size it was opened at. It is
-''' compiled into 002 (VeldaBex.vbproj links this file).
+''' compiled into VeldaBex (VeldaBex.vbproj links this file).
 ''' </summary>
 Public Class Camera
     Private ReadOnly FrameSize As System.Drawing.Size
