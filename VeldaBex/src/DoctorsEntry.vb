@@ -17,17 +17,17 @@ Public Class DoctorsEntry
             ' Rows.Find needs a primary key on Ledgers. The table must be filled on Load first, or
             ' no row is found.
             Dim r As DataRow = Me.VeldaBexDataSet.Ledgers.Rows.Find(LID)
-            r(4) = pname.Text.ToString 'Naming
-            r(6) = Addinfo.Text.ToString  'Remarks
-            r(7) = pname.Text.ToString  'Card Holder
-            r(8) = Address.Text.ToString 'Address
-            r(9) = City.Text.ToString ' City
-            r(10) = State.Text.ToString ' State
-            r(11) = Zip.Text.ToString ' Zip 
-            r(12) = phonep.Text.ToString 'Phone
-            r(13) = phonea.Text.ToString 'AlterPhone
-            r(15) = web.Text.ToString
-            r(16) = Email.Text.ToString
+            r(4) = pname.Text 'Naming
+            r(6) = Addinfo.Text  'Remarks
+            r(7) = pname.Text  'Card Holder
+            r(8) = Address.Text 'Address
+            r(9) = City.Text ' City
+            r(10) = State.Text ' State
+            r(11) = Zip.Text ' Zip 
+            r(12) = phonep.Text 'Phone
+            r(13) = phonea.Text 'AlterPhone
+            r(15) = web.Text
+            r(16) = Email.Text
             r(24) = "N"
             LedgersTableAdapter.Update(Me.VeldaBexDataSet.Ledgers)
         Catch ex As Exception
@@ -38,32 +38,32 @@ Public Class DoctorsEntry
         ' reverse.
         Try
             Dim rd As DataRow = Doctorlist.DS.DocDB.Rows.Find(G.od)
-            rd(1) = pname.Text.ToString  'Doc Name
+            rd(1) = pname.Text  'Doc Name
             rd(2) = BOD.Value            'Date of Birth
-            rd(3) = sex.Text.ToString  'Sex
-            rd(4) = Title.Text.ToString  'Title
-            rd(5) = Address.Text.ToString
-            rd(6) = City.Text.ToString
-            rd(7) = State.Text.ToString
-            rd(8) = Zip.Text.ToString
-            rd(9) = Country.Text.ToString
-            rd(10) = phonep.Text.ToString
-            rd(11) = phonea.Text.ToString
-            rd(12) = web.Text.ToString
-            rd(13) = Email.Text.ToString
+            rd(3) = sex.Text  'Sex
+            rd(4) = Title.Text  'Title
+            rd(5) = Address.Text
+            rd(6) = City.Text
+            rd(7) = State.Text
+            rd(8) = Zip.Text
+            rd(9) = Country.Text
+            rd(10) = phonep.Text
+            rd(11) = phonea.Text
+            rd(12) = web.Text
+            rd(13) = Email.Text
             rd(14) = DocType.SelectedIndex
-            rd(15) = Job.Text.ToString
-            rd(16) = Company.Text.ToString
-            rd(17) = Waddress.Text.ToString
-            rd(18) = Wcity.Text.ToString
-            rd(19) = Wstate.Text.ToString
-            rd(20) = Wzip.Text.ToString
-            rd(21) = Wcountry.Text.ToString
-            rd(22) = Wphonep.Text.ToString
-            rd(23) = Wphonea.Text.ToString
-            rd(24) = Wweb.Text.ToString
-            rd(25) = Wemail.Text.ToString
-            rd(26) = Addinfo.Text.ToString
+            rd(15) = Job.Text
+            rd(16) = Company.Text
+            rd(17) = Waddress.Text
+            rd(18) = Wcity.Text
+            rd(19) = Wstate.Text
+            rd(20) = Wzip.Text
+            rd(21) = Wcountry.Text
+            rd(22) = Wphonep.Text
+            rd(23) = Wphonea.Text
+            rd(24) = Wweb.Text
+            rd(25) = Wemail.Text
+            rd(26) = Addinfo.Text
             ' An empty picture leaves rd(27) untouched, so clearing the photo does not remove the
             ' stored one.
             If PictureBox1.Image Is Nothing Then
@@ -92,18 +92,18 @@ Public Class DoctorsEntry
             r(1) = txtDocNo.Text  'Ledger Code   
             r(2) = Now            'Origination Date
             r(3) = LedType          'Type 
-            r(4) = pname.Text.ToString      'Naming
+            r(4) = pname.Text      'Naming
             r(5) = 25         'Grouping 
-            r(6) = Addinfo.Text.ToString   'Remarks
-            r(7) = pname.Text.ToString       'Card Holder
-            r(8) = Address.Text.ToString    'Address
-            r(9) = City.Text.ToString     ' City
-            r(10) = State.Text.ToString   ' State
-            r(11) = Zip.Text.ToString      ' Zip 
-            r(12) = phonep.Text.ToString    'Phone
-            r(13) = phonea.Text.ToString    'AlterPhone
-            r(15) = web.Text.ToString
-            r(16) = Email.Text.ToString
+            r(6) = Addinfo.Text   'Remarks
+            r(7) = pname.Text       'Card Holder
+            r(8) = Address.Text    'Address
+            r(9) = City.Text     ' City
+            r(10) = State.Text   ' State
+            r(11) = Zip.Text      ' Zip 
+            r(12) = phonep.Text    'Phone
+            r(13) = phonea.Text    'AlterPhone
+            r(15) = web.Text
+            r(16) = Email.Text
             r(24) = "N"
             Me.VeldaBexDataSet.Ledgers.Rows.Add(r)
             LedgersTableAdapter.Update(Me.VeldaBexDataSet.Ledgers)
@@ -122,32 +122,32 @@ Public Class DoctorsEntry
         ' Adding New Doctor
         Try
             Dim rd As DataRow = Doctorlist.DS.DocDB.NewRow()
-            rd(1) = pname.Text.ToString      'Doc Name
+            rd(1) = pname.Text      'Doc Name
             rd(2) = BOD.Value   'Date of Birth
-            rd(3) = sex.Text.ToString     'Sex
-            rd(4) = Title.Text.ToString 'Title
-            rd(5) = Address.Text.ToString
-            rd(6) = City.Text.ToString
-            rd(7) = State.Text.ToString
-            rd(8) = Zip.Text.ToString
-            rd(9) = Country.Text.ToString
-            rd(10) = phonep.Text.ToString
-            rd(11) = phonea.Text.ToString
-            rd(12) = web.Text.ToString
-            rd(13) = Email.Text.ToString
+            rd(3) = sex.Text     'Sex
+            rd(4) = Title.Text 'Title
+            rd(5) = Address.Text
+            rd(6) = City.Text
+            rd(7) = State.Text
+            rd(8) = Zip.Text
+            rd(9) = Country.Text
+            rd(10) = phonep.Text
+            rd(11) = phonea.Text
+            rd(12) = web.Text
+            rd(13) = Email.Text
             rd(14) = DocType.SelectedIndex
-            rd(15) = Job.Text.ToString
-            rd(16) = Company.Text.ToString
-            rd(17) = Waddress.Text.ToString
-            rd(18) = Wcity.Text.ToString
-            rd(19) = Wstate.Text.ToString
-            rd(20) = Wzip.Text.ToString
-            rd(21) = Wcountry.Text.ToString
-            rd(22) = Wphonep.Text.ToString
-            rd(23) = Wphonea.Text.ToString
-            rd(24) = Wweb.Text.ToString
-            rd(25) = Wemail.Text.ToString
-            rd(26) = Addinfo.Text.ToString
+            rd(15) = Job.Text
+            rd(16) = Company.Text
+            rd(17) = Waddress.Text
+            rd(18) = Wcity.Text
+            rd(19) = Wstate.Text
+            rd(20) = Wzip.Text
+            rd(21) = Wcountry.Text
+            rd(22) = Wphonep.Text
+            rd(23) = Wphonea.Text
+            rd(24) = Wweb.Text
+            rd(25) = Wemail.Text
+            rd(26) = Addinfo.Text
             If PictureBox1.Image Is Nothing Then
             Else
 

@@ -145,18 +145,18 @@ Par1:
             R(1) = txtDocNo.Text
             R(2) = Now
             R(3) = LedType
-            R(4) = pname.Text.ToString
+            R(4) = pname.Text
             R(5) = 25
-            R(6) = Note.Text.ToString
-            R(7) = pname.Text.ToString
-            R(8) = Address.Text.ToString
-            R(9) = City.Text.ToString
-            R(10) = State.Text.ToString
-            R(11) = Zip.Text.ToString
-            R(12) = phonep.Text.ToString
-            R(13) = phonea.Text.ToString
-            R(15) = web.Text.ToString
-            R(16) = Email.Text.ToString
+            R(6) = Note.Text
+            R(7) = pname.Text
+            R(8) = Address.Text
+            R(9) = City.Text
+            R(10) = State.Text
+            R(11) = Zip.Text
+            R(12) = phonep.Text
+            R(13) = phonea.Text
+            R(15) = web.Text
+            R(16) = Email.Text
             R(24) = "N"
             VeldaBexDataSet.Ledgers.Rows.Add(R)
             LedgersTableAdapter.Update(VeldaBexDataSet.Ledgers)
@@ -174,27 +174,27 @@ Par2:
         Try
             Dim R As DataRow
             R = Employeelist.DS.EmployeeDB.NewRow
-            R(1) = pname.Text.ToString
+            R(1) = pname.Text
             R(2) = BOD.Value.Date
-            R(3) = sex.Text.ToString
-            R(4) = Title.Text.ToString
-            R(5) = Address.Text.ToString
-            R(6) = City.Text.ToString
-            R(7) = State.Text.ToString
-            R(8) = Zip.Text.ToString
-            R(9) = Country.Text.ToString
-            R(10) = phonep.Text.ToString
-            R(11) = phonea.Text.ToString
-            R(12) = web.Text.ToString
-            R(13) = Email.Text.ToString
-            R(14) = Department.Text.ToString
-            R(15) = Jobtitle.Text.ToString
-            R(16) = Education.Text.ToString
+            R(3) = sex.Text
+            R(4) = Title.Text
+            R(5) = Address.Text
+            R(6) = City.Text
+            R(7) = State.Text
+            R(8) = Zip.Text
+            R(9) = Country.Text
+            R(10) = phonep.Text
+            R(11) = phonea.Text
+            R(12) = web.Text
+            R(13) = Email.Text
+            R(14) = Department.Text
+            R(15) = Jobtitle.Text
+            R(16) = Education.Text
             R(17) = HDate.Value
-            R(18) = Salary.Text.ToString
-            R(19) = OT.Text.ToString
-            R(20) = HW.Text.ToString
-            R(21) = Note.Text.ToString
+            R(18) = Salary.Text
+            R(19) = OT.Text
+            R(20) = HW.Text
+            R(21) = Note.Text
             If PictureBox1.Image IsNot Nothing Then
                 Dim imgage As Image = Me.PictureBox1.Image
                 Using ms As New System.IO.MemoryStream()
@@ -223,17 +223,17 @@ par1:
         Try
             Dim dr As DataRow
             dr = VeldaBexDataSet.Ledgers.Rows.Find(LID)
-            dr(4) = pname.Text.ToString
-            dr(6) = Note.Text.ToString
-            dr(7) = pname.Text.ToString
-            dr(8) = Address.Text.ToString
-            dr(9) = City.Text.ToString
-            dr(10) = State.Text.ToString
-            dr(11) = Zip.Text.ToString
-            dr(12) = phonep.Text.ToString
-            dr(13) = phonea.Text.ToString
-            dr(15) = web.Text.ToString
-            dr(16) = Email.Text.ToString
+            dr(4) = pname.Text
+            dr(6) = Note.Text
+            dr(7) = pname.Text
+            dr(8) = Address.Text
+            dr(9) = City.Text
+            dr(10) = State.Text
+            dr(11) = Zip.Text
+            dr(12) = phonep.Text
+            dr(13) = phonea.Text
+            dr(15) = web.Text
+            dr(16) = Email.Text
             dr(24) = "N"
             LedgersTableAdapter.Update(VeldaBexDataSet.Ledgers)
 
@@ -244,27 +244,27 @@ Par2:
         Try
             Dim dr As DataRow
             dr = Employeelist.DS.EmployeeDB.Rows.Find(G.od)
-            dr(1) = pname.Text.ToString
+            dr(1) = pname.Text
             dr(2) = BOD.Value.Date
-            dr(3) = sex.Text.ToString
-            dr(4) = Title.Text.ToString
-            dr(5) = Address.Text.ToString
-            dr(6) = City.Text.ToString
-            dr(7) = State.Text.ToString
-            dr(8) = Zip.Text.ToString
-            dr(9) = Country.Text.ToString
-            dr(10) = phonep.Text.ToString
-            dr(11) = phonea.Text.ToString
-            dr(12) = web.Text.ToString
-            dr(13) = Email.Text.ToString
-            dr(14) = Department.Text.ToString
-            dr(15) = Jobtitle.Text.ToString
-            dr(16) = Education.Text.ToString
+            dr(3) = sex.Text
+            dr(4) = Title.Text
+            dr(5) = Address.Text
+            dr(6) = City.Text
+            dr(7) = State.Text
+            dr(8) = Zip.Text
+            dr(9) = Country.Text
+            dr(10) = phonep.Text
+            dr(11) = phonea.Text
+            dr(12) = web.Text
+            dr(13) = Email.Text
+            dr(14) = Department.Text
+            dr(15) = Jobtitle.Text
+            dr(16) = Education.Text
             dr(17) = HDate.Value
-            dr(18) = Salary.Text.ToString
-            dr(19) = OT.Text.ToString
-            dr(20) = HW.Text.ToString
-            dr(21) = Note.Text.ToString
+            dr(18) = Salary.Text
+            dr(19) = OT.Text
+            dr(20) = HW.Text
+            dr(21) = Note.Text
             ' When there is no picture, the stored photo is left as it was.
             If PictureBox1.Image IsNot Nothing Then
                 Dim imgage As Image = Me.PictureBox1.Image

@@ -145,21 +145,21 @@ Public Class PatientEntry
             UDbr(2) = Now
             UDbr(3) = LedType
 
-            UDbr(4) = pname.Text.ToString
+            UDbr(4) = pname.Text
             UDbr(5) = 26
 
 
-            UDbr(6) = Addinfo.Text.ToString
-            UDbr(7) = pname.Text.ToString
-            UDbr(8) = Address.Text.ToString
-            UDbr(9) = City.Text.ToString
-            UDbr(10) = State.Text.ToString
-            UDbr(11) = Zip.Text.ToString
-            UDbr(12) = phonep.Text.ToString
-            UDbr(13) = phonea.Text.ToString
+            UDbr(6) = Addinfo.Text
+            UDbr(7) = pname.Text
+            UDbr(8) = Address.Text
+            UDbr(9) = City.Text
+            UDbr(10) = State.Text
+            UDbr(11) = Zip.Text
+            UDbr(12) = phonep.Text
+            UDbr(13) = phonea.Text
 
-            UDbr(15) = web.Text.ToString
-            UDbr(16) = Email.Text.ToString
+            UDbr(15) = web.Text
+            UDbr(16) = Email.Text
             UDbr(24) = "N"
 
             Me.VeldaBexDataSet.Ledgers.Rows.Add(UDbr)
@@ -181,34 +181,34 @@ Public Class PatientEntry
         Try
             If Not Saved Then Exit Try
             Dim Pr As DataRow = VeldaBex.Patientslist.DS.PatientDB.NewRow
-            Pr(1) = pname.Text.ToString
+            Pr(1) = pname.Text
             Pr(2) = BOD.Value
-            Pr(3) = sex.Text.ToString
-            Pr(4) = Title.Text.ToString
-            Pr(5) = Address.Text.ToString
-            Pr(6) = City.Text.ToString
-            Pr(7) = State.Text.ToString
-            Pr(8) = Zip.Text.ToString
-            Pr(9) = Country.Text.ToString
-            Pr(10) = phonep.Text.ToString
-            Pr(11) = phonea.Text.ToString
-            Pr(12) = web.Text.ToString
-            Pr(13) = Email.Text.ToString
+            Pr(3) = sex.Text
+            Pr(4) = Title.Text
+            Pr(5) = Address.Text
+            Pr(6) = City.Text
+            Pr(7) = State.Text
+            Pr(8) = Zip.Text
+            Pr(9) = Country.Text
+            Pr(10) = phonep.Text
+            Pr(11) = phonea.Text
+            Pr(12) = web.Text
+            Pr(13) = Email.Text
 
 
-            Pr(14) = Department.Text.ToString
-            Pr(15) = Job.Text.ToString
-            Pr(16) = Company.Text.ToString
-            Pr(17) = Waddress.Text.ToString
-            Pr(18) = Wcity.Text.ToString
-            Pr(19) = Wstate.Text.ToString
-            Pr(20) = Wzip.Text.ToString
-            Pr(21) = Wcountry.Text.ToString
-            Pr(22) = Wphonep.Text.ToString
-            Pr(23) = Wphonea.Text.ToString
-            Pr(24) = Wweb.Text.ToString
-            Pr(25) = Wemail.Text.ToString
-            Pr(26) = Addinfo.Text.ToString
+            Pr(14) = Department.Text
+            Pr(15) = Job.Text
+            Pr(16) = Company.Text
+            Pr(17) = Waddress.Text
+            Pr(18) = Wcity.Text
+            Pr(19) = Wstate.Text
+            Pr(20) = Wzip.Text
+            Pr(21) = Wcountry.Text
+            Pr(22) = Wphonep.Text
+            Pr(23) = Wphonea.Text
+            Pr(24) = Wweb.Text
+            Pr(25) = Wemail.Text
+            Pr(26) = Addinfo.Text
             ' The photo is stored as JPEG bytes, and with no picture column 27 stays null.
             If (PictureBox1.Image Is Nothing = False) Then
                 Dim img As Image = PictureBox1.Image
@@ -251,18 +251,18 @@ Public Class PatientEntry
 
             Dim UDbr As DataRow = Me.VeldaBexDataSet.Ledgers.Rows.Find(LID)
 
-            UDbr(4) = pname.Text.ToString
-            UDbr(6) = Addinfo.Text.ToString
-            UDbr(7) = pname.Text.ToString
-            UDbr(8) = Address.Text.ToString
-            UDbr(9) = City.Text.ToString
-            UDbr(10) = State.Text.ToString
-            UDbr(11) = Zip.Text.ToString
-            UDbr(12) = phonep.Text.ToString
-            UDbr(13) = phonea.Text.ToString
+            UDbr(4) = pname.Text
+            UDbr(6) = Addinfo.Text
+            UDbr(7) = pname.Text
+            UDbr(8) = Address.Text
+            UDbr(9) = City.Text
+            UDbr(10) = State.Text
+            UDbr(11) = Zip.Text
+            UDbr(12) = phonep.Text
+            UDbr(13) = phonea.Text
 
-            UDbr(15) = web.Text.ToString
-            UDbr(16) = Email.Text.ToString
+            UDbr(15) = web.Text
+            UDbr(16) = Email.Text
             UDbr(24) = "N"
             LedgersTableAdapter.Update(Me.VeldaBexDataSet.Ledgers)
 
@@ -272,34 +272,34 @@ Public Class PatientEntry
 
         Try
             Dim Pr As DataRow = VeldaBex.Patientslist.DS.PatientDB.Rows.Find(G.od)
-            Pr(1) = pname.Text.ToString
+            Pr(1) = pname.Text
             Pr(2) = BOD.Value
-            Pr(3) = sex.Text.ToString
-            Pr(4) = Title.Text.ToString
-            Pr(5) = Address.Text.ToString
-            Pr(6) = City.Text.ToString
-            Pr(7) = State.Text.ToString
-            Pr(8) = Zip.Text.ToString
-            Pr(9) = Country.Text.ToString
-            Pr(10) = phonep.Text.ToString
-            Pr(11) = phonea.Text.ToString
-            Pr(12) = web.Text.ToString
-            Pr(13) = Email.Text.ToString
+            Pr(3) = sex.Text
+            Pr(4) = Title.Text
+            Pr(5) = Address.Text
+            Pr(6) = City.Text
+            Pr(7) = State.Text
+            Pr(8) = Zip.Text
+            Pr(9) = Country.Text
+            Pr(10) = phonep.Text
+            Pr(11) = phonea.Text
+            Pr(12) = web.Text
+            Pr(13) = Email.Text
 
 
-            Pr(14) = Department.Text.ToString
-            Pr(15) = Job.Text.ToString
-            Pr(16) = Company.Text.ToString
-            Pr(17) = Waddress.Text.ToString
-            Pr(18) = Wcity.Text.ToString
-            Pr(19) = Wstate.Text.ToString
-            Pr(20) = Wzip.Text.ToString
-            Pr(21) = Wcountry.Text.ToString
-            Pr(22) = Wphonep.Text.ToString
-            Pr(23) = Wphonea.Text.ToString
-            Pr(24) = Wweb.Text.ToString
-            Pr(25) = Wemail.Text.ToString
-            Pr(26) = Addinfo.Text.ToString
+            Pr(14) = Department.Text
+            Pr(15) = Job.Text
+            Pr(16) = Company.Text
+            Pr(17) = Waddress.Text
+            Pr(18) = Wcity.Text
+            Pr(19) = Wstate.Text
+            Pr(20) = Wzip.Text
+            Pr(21) = Wcountry.Text
+            Pr(22) = Wphonep.Text
+            Pr(23) = Wphonea.Text
+            Pr(24) = Wweb.Text
+            Pr(25) = Wemail.Text
+            Pr(26) = Addinfo.Text
             If (PictureBox1.Image Is Nothing = False) Then
                 Dim img As Image = PictureBox1.Image
                 Using ms As New MemoryStream

@@ -53,8 +53,8 @@ Public NotInheritable Class ZLogin
         If Button3.Text = "Update" Then
             Dim D As DataRow
             D = Me.DataSet1.Users.Rows.Find(G.od)
-            D.Item(1) = UName.Text.ToString()
-            D.Item(2) = pass.Text.ToString()
+            D.Item(1) = UName.Text
+            D.Item(2) = pass.Text
             D.Item(3) = Status.SelectedIndex
             Me.UsersTableAdapter.Update(Me.DataSet1.Users)
             Me.UserPermissionsTableAdapter.Update(Me.DataSet1.UserPermissions)
@@ -68,8 +68,8 @@ Public NotInheritable Class ZLogin
     End Sub
     Private Sub Newenntry()
         Dim R As DataRow = Me.DataSet1.Users.NewRow
-        R.Item(1) = UName.Text.ToString()
-        R.Item(2) = pass.Text.ToString()
+        R.Item(1) = UName.Text
+        R.Item(2) = pass.Text
         R.Item(3) = Status.SelectedIndex
         Me.DataSet1.Users.Rows.Add(R)
         Me.UsersTableAdapter.Update(Me.DataSet1.Users)

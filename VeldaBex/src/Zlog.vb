@@ -10,7 +10,7 @@ Public NotInheritable Class Zlog
         Dim UserIDP As Integer
         Dim passP As String
         UserIDP = USER.SelectedValue
-        passP = pass.Text.ToString
+        passP = pass.Text
         Pr.UID = UserIDP
         Dim r As DataRow = DataSet1.Users.Rows.Find(UserIDP)
         If passP.ToString = r(2) Then
