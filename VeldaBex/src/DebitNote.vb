@@ -242,7 +242,7 @@ Public Class DebitNote
                 End If
                 Select Case strSave
                     Case "Save"
-                        GAtr.TransactionID = Convert.ToInt32(.TransactionsTableAdapter.InsertQuery(txtDocNo.Text, dtTransDate.Value.Date, CStr(GAtr.VouType), ChkNo, ChkDate, txtAddress.Text))
+                        GAtr.TransactionID = Convert.ToInt32(.TransactionsTableAdapter.InsertQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text))
                         ' Detail rows must be pointed at the inserted header's ID before SyncData
                         ' writes them.
                         For Each dRow In Me.VeldaBexDataSet.TransactionDetails
@@ -253,7 +253,7 @@ Public Class DebitNote
                     Case "Update"
                         Dim r As DataRow
                         r = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
-                        .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, CStr(GAtr.VouType), ChkNo, ChkDate, txtAddress.Text, CType(GAtr.TransactionID, Integer), CType(GAtr.TransactionID, Integer))
+                        .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
                         SyncData()
                         .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
                 End Select

@@ -145,7 +145,7 @@ Public Class Invoice
     ''' </summary>
     Private Sub GenerateFinal()
         Try
-            txtFinal.Text = Format(CDbl(CDbl(txtTotalAmount.Text) + CDbl(txtFreight.Text)), "F")
+            txtFinal.Text = Format(CDbl(txtTotalAmount.Text) + CDbl(txtFreight.Text), "F")
         Catch ex As Exception
             txtFinal.Text = String.Empty
         End Try

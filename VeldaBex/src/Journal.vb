@@ -256,7 +256,7 @@ Public Class Journal
                     Dh.Update(11)
                 Case "Update"
                     Dim drTran As DataRow = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
-                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, CInt(GAtr.TransactionID), CInt(GAtr.TransactionID))
+                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
                     Call SyncData()
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
             End Select

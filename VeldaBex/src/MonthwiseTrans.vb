@@ -5,7 +5,7 @@ Public Class MonthwiseTrans
 
     Private Sub MonthwiseTrans_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The totals below are computed from the rows loaded here, so this Fill must come first.
-        BalanceTableAdapter.Fill(Me.VeldaBexViewDataSet.Balance, CInt(GAtr.LedgerID))
+        BalanceTableAdapter.Fill(Me.VeldaBexViewDataSet.Balance, GAtr.LedgerID)
         DataGridView1.Focus()
         GT.Left = DataGridView1.Left
         ' Column 2 (LedgerID) is hidden, so the caption spans Year, Month and LedgerName to line

@@ -232,7 +232,7 @@ Public Class Receipt
                 Case "Save"
                     ' Lines get the returned header ID before Synchronize, so they attach to the
                     ' new voucher.
-                    GAtr.TransactionID = Convert.ToInt32(.TransactionsTableAdapter.InsertQuery(txtDocNo.Text, dtTransDate.Value.Date, CStr(GAtr.VouType), ChkNo, ChkDate, txtAddress.Text))
+                    GAtr.TransactionID = Convert.ToInt32(.TransactionsTableAdapter.InsertQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text))
                     For Each row01 In VeldaBexDataSet.TransactionDetails
                         row01.Item(1) = GAtr.TransactionID
                     Next
@@ -242,7 +242,7 @@ Public Class Receipt
                 Case "Update"
                     row = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
                     ' This passes the cheque values set above, empty when the panel is hidden.
-                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, CStr(GAtr.VouType), ChkNo, ChkDate, txtAddress.Text, CInt(GAtr.TransactionID), CInt(GAtr.TransactionID))
+                    .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
                     SyncData()
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
             End Select
