@@ -153,7 +153,7 @@ Public Class ListFormsTests
     <Fact>
     Public Sub LabListDeletesTheCurrentRow()
         Dim first, second As Integer
-        Using cn As New Data.SqlClient.SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
             cn.Open()
             first = Insert(cn, "INSERT INTO FHdesign (HName, Description, TypeID) VALUES ('Blood', '', 2)")
             second = Insert(cn, "INSERT INTO FHdesign (HName, Description, TypeID) VALUES ('Urine', '', 2)")
