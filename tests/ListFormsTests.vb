@@ -1,5 +1,4 @@
 Imports System.Data.SqlClient
-Imports System.Reflection
 Imports Xunit
 
 Public Class ListFormsTests
@@ -88,8 +87,7 @@ Public Class ListFormsTests
         Dim forms = VeldaBex.My.MyProject.Forms
         forms.MDIParent1.MedicalCertificateToolStripMenuItem.PerformClick()
         Dim list As VeldaBex.OPDOCer = forms.OPDOCer
-        list.DataGridView1.CurrentCell = list.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = noDoctor).Cells(0)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list.DataGridView1, {EventArgs.Empty})
+        ClickRow(list.DataGridView1, noDoctor)
         Dim f As New VeldaBex.MedicalCertificate
         f.Show()
         Assert.Equal(CStr(noDoctor), f.OPDID.Text)
@@ -144,8 +142,7 @@ Public Class ListFormsTests
 
     ''' <summary>Clicks the row of the first id, then makes the row of the second current without a click.</summary>
     Private Shared Sub ClickThenHighlight(ByVal grid As DataGridView, ByVal clicked As Integer, ByVal highlighted As Integer)
-        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = clicked).Cells(0)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+        ClickRow(grid, clicked)
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = highlighted).Cells(0)
     End Sub
 

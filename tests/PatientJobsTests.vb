@@ -175,8 +175,7 @@ Public Class PatientJobsTests
         Dim f As New VeldaBex.Drugs
         f.Show()
         f.ToolStripComboBox1.SelectedIndex = 2
-        f.DataGridView1.CurrentCell = f.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(0).Value = z).Cells(0)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.DataGridView1, {EventArgs.Empty})
+        ClickRow(f.DataGridView1, z)
         Press(AddressOf f.DeleteToolStripButton.PerformClick, True)
         f.Dispose()
         Dim t As New AdminPassControle.OPDDataSet.FDDrugHeadDataTable

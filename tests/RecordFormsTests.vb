@@ -234,7 +234,6 @@ Public Class RecordFormsTests
     ''' <summary>Selects the ward in the tree, then clicks the bed's row in the free-bed grid.</summary>
     Private Shared Sub ChooseBed(ByVal tree As TreeView, ByVal grid As DataGridView, ByVal ward As Integer, ByVal bed As Integer)
         tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode).Single(Function(n) n.Tag = ward)
-        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(0).Value = bed).Cells(0)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+        ClickRow(grid, bed)
     End Sub
 End Class

@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports System.Reflection
 
 ''' <summary>
 ''' What the tests share: answering the message boxes a form shows, and rows put straight into the database.
@@ -38,4 +39,10 @@ Friend Module TestHelpers
         Next
         Return CInt(cmd.ExecuteScalar())
     End Function
+
+    ''' <summary>Makes the row whose first cell is id current and clicks the grid, as a mouse click on that row does.</summary>
+    Friend Sub ClickRow(ByVal grid As DataGridView, ByVal id As Integer)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = id).Cells(0)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+    End Sub
 End Module
