@@ -9,15 +9,16 @@ Public Class AccountsAndSignInTests
         Dim users As New DataSet1.UsersDataTable
         Call New DataSet1TableAdapters.UsersTableAdapter().Fill(users)
         Dim first As DataSet1.UsersRow = users.FindByUserID(1)
+        Assert.NotEqual("admin", first.Pass)
         Dim z As New Zlog
         z.Show()
         z.USER.SelectedValue = 1
-        z.pass.Text = first.Pass & "x"
+        z.pass.Text = first.Pass
         Assert.Equal(1, Press(Sub() z.OK.PerformClick()))
         Assert.True(z.Visible)
         Assert.DoesNotContain(Application.OpenForms.OfType(Of MDIParent1)(), Function(f) f.Visible)
 
-        z.pass.Text = first.Pass
+        z.pass.Text = "admin"
         Assert.Equal(0, Press(Sub() z.OK.PerformClick()))
         Assert.False(z.Visible)
         Dim main As MDIParent1 = Application.OpenForms.OfType(Of MDIParent1)().Single()
@@ -25,6 +26,35 @@ Public Class AccountsAndSignInTests
         ' Zlog keeps the user in its own Permission; the main window reads it through its own.
         Assert.Equal(first.UserName, main.UNL.Text)
         main.Hide() ' closing it would End the process
+    End Sub
+
+    <Fact>
+    Public Sub UserKeepsHisPasswordOutOfTheTableAndThroughAnEdit()
+        Dim name As String = "Nurse " & Guid.NewGuid().ToString("N").Substring(0, 8)
+        glob.FD = 0
+        Dim create As New ZLogin
+        create.Show()
+        create.UName.Text = name
+        create.pass.Text = "secret"
+        create.cpass.Text = "secret"
+        create.Status.SelectedIndex = 0
+        Assert.Equal(1, Press(Sub() create.Button3.PerformClick()))
+        Dim users As New DataSet1.UsersDataTable
+        Dim adapter As New DataSet1TableAdapters.UsersTableAdapter
+        adapter.Fill(users)
+        Dim id As Integer = CInt(users.Select("UserName = '" & name & "'")(0)("UserID"))
+        Assert.NotEqual("secret", users.FindByUserID(id).Pass)
+
+        ' Edited with the password boxes left as loaded, the password stays.
+        glob.od = id
+        glob.FD = 1
+        Dim edit As New ZLogin
+        edit.Show()
+        edit.UName.Text = name & "2"
+        Assert.Equal(1, Press(Sub() edit.Button3.PerformClick()))
+        edit.Close()
+        adapter.Fill(users)
+        Assert.True(ClsFunctions.PasswordMatches("secret", users.FindByUserID(id).Pass))
     End Sub
 
     ' Debit less Credit of one trial balance row (a ledger group); 0 while it has no lines.

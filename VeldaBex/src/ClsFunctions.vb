@@ -20,4 +20,24 @@ Public Class ClsFunctions
     Public Shared Function EscapeLike(ByVal text As String) As String
         Return System.Text.RegularExpressions.Regex.Replace(text, "[\[\]*%]", "[$0]").Replace("'", "''")
     End Function
+
+    ''' <summary>
+    ''' A password as the Users table keeps it: a random salt and the key PBKDF2 (SHA-256) derives
+    ''' from the password with it, in one Base64 text, so the table holds no password.
+    ''' </summary>
+    Public Shared Function HashPassword(ByVal password As String) As String
+        Using k As New System.Security.Cryptography.Rfc2898DeriveBytes(password, 16, 10000, System.Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(k.Salt.Concat(k.GetBytes(16)).ToArray())
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Whether password is the one that HashPassword turned into stored.
+    ''' </summary>
+    Public Shared Function PasswordMatches(ByVal password As String, ByVal stored As String) As Boolean
+        Dim b() As Byte = Convert.FromBase64String(stored)
+        Using k As New System.Security.Cryptography.Rfc2898DeriveBytes(password, b.Take(16).ToArray(), 10000, System.Security.Cryptography.HashAlgorithmName.SHA256)
+            Return k.GetBytes(16).SequenceEqual(b.Skip(16))
+        End Using
+    End Function
 End Class

@@ -54,7 +54,7 @@ Public NotInheritable Class ZLogin
             Dim D As DataRow
             D = Me.DataSet1.Users.Rows.Find(G.od)
             D.Item(1) = UName.Text
-            D.Item(2) = pass.Text
+            If pass.Text <> D.Item(2) Then D.Item(2) = ClsFunctions.HashPassword(pass.Text)
             D.Item(3) = Status.SelectedIndex
             Me.UsersTableAdapter.Update(Me.DataSet1.Users)
             Me.UserPermissionsTableAdapter.Update(Me.DataSet1.UserPermissions)
@@ -69,7 +69,7 @@ Public NotInheritable Class ZLogin
     Private Sub Newenntry()
         Dim R As DataRow = Me.DataSet1.Users.NewRow
         R.Item(1) = UName.Text
-        R.Item(2) = pass.Text
+        R.Item(2) = ClsFunctions.HashPassword(pass.Text)
         R.Item(3) = Status.SelectedIndex
         Me.DataSet1.Users.Rows.Add(R)
         Me.UsersTableAdapter.Update(Me.DataSet1.Users)

@@ -13,7 +13,7 @@ Public NotInheritable Class Zlog
         passP = pass.Text
         Pr.UID = UserIDP
         Dim r As DataRow = DataSet1.Users.Rows.Find(UserIDP)
-        If passP.ToString = r(2) Then
+        If ClsFunctions.PasswordMatches(passP, r(2)) Then
             Pr.UN = r(1)
             MDIParent1.Show()
             Me.Hide()

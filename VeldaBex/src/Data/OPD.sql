@@ -1059,8 +1059,9 @@ VALUES ('Clinic', 'Address', 'Mumbai', 'Maharashtra', 'India', '400001', '0', '2
 -- nothing checks it.
 INSERT INTO dbo.[Key] (Pass) VALUES ('');
 
--- User 1 is the administrator (MDIParent1 shows the admin menus to UserID 1). Status 0 = Active.
-INSERT INTO dbo.Users (UserName, Pass, Status) VALUES ('Admin', 'admin', 0);
+-- User 1 is the administrator (MDIParent1 shows the admin menus to UserID 1), password admin as
+-- ClsFunctions.HashPassword keeps it. Status 0 = Active.
+INSERT INTO dbo.Users (UserName, Pass, Status) VALUES ('Admin', '/GpXZiW5Imp4sDZgozSBb+3g5Wqnkmneq53RM2Sr6zY=', 0);
 
 -- The screens that rights are given for, in the order MDIParent1 reads them by position
 -- (UserPermissions rows 0 to 13; nothing reads row 12). New users copy these rows.
