@@ -51,6 +51,7 @@ Partial Public Class Abook
             Exit Sub
         End If
         Newenntry()
+        If Not Saved Then Exit Sub
         MsgBox("Record Successfully saved")
         clrf()
         ' With string-to-number conversion, "12" + 1 gives 13, so the shown ID advances to match
@@ -139,12 +140,15 @@ Partial Public Class Abook
         End If
     End Sub
 
+    Private Saved As Boolean
+
     ''' <summary>
     ''' This builds a new row with the same column mapping as Load and stores the photo in column 27
     ''' as JPEG bytes. Any exception is reported in a message box instead of being raised to the
-    ''' caller.
+    ''' caller; Saved tells the caller whether the row was stored.
     ''' </summary>
     Private Sub Newenntry()
+        Saved = False
         Try
 
             Dim row As DataRow
@@ -190,7 +194,9 @@ Partial Public Class Abook
 
             ' Update sends every pending change in the Abook table, not just this row.
             Abooklist.AbookTableAdapter.Update(Abooklist.DS.Abook)
+            Saved = True
         Catch ex As Exception
+            Abooklist.DS.Abook.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
