@@ -46,6 +46,7 @@ Partial Public Class Abook
         ' disposed, while an add keeps it open and cleared for the next contact.
         If G.FD = 1 Then
             Editentry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Updated")
             Close() : Dispose()
             Exit Sub
@@ -203,9 +204,10 @@ Partial Public Class Abook
 
     ''' <summary>
     ''' This overwrites the row keyed by G.od in place. Without a picture, column 27 keeps its
-    ''' earlier value.
+    ''' earlier value. A failed update is undone in the list's table and leaves Saved False.
     ''' </summary>
     Private Sub Editentry()
+        Saved = False
         Try
 
             Dim row As DataRow
@@ -246,7 +248,9 @@ Partial Public Class Abook
             End If
 
             Abooklist.AbookTableAdapter.Update(Abooklist.DS.Abook)
+            Saved = True
         Catch ex As Exception
+            Abooklist.DS.Abook.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
