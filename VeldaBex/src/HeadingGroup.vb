@@ -43,7 +43,9 @@ Public Class HeadingGroup
             FHID.Text = HeadDisplay.DS.GenerateID("FHdesign", "FHHeadID")
         End If
     End Sub
+    Private Saved As Boolean
     Private Sub Newenntry()
+        Saved = False
         Try
             Dim odr As DataRow
             odr = HeadDisplay.DS.FHdesign.NewRow
@@ -52,7 +54,9 @@ Public Class HeadingGroup
             odr(3) = Me.Type.SelectedIndex
             HeadDisplay.DS.FHdesign.Rows.Add(odr)
             HeadDisplay.FHdesignTableAdapter.Update(HeadDisplay.DS.FHdesign)
+            Saved = True
         Catch ex As Exception
+            HeadDisplay.DS.FHdesign.RejectChanges()
             MsgBox(ex.Message)
         End Try
 
@@ -85,6 +89,7 @@ Public Class HeadingGroup
             Me.Close() : Me.Dispose()
         Else
             Newenntry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Successfully saved")
             Heading.Text = String.Empty
             Type.SelectedIndex = 0
