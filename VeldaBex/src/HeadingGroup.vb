@@ -62,6 +62,7 @@ Public Class HeadingGroup
 
     End Sub
     Private Sub Editentry()
+        Saved = False
         Try
             Dim odr As DataRow
             odr = HeadDisplay.DS.FHdesign.Rows.Find(G.od)
@@ -70,7 +71,9 @@ Public Class HeadingGroup
             odr(3) = Me.Type.SelectedIndex
 
             HeadDisplay.FHdesignTableAdapter.Update(HeadDisplay.DS.FHdesign)
+            Saved = True
         Catch ex As Exception
+            HeadDisplay.DS.FHdesign.RejectChanges()
             MsgBox(ex.Message)
         End Try
 
@@ -84,6 +87,7 @@ Public Class HeadingGroup
         End If
         If G.FD = 1 Then
             Editentry()
+            If Not Saved Then Exit Sub
             HeadDisplay.FHdesignTableAdapter.Fill(HeadDisplay.DS.FHdesign)
             MsgBox("Record Updated")
             Me.Close() : Me.Dispose()
