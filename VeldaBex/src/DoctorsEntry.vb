@@ -32,10 +32,11 @@ Public Class DoctorsEntry
             LedgersTableAdapter.Update(Me.VeldaBexDataSet.Ledgers)
         Catch ex As Exception
             MsgBox(ex.Message)
+            saveFailed = True
         End Try
 
         ' Kept in its own Try, so a failed ledger update does not stop the doctor update, and the
-        ' reverse.
+        ' reverse; either failure keeps the form open.
         Try
             Dim rd As DataRow = Doctorlist.DS.DocDB.Rows.Find(G.od)
             rd(1) = pname.Text  'Doc Name
@@ -80,7 +81,9 @@ Public Class DoctorsEntry
             End If
             Doctorlist.DocDBTableAdapter.Update(Doctorlist.DS.DocDB)
         Catch ex As Exception
+            Doctorlist.DS.DocDB.RejectChanges()
             MsgBox(ex.Message)
+            saveFailed = True
         End Try
 
     End Sub
@@ -303,7 +306,9 @@ Public Class DoctorsEntry
         End If
         ' Edit mode closes after saving. New mode stays open, cleared, for the next doctor.
         If G.FD = 1 Then
+            saveFailed = False
             Editentry()
+            If saveFailed Then Exit Sub
             MsgBox("Record Updated")
             Me.Close()
         Else
