@@ -170,7 +170,9 @@ Public Class DoctorsEntry
             Doctorlist.DS.DocDB.Rows.Add(rd)
             Doctorlist.DocDBTableAdapter.Update(Doctorlist.DS.DocDB)
         Catch ex As Exception
+            Doctorlist.DS.DocDB.RejectChanges()
             MsgBox(ex.Message)
+            saveFailed = True
 
         End Try
         ' End of Adding New Doctor
