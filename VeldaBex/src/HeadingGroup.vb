@@ -104,6 +104,9 @@ Public Class HeadingGroup
             FHID.Text = FHID.Text + 1
             HeadDisplay.FHdesignTableAdapter.Fill(HeadDisplay.DS.FHdesign)
         End If
+        ' The list's grid stays empty until a group is chosen there, and while that group has no
+        ' heading; its buttons are then left as they are.
+        If HeadDisplay.DataGridView1.RowCount = 0 Then Exit Sub
         HeadDisplay.ModifyToolStripButton.Enabled = True
         HeadDisplay.DeleteToolStripButton.Enabled = True
         HeadDisplay.DataGridView1.Enabled = True
