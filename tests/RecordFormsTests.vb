@@ -134,6 +134,134 @@ Public Class RecordFormsTests
         Assert.Equal("Doc B " & Tag, ledgers.FindByLedgerID(d("LedgerID"))?.LedgerName, ignoreCase:=True)
     End Sub
 
+    ' A new doctor whose own row cannot be saved (a job too long for it) is kept on the form, not reported
+    ' saved. An update that cannot be saved, in his own row (a job too long) or in his ledger (a web
+    ' address too long for it), keeps the form open and is not reported updated, and the list keeps his
+    ' saved name; once corrected, the doctor and his ledger take the new name.
+    <Fact>
+    Public Sub DoctorWhoseSaveFailsIsKeptUntilSaved()
+        FormsOpenTests.SignIn()
+        Dim list = VeldaBex.My.MyProject.Forms.Doctorlist
+        list.DocDBTableAdapter.Fill(list.DS.DocDB)
+        Dim G As New VeldaBex.glob
+        G.FD = 0
+        Dim f As New VeldaBex.DoctorsEntry
+        f.Show()
+        f.pname.Text = "Doc C " & Tag
+        f.phonep.Text = "3"
+        f.Job.Text = New String("j"c, 51)
+        Press(f.Button3)
+        Assert.Equal("Doc C " & Tag, f.pname.Text, ignoreCase:=True)
+        f.Job.Text = "Surgeon"
+        Press(f.Button3)
+        f.Dispose()
+        list.DocDBTableAdapter.Fill(list.DS.DocDB)
+        Dim id As Integer = list.DS.DocDB.Select("DocName = 'Doc C " & Tag & "'").Single()("DoctID")
+
+        G.FD = 1
+        G.od = id
+        Dim f2 As New VeldaBex.DoctorsEntry
+        f2.Show()
+        f2.pname.Text = "Doc D " & Tag
+        f2.Job.Text = New String("j"c, 51)
+        Press(f2.Button3)
+        Assert.False(f2.IsDisposed)
+        Assert.Equal("Doc C " & Tag, list.DS.DocDB.FindByDoctID(id).DocName, ignoreCase:=True)
+        f2.Job.Text = "Surgeon"
+        f2.web.Text = New String("w"c, 101)
+        Press(f2.Button3)
+        Assert.False(f2.IsDisposed)
+        f2.web.Text = "d.example"
+        Press(f2.Button3)
+        Assert.True(f2.IsDisposed)
+        list.DocDBTableAdapter.Fill(list.DS.DocDB)
+        Dim d As DataRow = list.DS.DocDB.FindByDoctID(id)
+        Assert.Equal("Doc D " & Tag, d("DocName"), ignoreCase:=True)
+        Dim ledgers As New VeldaBex.VeldaBexDataSet.LedgersDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.LedgersTableAdapter().Fill(ledgers)
+        Assert.Equal("d.example", ledgers.FindByLedgerID(d("LedgerID"))?("Web"))
+    End Sub
+
+    ' A contact whose name is too long for the address book stays on the form, not reported saved; with
+    ' the name shortened he is saved once. An update that cannot be saved (a job too long) keeps the
+    ' form open, and the list keeps his saved name until the update is saved.
+    <Fact>
+    Public Sub ContactWithATooLongNameIsKeptUntilSaved()
+        FormsOpenTests.SignIn()
+        Dim list = VeldaBex.My.MyProject.Forms.Abooklist
+        Dim G As New VeldaBex.glob
+        G.FD = 0
+        Dim f As New VeldaBex.Abook
+        f.Show()
+        f.AName.Text = "Con " & Tag & New String("n"c, 50)
+        f.Address.Text = "1 Main Street"
+        f.City.Text = "Town"
+        f.phonep.Text = "4"
+        Press(f.Button3)
+        Assert.Equal("1 Main Street", f.Address.Text)
+        f.AName.Text = "Con " & Tag
+        Press(f.Button3)
+        f.Dispose()
+        list.AbookTableAdapter.Fill(list.DS.Abook)
+        Dim id As Integer = list.DS.Abook.Select("Aname = 'Con " & Tag & "'").Single()("AbookID")
+
+        G.FD = 1
+        G.od = id
+        Dim f2 As New VeldaBex.Abook
+        f2.Show()
+        f2.AName.Text = "Ren " & Tag
+        f2.Job.Text = New String("j"c, 51)
+        Press(f2.Button3)
+        Assert.False(f2.IsDisposed)
+        Assert.Equal("Con " & Tag, list.DS.Abook.FindByAbookID(id).Aname, ignoreCase:=True)
+        f2.Job.Text = "Clerk"
+        Press(f2.Button3)
+        Assert.True(f2.IsDisposed)
+        list.AbookTableAdapter.Fill(list.DS.Abook)
+        Assert.Equal("Ren " & Tag, list.DS.Abook.FindByAbookID(id).Aname, ignoreCase:=True)
+    End Sub
+
+    ' A history or examination heading too long to be saved stays on the form, not reported saved, and
+    ' an update too long keeps the form open; shortened, the heading is saved under its group and its
+    ' own key, and then renamed, also while no group is chosen in the list (its grid is empty).
+    <Fact>
+    Public Sub HeadingWithATooLongNameIsKeptUntilSaved()
+        Dim list = VeldaBex.My.MyProject.Forms.HeadDisplay
+        list.Show()
+        Dim G As New VeldaBex.glob
+        G.FD = 0
+        G.od = 1
+        Dim f As New VeldaBex.HeadingGroup
+        f.Show()
+        f.Heading.Text = "Head " & Tag & New String("h"c, 50)
+        f.Desc.Text = "Eyes and ears"
+        Press(f.Save)
+        Assert.Equal("Eyes and ears", f.Desc.Text)
+        f.Heading.Text = "Head " & Tag
+        Press(f.Save)
+        f.Dispose()
+        Dim t As New AdminPassControle.OPDDataSet.FHdesignDataTable
+        Dim adapter As New VeldaBex.OPDDataSetTableAdapters.FHdesignTableAdapter
+        adapter.Fill(t)
+        Dim r As DataRow = t.Select("HName = 'Head " & Tag & "'").Single()
+        Assert.Equal({"Eyes and ears", "1"}, {CStr(r("Description")), CStr(r("TypeID"))})
+
+        Dim id As Integer = r("FHHeadID")
+        G.FD = 1
+        G.od = id
+        Dim f2 As New VeldaBex.HeadingGroup
+        f2.Show()
+        f2.Heading.Text = "Renamed " & Tag & New String("h"c, 50)
+        Press(f2.Save)
+        Assert.False(f2.IsDisposed)
+        f2.Heading.Text = "Renamed " & Tag
+        Press(f2.Save)
+        Assert.True(f2.IsDisposed)
+        adapter.Fill(t)
+        Assert.Equal("Renamed " & Tag, t.FindByFHHeadID(id).HName)
+        list.Close()
+    End Sub
+
     <Fact>
     Public Sub PatientIsAdmittedShiftedAndDischarged()
         Dim ds As New AdminPassControle.OPDDataSet
