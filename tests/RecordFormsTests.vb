@@ -103,7 +103,18 @@ Public Class RecordFormsTests
         f.Dispose()
         Dim list = VeldaBex.My.MyProject.Forms.Patientslist
         list.PatientDBTableAdapter.Fill(list.DS.PatientDB)
-        Assert.Equal("Clerk", list.DS.PatientDB.Select("PName = 'Job " & Tag & "'").Single()("Job"))
+        Dim p As DataRow = list.DS.PatientDB.Select("PName = 'Job " & Tag & "'").Single()
+        Assert.Equal("Clerk", p("Job"))
+
+        ' An edit whose ledger can't take the web address stays open.
+        G.FD = 1
+        G.od = CInt(p(0))
+        f = New VeldaBex.PatientEntry
+        f.Show()
+        f.web.Text = New String("w"c, 101)
+        Assert.Equal(1, Press(Sub() f.Button3.PerformClick()))
+        Assert.True(f.Visible)
+        f.Dispose()
     End Sub
 
     ' A new doctor whose ledger cannot be saved (a web address too long for it) is not linked to the

@@ -242,7 +242,7 @@ Public Class PatientEntry
 
     ''' <summary>
     ''' Updates the ledger row found by LID and the patient row found by G.od, using the current
-    ''' field values.
+    ''' field values; Saved is False when either update fails.
     ''' </summary>
     Private Sub Editentry()
         Saved = True
@@ -267,6 +267,7 @@ Public Class PatientEntry
             LedgersTableAdapter.Update(Me.VeldaBexDataSet.Ledgers)
 
         Catch ex As Exception
+            Saved = False
             MsgBox(ex.Message)
         End Try
 
@@ -316,6 +317,7 @@ Public Class PatientEntry
 
         Catch ex As Exception
             Saved = False
+            VeldaBex.Patientslist.DS.PatientDB.RejectChanges()
             MsgBox(ex.Message)
 
         End Try
