@@ -291,4 +291,46 @@ Public Class PatientJobsTests
         Assert.Equal("Rest for two weeks", t.Select("CerID = " & opd).Single()("Text"))
         f.Dispose()
     End Sub
+
+    ' A new employee whose ledger cannot be saved (a web address too long for it) is not linked to the
+    ' ledger of the employee saved before him; the form keeps him, and once corrected he is saved on his own.
+    ' An edit with a city too long is not reported updated: the form stays open until it is corrected.
+    <Fact>
+    Public Sub EmployeeIsSavedOnHisOwnLedger()
+        FormsOpenTests.SignIn()
+        Dim list = VeldaBex.My.MyProject.Forms.Employeelist
+        list.EmployeeDBTableAdapter.Fill(list.DS.EmployeeDB)
+        VeldaBex.glob.FD = 0
+        Dim f As New VeldaBex.EMP
+        f.Show()
+        For Each n In {"A", "B"}
+            f.pname.Text = "Emp " & n & " " & Tag
+            f.Address.Text = "Road"
+            f.phonep.Text = "1"
+            f.Salary.Text = "100"
+            f.web.Text = If(n = "A", "a.example", New String("w"c, 101))
+            Press(f.Button3)
+        Next
+        Assert.Equal("Emp B " & Tag, f.pname.Text, ignoreCase:=True)
+        f.web.Text = "b.example"
+        Press(f.Button3)
+        f.Dispose()
+        list.EmployeeDBTableAdapter.Fill(list.DS.EmployeeDB)
+        Dim d As DataRow = list.DS.EmployeeDB.Select("EName = 'Emp B " & Tag & "'").Single()
+        Dim ledgers As New VeldaBex.VeldaBexDataSet.LedgersDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.LedgersTableAdapter().Fill(ledgers)
+        Assert.Equal("Emp B " & Tag, ledgers.FindByLedgerID(d("LedgerID"))?.LedgerName, ignoreCase:=True)
+        VeldaBex.glob.FD = 1
+        Dim id As Integer = d("EmployeeID")
+        VeldaBex.glob.od = id
+        f = New VeldaBex.EMP
+        f.Show()
+        f.City.Text = New String("c"c, 51)
+        Press(f.Button3)
+        Assert.False(f.IsDisposed)
+        f.City.Text = "Pune"
+        Press(f.Button3)
+        list.EmployeeDBTableAdapter.Fill(list.DS.EmployeeDB)
+        Assert.Equal("Pune", list.DS.EmployeeDB.FindByEmployeeID(id).City)
+    End Sub
 End Class

@@ -5,6 +5,7 @@ Public Class EMP
     Dim PLedgstring As String
     Dim Dh As New DocHandler
     Dim LedType As String = "EMP"
+    Private Saved As Boolean
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
@@ -119,10 +120,12 @@ Public Class EMP
         ' next record.
         If G.FD = 1 Then
             Editentry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Updated")
             Me.Close()
         Else
             Newenntry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Successfully saved")
             clrf()
             pname.Focus()
@@ -138,6 +141,7 @@ Public Class EMP
     ''' row's column 24.
     ''' </summary>
     Private Sub Newenntry()
+        Saved = True
 Par1:
         Try
             Dim R As DataRow
@@ -160,10 +164,12 @@ Par1:
             R(24) = "N"
             VeldaBexDataSet.Ledgers.Rows.Add(R)
             LedgersTableAdapter.Update(VeldaBexDataSet.Ledgers)
-            ' LID keeps its previous value if the ledger insert throws, and the employee row below
-            ' is still written with it.
+            ' LID keeps its previous value if the ledger insert throws, so the employee row below
+            ' is then not written.
             LID = R(0)
         Catch ex As Exception
+            Saved = False
+            VeldaBexDataSet.Ledgers.RejectChanges()
             MsgBox(ex.Message)
         Finally
             ' Runs whether or not the ledger save succeeded, so the document number advances even
@@ -172,6 +178,7 @@ Par1:
         End Try
 Par2:
         Try
+            If Not Saved Then Exit Try
             Dim R As DataRow
             R = Employeelist.DS.EmployeeDB.NewRow
             R(1) = pname.Text
@@ -209,6 +216,8 @@ Par2:
             Employeelist.DS.EmployeeDB.Rows.Add(R)
             Employeelist.EmployeeDBTableAdapter.Update(Employeelist.DS.EmployeeDB)
         Catch ex As Exception
+            Saved = False
+            Employeelist.DS.EmployeeDB.RejectChanges()
             MsgBox(ex.Message)
         End Try
         ' Proposes the next ledger code, so the cleared form is ready for another entry.
@@ -219,6 +228,7 @@ Par2:
     ''' date and type columns are not touched.
     ''' </summary>
     Private Sub Editentry()
+        Saved = True
 par1:
         Try
             Dim dr As DataRow
@@ -277,6 +287,7 @@ Par2:
             End If
             Employeelist.EmployeeDBTableAdapter.Update(Employeelist.DS.EmployeeDB)
         Catch ex As Exception
+            Saved = False
             MsgBox(ex.Message)
         End Try
     End Sub
