@@ -333,4 +333,26 @@ Public Class PatientJobsTests
         list.EmployeeDBTableAdapter.Fill(list.DS.EmployeeDB)
         Assert.Equal("Pune", list.DS.EmployeeDB.FindByEmployeeID(id).City)
     End Sub
+
+    ' The entry date changed when a bed is edited is saved.
+    <Fact>
+    Public Sub BedEditSavesTheChangedDate()
+        Dim bed As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim ward = Insert(cn, "INSERT INTO Ward (Type, Details, Edate, wcharge) VALUES (@p0, '', @p1, 150)", "BD " & Tag, Date.Today)
+            bed = Insert(cn, "INSERT INTO Bed (WardID, BedName, Detail, Edate, Status, ID) VALUES (@p0, 'B1', '', @p1, 'Vacant', 0)", ward, Date.Today)
+        End Using
+        Dim list = VeldaBex.My.MyProject.Forms.wbedlist
+        list.BedTableAdapter.Fill(list.DS.Bed)
+        VeldaBex.glob.FD = 1
+        VeldaBex.glob.od = bed
+        Dim f As New VeldaBex.Wbedentry
+        f.Show()
+        f.Edate.Value = Date.Today.AddDays(-10)
+        Press(f.Save)
+        Dim t As New AdminPassControle.OPDDataSet.BedDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.BedTableAdapter().Fill(t)
+        Assert.Equal(Date.Today.AddDays(-10), t.FindByBedID(bed).Edate)
+    End Sub
 End Class

@@ -85,6 +85,7 @@ Public Class Wbedentry
             Row(1) = HID
             Row(2) = Tname.Text
             Row(3) = Detail.Text
+            Row(4) = Edate.Value.Date
 
             wbedlist.BedTableAdapter.Update(wbedlist.DS.Bed)
         Catch ex As Exception
