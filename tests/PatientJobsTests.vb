@@ -355,4 +355,42 @@ Public Class PatientJobsTests
         Call New VeldaBex.OPDDataSetTableAdapters.BedTableAdapter().Fill(t)
         Assert.Equal(Date.Today.AddDays(-10), t.FindByBedID(bed).Edate)
     End Sub
+
+    ' A bed whose name is too long for the database is not reported saved, new or edited: the entry stays
+    ' open with the name, and once shortened it is saved.
+    <Fact>
+    Public Sub BedWithATooLongNameIsKeptUntilSaved()
+        Dim ward, bed As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            ward = Insert(cn, "INSERT INTO Ward (Type, Details, Edate, wcharge) VALUES (@p0, '', @p1, 150)", "BL " & Tag, Date.Today)
+            bed = Insert(cn, "INSERT INTO Bed (WardID, BedName, Detail, Edate, Status, ID) VALUES (@p0, 'B1', '', @p1, 'Vacant', 0)", ward, Date.Today)
+        End Using
+        Dim list = VeldaBex.My.MyProject.Forms.wbedlist
+        list.BedTableAdapter.Fill(list.DS.Bed)
+        Dim tooLong As String = "Corner bed by the east window next to the nurses station"
+        VeldaBex.glob.FD = 0
+        VeldaBex.glob.od = ward
+        Dim f As New VeldaBex.Wbedentry
+        f.Show()
+        f.Tname.Text = tooLong
+        Press(f.Save)
+        Assert.Equal(tooLong, f.Tname.Text)
+        f.Tname.Text = "B2 " & Tag
+        Press(f.Save)
+        f.Dispose()
+        VeldaBex.glob.FD = 1
+        VeldaBex.glob.od = bed
+        f = New VeldaBex.Wbedentry
+        f.Show()
+        f.Tname.Text = tooLong
+        Press(f.Save)
+        Assert.False(f.IsDisposed)
+        f.Tname.Text = "B1 " & Tag
+        Press(f.Save)
+        Dim t As New AdminPassControle.OPDDataSet.BedDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.BedTableAdapter().Fill(t)
+        Assert.Equal("B1 " & Tag, t.FindByBedID(bed).BedName)
+        Assert.Equal(ward, t.Select("BedName = 'B2 " & Tag & "'").Single()("WardID"))
+    End Sub
 End Class

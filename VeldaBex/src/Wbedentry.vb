@@ -1,6 +1,7 @@
 Public Class Wbedentry
     Dim G As New glob
     Dim HID As Integer
+    Private Saved As Boolean
     Private Sub Wbedentry_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         G.FD = 0
         Save.Text = "Save"
@@ -43,10 +44,12 @@ Public Class Wbedentry
         End If
         If G.FD = 1 Then
             Editentry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Updated")
             Close() : Dispose()
         Else
             Newenntry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Successfully saved")
             Tname.Text = String.Empty
             Ingroup.SelectedValue = G.od
@@ -61,6 +64,7 @@ Public Class Wbedentry
         HID = Ingroup.SelectedValue
     End Sub
     Private Sub Newenntry()
+        Saved = False
         Try
             Dim rowmain As DataRow
 
@@ -74,11 +78,14 @@ Public Class Wbedentry
             rowmain(6) = 0
             wbedlist.DS.Bed.Rows.Add(rowmain)
             wbedlist.BedTableAdapter.Update(wbedlist.DS.Bed)
+            Saved = True
         Catch ex As Exception
+            wbedlist.DS.Bed.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Editentry()
+        Saved = False
         Try
             Dim Row As DataRow
             Row = wbedlist.DS.Bed.Rows.Find(G.od)
@@ -88,7 +95,9 @@ Public Class Wbedentry
             Row(4) = Edate.Value.Date
 
             wbedlist.BedTableAdapter.Update(wbedlist.DS.Bed)
+            Saved = True
         Catch ex As Exception
+            wbedlist.DS.Bed.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
