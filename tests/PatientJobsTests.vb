@@ -393,4 +393,43 @@ Public Class PatientJobsTests
         Assert.Equal("B1 " & Tag, t.FindByBedID(bed).BedName)
         Assert.Equal(ward, t.Select("BedName = 'B2 " & Tag & "'").Single()("WardID"))
     End Sub
+
+    ' A drug saved without a category, or edited while its category no longer exists, is not reported
+    ' saved: the entry keeps it and the list keeps what is saved; with a category chosen it is saved.
+    <Fact>
+    Public Sub DrugWithoutACategoryIsKeptUntilSaved()
+        Dim cat, old As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            cat = Insert(cn, "INSERT INTO FDrugCategary (Categary) VALUES (@p0)", "Cat " & Tag)
+            old = Insert(cn, "INSERT INTO FDDrugHead (DrugName, MfgName, CatID) VALUES (@p0, 'Old maker', 0)", "Old " & Tag)
+        End Using
+        Dim list = VeldaBex.My.MyProject.Forms.Drugs
+        list.Show()
+        VeldaBex.glob.FD = 0
+        Dim f As New VeldaBex.DrugEntry
+        f.Show()
+        f.Dname.Text = "New " & Tag
+        f.mfg.Text = "Maker"
+        Press(f.Button3)
+        Assert.Equal("New " & Tag, f.Dname.Text)
+        f.Cat.SelectedValue = cat
+        Press(f.Button3)
+        f.Dispose()
+        VeldaBex.glob.FD = 1
+        VeldaBex.glob.od = old
+        f = New VeldaBex.DrugEntry
+        f.Show()
+        f.mfg.Text = "New maker"
+        Press(f.Button3)
+        Assert.Equal("Old maker", list.DS.FDDrugHead.FindByDrugID(old).MfgName)
+        f.Cat.SelectedValue = cat
+        Press(f.Button3)
+        f.Dispose()
+        list.Close()
+        Dim t As New AdminPassControle.OPDDataSet.FDDrugHeadDataTable
+        Call New VeldaBex.OPDDataSetTableAdapters.FDDrugHeadTableAdapter().Fill(t)
+        Assert.Equal(cat, t.Select("DrugName = 'New " & Tag & "'").Single()("CatID"))
+        Assert.Equal({"New maker", CObj(cat)}, {t.FindByDrugID(old).MfgName, t.FindByDrugID(old)("CatID")})
+    End Sub
 End Class

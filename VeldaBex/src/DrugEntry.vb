@@ -1,5 +1,6 @@
 Public Class DrugEntry
     Dim G As New glob
+    Private Saved As Boolean
     Private Sub Appointments_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         G.FD = 0
         Button3.Text = "Save"
@@ -46,9 +47,11 @@ Public Class DrugEntry
         ' The button caption picks the mode; Load sets "Update" and FormClosed puts "Save" back.
         If Button3.Text = "Update" Then
             Call Editentry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Updated")
         Else
             Call Newenntry()
+            If Not Saved Then Exit Sub
             MsgBox("Record Successfully saved")
             Dname.Text = String.Empty
             Dname.Focus()
@@ -60,6 +63,7 @@ Public Class DrugEntry
     End Sub
 
     Private Sub Newenntry()
+        Saved = False
         Try
             Dim Y As DataRow = Drugs.DS.FDDrugHead.NewRow
             Y.Item(1) = Dname.Text
@@ -69,21 +73,26 @@ Public Class DrugEntry
             Y.Item(3) = Cat.SelectedValue
             Drugs.DS.FDDrugHead.Rows.Add(Y)
             Drugs.DT.Update(Drugs.DS.FDDrugHead)
+            Saved = True
         Catch ex As Exception
+            Drugs.DS.FDDrugHead.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
-    ''' This changes only the in-memory row and does not write it to the database.
+    ''' A failed update undoes the row's changes, so the drug list keeps what is saved.
     ''' </summary>
     Private Sub Editentry()
+        Saved = False
         Try
             Dim Y As DataRow = Drugs.DS.FDDrugHead.Rows.Find(G.od)
             Y.Item(1) = Dname.Text
             Y.Item(2) = mfg.Text
             Y.Item(3) = Cat.SelectedValue
             Drugs.DT.Update(Drugs.DS.FDDrugHead)
+            Saved = True
         Catch ex As Exception
+            Drugs.DS.FDDrugHead.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
