@@ -294,7 +294,7 @@ Public Class PatientJobsTests
 
     ' A new employee whose ledger cannot be saved (a web address too long for it) is not linked to the
     ' ledger of the employee saved before him; the form keeps him, and once corrected he is saved on his own.
-    ' An edit with a city too long is not reported updated: the form stays open until it is corrected.
+    ' An edit with a web address or a city too long is not reported updated: the form stays open until it is corrected.
     <Fact>
     Public Sub EmployeeIsSavedOnHisOwnLedger()
         FormsOpenTests.SignIn()
@@ -325,6 +325,10 @@ Public Class PatientJobsTests
         VeldaBex.glob.od = id
         f = New VeldaBex.EMP
         f.Show()
+        f.web.Text = New String("w"c, 101)
+        Press(f.Button3)
+        Assert.False(f.IsDisposed)
+        f.web.Text = "b.example"
         f.City.Text = New String("c"c, 51)
         Press(f.Button3)
         Assert.False(f.IsDisposed)

@@ -248,6 +248,7 @@ par1:
             LedgersTableAdapter.Update(VeldaBexDataSet.Ledgers)
 
         Catch ex As Exception
+            Saved = False
             MsgBox(ex.Message)
         End Try
 Par2:
@@ -288,6 +289,7 @@ Par2:
             Employeelist.EmployeeDBTableAdapter.Update(Employeelist.DS.EmployeeDB)
         Catch ex As Exception
             Saved = False
+            Employeelist.DS.EmployeeDB.RejectChanges()
             MsgBox(ex.Message)
         End Try
     End Sub
