@@ -114,6 +114,7 @@ Public Class DoctorsEntry
             ' stores it in rd(29), so the ledger must be saved before the doctor.
             LID = r(0)
         Catch ex As Exception
+            Me.VeldaBexDataSet.Ledgers.RejectChanges()
             MsgBox(ex.Message)
             saveFailed = True
             Exit Sub
