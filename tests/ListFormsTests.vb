@@ -165,4 +165,31 @@ Public Class ListFormsTests
         Assert.Equal({True, False}, {t.FindByFHHeadID(first) IsNot Nothing, t.FindByFHHeadID(second) IsNot Nothing})
         f.Dispose()
     End Sub
+
+    ' Delete and Modify in a discharge list that shows no discharge (an ID searched for is not there)
+    ' do nothing, where they threw on the missing row.
+    <Fact>
+    Public Sub EmptyDischargeListDeletesAndEditsNothing()
+        FormsOpenTests.SignIn()
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.MDIParent1.DischargeToolStripMenuItem1.PerformClick()
+        Dim list As VeldaBex.Dislist = forms.Dislist
+        list.ToolStripTextBox2.Text = "999999"
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.ToolStripTextBox2.TextBox, {New KeyEventArgs(Keys.D9)})
+        Assert.Equal(0, list.DataGridView1.Rows.Count)
+        ' Mono hands an exception thrown in the edit form's Load to Application.ThreadException.
+        Dim failure As Exception = Nothing
+        Dim handler As Threading.ThreadExceptionEventHandler = Sub(s, e) failure = e.Exception
+        AddHandler Application.ThreadException, handler
+        Try
+            Press(AddressOf list.DeleteToolStripButton.PerformClick, True)
+            list.ModifyToolStripButton.PerformClick()
+            Application.DoEvents()
+        Finally
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.Null(failure)
+        Assert.Empty(forms.MDIParent1.SplitContainer1.Panel2.Controls.OfType(Of VeldaBex.FDischarge)())
+        list.Close()
+    End Sub
 End Class

@@ -285,6 +285,8 @@ Public Class Dislist
             Return
         End If
         'End of check permission
+        ' An empty list has no current row and nothing to delete.
+        If DataGridView1.CurrentRow Is Nothing Then Return
         Dim ans
         ' DefaultButton2 makes No the default answer.
         Dim q = MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2
@@ -368,7 +370,8 @@ Public Class Dislist
 
     Private Sub ModifyToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModifyToolStripButton.Click
         ' G.FD is 1 only while Modify is used. Load, close and the empty-list reset set it back to
-        ' 0.
+        ' 0. An empty list has no discharge to edit.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         G.FD = 1
         G.od = c
         G.UP = b
