@@ -166,6 +166,40 @@ Public Class ListFormsTests
         f.Dispose()
     End Sub
 
+    ' The discharge list edits and prints the discharge highlighted there, also when the highlight
+    ' was moved without a click (as a sort does), not the one listed first when it opened.
+    <Fact>
+    Public Sub DischargeListEditsAndPrintsTheHighlightedDischarge()
+        FormsOpenTests.SignIn()
+        Dim admit, discharge As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', 'Discharged', @p0, 0)", Date.Today)
+            Dim opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, 0, @p1, '10:00', 0)", patient, Date.Today)
+            ' An admission not discharged, so the admission and discharge numbers differ.
+            Insert(cn, "INSERT INTO Admit (OPDID, BedID, AdmitDate, Time, Dignosis, Ward, wcharge) VALUES (@p0, '1', @p1, '10:00', '', 'General', 0)", opd, Date.Today)
+            For Each d In {"Flu", "Cold"}
+                admit = Insert(cn, "INSERT INTO Admit (OPDID, BedID, AdmitDate, Time, Dignosis, Ward, wcharge) VALUES (@p0, '1', @p1, '10:00', '', 'General', 0)", opd, Date.Today)
+                discharge = Insert(cn, "INSERT INTO Discharge (DisDate, dtime, AdmitID, Dignosis) VALUES (@p0, '10:00', @p1, @p2)", Date.Today, admit, d)
+            Next
+        End Using
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.MDIParent1.DischargeToolStripMenuItem1.PerformClick()
+        Dim list As VeldaBex.Dislist = forms.Dislist
+        list.DataGridView1.CurrentCell = list.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) CInt(r.Cells(0).Value) = discharge).Cells(0)
+        Dim viewer As New Timer With {.Interval = 300}
+        AddHandler viewer.Tick, Sub() Application.OpenForms.OfType(Of VeldaBex.ReportView)().ToList().ForEach(Sub(v) v.Close())
+        viewer.Start()
+        list.PrintToolStripButton.PerformClick()
+        viewer.Dispose()
+        Assert.Equal({discharge, admit}, {VeldaBex.glob.UP, VeldaBex.glob.od})
+        list.ModifyToolStripButton.PerformClick()
+        Dim edit As VeldaBex.FDischarge = forms.MDIParent1.SplitContainer1.Panel2.Controls.OfType(Of VeldaBex.FDischarge)().Single()
+        Assert.Equal({CStr(discharge), CStr(admit), "Cold"}, {edit.DID.Text, edit.LAdmitID.Text, edit.Dignosis.Text})
+        edit.Close()
+        list.Close()
+    End Sub
+
     ' Delete and Modify in a discharge list that shows no discharge (an ID searched for is not there)
     ' do nothing, where they threw on the missing row.
     <Fact>

@@ -37,8 +37,8 @@ Public Class Dislist
     End Sub
 
     Private Sub asetup()
-        ' With no rows the grid is disabled. Otherwise the first sorted row becomes the default
-        ' selection for Print and Modify.
+        ' With no rows the grid is disabled. Otherwise the IDs of the first sorted row are read;
+        ' Print and Modify read the current row's.
         If a = 0 Then
             DataGridView1.Enabled = False
         Else
@@ -270,8 +270,12 @@ Public Class Dislist
     End Sub
 
     Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
-        ' G.UP takes the discharge ID and G.od the admit ID from the last selected row before the
-        ' report is opened.
+        ' G.UP takes the discharge ID and G.od the admit ID from the current row before the
+        ' report is opened. An empty list has no discharge to print.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
+        rind = DataGridView1.CurrentRow.Index
+        b = CInt(DataGridView1.Item(0, rind).Value)
+        c = CInt(DataGridView1.Item(1, rind).Value)
         G.UP = b
         G.od = c
         sFunctions.setReportViewer("DischargeReport")
@@ -372,6 +376,9 @@ Public Class Dislist
         ' G.FD is 1 only while Modify is used. Load, close and the empty-list reset set it back to
         ' 0. An empty list has no discharge to edit.
         If DataGridView1.CurrentRow Is Nothing Then Exit Sub
+        rind = DataGridView1.CurrentRow.Index
+        b = CInt(DataGridView1.Item(0, rind).Value)
+        c = CInt(DataGridView1.Item(1, rind).Value)
         G.FD = 1
         G.od = c
         G.UP = b
