@@ -226,4 +226,24 @@ Public Class ListFormsTests
         Assert.Empty(forms.MDIParent1.SplitContainer1.Panel2.Controls.OfType(Of VeldaBex.FDischarge)())
         list.Close()
     End Sub
+
+    ' The patient list shows the clicked patient's photo, or none: a patient without one does not
+    ' keep the photo of the patient clicked before.
+    <Fact>
+    Public Sub PatientListDropsThePhotoOfThePatientBefore()
+        Dim withPhoto, without As Integer
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString), bmp As New Drawing.Bitmap(4, 4), png As New IO.MemoryStream()
+            bmp.Save(png, Drawing.Imaging.ImageFormat.Png)
+            cn.Open()
+            withPhoto = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID, image) VALUES ('Mr', 'Photo', @p0, 0, @p1)", Date.Today, png.ToArray())
+            without = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', 'No photo', @p0, 0)", Date.Today)
+        End Using
+        Dim f As New VeldaBex.PLforOPD
+        f.Show()
+        ClickRow(f.DataGridView1, withPhoto)
+        Dim photo As Drawing.Image = VeldaBex.My.MyProject.Forms.MDIParent1.Mpic1.Image
+        ClickRow(f.DataGridView1, without)
+        Assert.NotSame(photo, VeldaBex.My.MyProject.Forms.MDIParent1.Mpic1.Image)
+        f.Dispose()
+    End Sub
 End Class

@@ -60,8 +60,9 @@ Public Class PLforOPD
         Dim r As Data.DataRow = Me.DS.Popdview1.Rows(0)
         MDIParent1.L1.Text = r(1) & ". " & r(2)
         MDIParent1.L2.Text = r(3)
-        ' With no photo, the main window keeps whatever image it already shows.
+        ' With no photo, the main window shows the clinic icon, not the photo of a patient before.
         If r(4) Is DBNull.Value Then
+            MDIParent1.Mpic1.Image = My.Resources.Hospital_icon
         Else
 
             Dim img() As Byte = DirectCast(r(4), Byte())
