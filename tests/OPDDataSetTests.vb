@@ -73,6 +73,28 @@ Public Class OPDDataSetTests
     End Sub
 
     <Fact>
+    Public Sub CertificateOfAPatientWithoutPhotoShowsThePatient()
+        ' Dcert: a click on the certificate of a patient registered without a photo shows that patient.
+        Dim cer As Integer = New Random().Next(100000, 900000)
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim patient = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', 'No Photo', @p0, 0)", Date.Today)
+            Dim opd = Insert(cn, "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES (@p0, 0, @p1, '10:00', 0)", patient, Date.Today)
+            Dim cmd As New SqlCommand("INSERT INTO MedCertificate (CerID, OPDID, IllnessDetails, DisDate, Time) VALUES (@p0, @p1, 'Flu', @p2, '11:00')", cn)
+            cmd.Parameters.AddWithValue("@p0", cer)
+            cmd.Parameters.AddWithValue("@p1", opd)
+            cmd.Parameters.AddWithValue("@p2", Date.Today)
+            cmd.ExecuteNonQuery()
+        End Using
+        Dim f As New VeldaBex.Dcert()
+        f.Show()
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes(0)
+        ClickRow(f.DataGridView1, cer)
+        Assert.Equal("Mr. No Photo", VeldaBex.My.MyProject.Forms.MDIParent1.L1.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub TreatmentListsTheChosenCategorysDrugsAndTheChosenDrugsTypes()
         ' ptreat: picking a category lists its drugs, picking a drug its types, and Add takes both.
         Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 6)
