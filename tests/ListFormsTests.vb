@@ -227,23 +227,34 @@ Public Class ListFormsTests
         list.Close()
     End Sub
 
-    ' The patient list shows the clicked patient's photo, or none: a patient without one does not
-    ' keep the photo of the patient clicked before.
+    ' The patient, doctor and contact lists show the clicked person's photo, or none: a person
+    ' without one does not keep the photo of the person clicked before.
     <Fact>
-    Public Sub PatientListDropsThePhotoOfThePatientBefore()
-        Dim withPhoto, without As Integer
+    Public Sub PersonListsDropThePhotoOfThePersonBefore()
+        FormsOpenTests.SignIn()
+        Dim ids(5) As Integer
         Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString), bmp As New Drawing.Bitmap(4, 4), png As New IO.MemoryStream()
             bmp.Save(png, Drawing.Imaging.ImageFormat.Png)
             cn.Open()
-            withPhoto = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID, image) VALUES ('Mr', 'Photo', @p0, 0, @p1)", Date.Today, png.ToArray())
-            without = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID) VALUES ('Mr', 'No photo', @p0, 0)", Date.Today)
+            For i As Integer = 0 To 1
+                Dim photo As Object = If(i = 0, CObj(png.ToArray()), DBNull.Value)
+                ids(i) = Insert(cn, "INSERT INTO PatientDB (Title, PName, Entrydate, LedgerID, image) VALUES ('Mr', 'Photo', @p0, 0, @p1)", Date.Today, photo)
+                ids(2 + i) = Insert(cn, "INSERT INTO DocDB (Title, DocName, Type, Entrydate, LedgerID, image) VALUES ('Dr', 'Photo', 0, @p0, 0, @p1)", Date.Today, photo)
+                ids(4 + i) = Insert(cn, "INSERT INTO Abook (Title, Aname, image) VALUES ('Mr', 'Photo', @p0)", photo)
+            Next
         End Using
-        Dim f As New VeldaBex.PLforOPD
-        f.Show()
-        ClickRow(f.DataGridView1, withPhoto)
-        Dim photo As Drawing.Image = VeldaBex.My.MyProject.Forms.MDIParent1.Mpic1.Image
-        ClickRow(f.DataGridView1, without)
-        Assert.NotSame(photo, VeldaBex.My.MyProject.Forms.MDIParent1.Mpic1.Image)
-        f.Dispose()
+        Dim patients As New VeldaBex.PLforOPD, doctors As New VeldaBex.Doctorlist, contacts As New VeldaBex.Abooklist
+        Dim lists() As Form = {patients, doctors, contacts}
+        Dim grids() As DataGridView = {patients.DataGridView1, doctors.DataGridView1, contacts.DataGridView1}
+        For k As Integer = 0 To 2
+            lists(k).Show()
+            ClickRow(grids(k), ids(2 * k))
+            Dim photo As Drawing.Image = VeldaBex.My.MyProject.Forms.MDIParent1.Mpic1.Image
+            ClickRow(grids(k), ids(2 * k + 1))
+            Assert.NotSame(photo, VeldaBex.My.MyProject.Forms.MDIParent1.Mpic1.Image)
+        Next
+        For Each f As Form In lists
+            f.Dispose()
+        Next
     End Sub
 End Class

@@ -69,9 +69,9 @@ Public Class Abooklist
         ' Columns are read by position, so values "A" and "B" in columns 1 and 2 show as "A. B".
         MDIParent1.L1.Text = p6(1) & ". " & p6(2)
 
-        ' A null photo leaves the main window's previous picture in place.
+        ' A null photo shows the clinic icon, not the picture of the contact before.
         If p6(3) Is DBNull.Value Then
-
+            MDIParent1.Mpic1.Image = My.Resources.Hospital_icon
         Else
             Dim mby() As Byte
             mby = p6(3)

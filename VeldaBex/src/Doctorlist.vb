@@ -63,9 +63,9 @@ Public Class Doctorlist
         MDIParent1.L1.Text = R(1) & ". " & R(2)
         MDIParent1.L2.Text = R(5)
 
-        ' A null photo leaves the previous image in Mpic1.
+        ' A null photo shows the clinic icon, not the photo of the doctor before.
         If R(4) Is DBNull.Value Then
-
+            MDIParent1.Mpic1.Image = My.Resources.Hospital_icon
         Else
             Dim MyDataImage() As Byte = R(4)
             Dim myStream As New MemoryStream(MyDataImage)
