@@ -240,13 +240,23 @@ Public Class CreditNote
                     For Each row As DataRow In VeldaBexDataSet.TransactionDetails
                         row(1) = GAtr.TransactionID
                     Next
-                    Call SyncData()
+                    If Not SyncData() Then
+                        ' The header goes with the lines already written (ON DELETE CASCADE), and
+                        ' those lines are new again, so the next Save posts the voucher once.
+                        Dim cmd As New SqlClient.SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", .TransactionsTableAdapter.Connection)
+                        cmd.Parameters.AddWithValue("@TransID", GAtr.TransactionID)
+                        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                        For Each row As DataRow In VeldaBexDataSet.TransactionDetails
+                            If row.RowState = DataRowState.Unchanged Then row.SetAdded()
+                        Next
+                        Exit Sub
+                    End If
                     ' 12 is the same value passed to setGenerator for txtDocNo in RefereshForm.
                     Dh.Update(12)
                 Case "Update"
                     Dim RowCur As DataRow = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
                     .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
-                    Call SyncData()
+                    If Not SyncData() Then Exit Sub
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
             End Select
         End With
@@ -254,15 +264,17 @@ Public Class CreditNote
         Call RefereshForm()
     End Sub
 
-    Private Sub SyncData()
+    Private Function SyncData() As Boolean
         Dim sCname As Integer = 0
         Try
-            ' Errors are only shown. The save still goes on to reload the list and reset the form.
+            ' On an error the lines stay on the form, and the caller neither reloads nor resets it.
             Dim changes As IDictionary = TransactionDetailsTableAdapter.Synchronize(VeldaBexDataSet.TransactionDetails, sCname)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     Private Sub txtChkDate_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         txtChkNo.ReadOnly = False
