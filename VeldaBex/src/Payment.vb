@@ -236,14 +236,24 @@ Public Class Payment
                         row(1) = GAtr.TransactionID
                     Next
 
-                    SyncData()
+                    If Not SyncData() Then
+                        ' The header goes with the lines already written (ON DELETE CASCADE), and
+                        ' those lines are new again, so the next Save posts the voucher once.
+                        Dim cmd As New SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", .TransactionsTableAdapter.Connection)
+                        cmd.Parameters.AddWithValue("@TransID", GAtr.TransactionID)
+                        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                        For Each row As DataRow In Me.VeldaBexDataSet.TransactionDetails
+                            If row.RowState = DataRowState.Unchanged Then row.SetAdded()
+                        Next
+                        Exit Sub
+                    End If
                     ' This uses the same 9 that RefereshForm passes to setGenerator.
                     Dh.Update(9)
 
                 Case "Update"
                     Dim rowIndex As DataRow = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
                     .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
-                    SyncData()
+                    If Not SyncData() Then Exit Sub
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
 
 
@@ -255,16 +265,18 @@ Public Class Payment
 
     End Sub
 
-    Private Sub SyncData()
+    Private Function SyncData() As Boolean
         Dim updatedRows As Integer = 0
         Try
-            ' An exception here is only shown in a message box, and btnSave_Click still refills
-            ' the list and clears the form afterwards.
+            ' An exception here is shown in a message box, and btnSave_Click then leaves the list
+            ' and the form as they are.
             Dim errors As IDictionary = Me.TransactionDetailsTableAdapter.Synchronize(Me.VeldaBexDataSet.TransactionDetails, updatedRows)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     Private Sub txtChkDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         txtChkNo.ReadOnly = False
