@@ -1,3 +1,4 @@
+Imports System.Data.SqlClient
 Imports Xunit
 
 Public Class AccountsJobsTests
@@ -84,6 +85,50 @@ Public Class AccountsJobsTests
         Assert.Equal({"500.00", "300.00"}, {journal.txtDebit.Text, journal.txtCredit.Text})
         Assert.Equal(1, Press(AddressOf journal.btnSave.PerformClick))
         Assert.Equal(2, lines.Count)
+        journal.Close()
+    End Sub
+
+    ' SQL Server refuses a line whose amount is too large for the decimal(18,2) columns; the stand-in
+    ' stores it, so this index refuses it there too (abs of the smallest integer overflows).
+    Private Const RefuseHugeAmounts As String = "CREATE INDEX HugeAmount ON TransactionDetails (abs(CASE WHEN DR + CR >= 10000000000000000 THEN -9223372036854775807 - 1 ELSE 0 END))"
+
+    ' A journal whose third line is refused posts nothing and keeps its lines and number; saved again
+    ' with that amount put right, it is posted once with all four lines.
+    <Fact>
+    Public Sub JournalWithARefusedLineIsNotPostedAndKeepsItsLines()
+        FormsOpenTests.SignIn()
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.Journal.Close()
+        VeldaBex.GlobAttributes.FrmStatus = 0
+        Dim journal As VeldaBex.Journal = forms.Journal
+        journal.Show()
+        Dim grid As DataGridView = journal.DataGridView1
+        Type(grid, 3, 0, "OPD Charges") : Type(grid, 4, 0, "1")
+        Type(grid, 2, 1, "CR") : Type(grid, 3, 1, "IPD Charges") : Type(grid, 5, 1, "1")
+        Type(grid, 2, 2, "DR") : Type(grid, 3, 2, "OPD Charges") : Type(grid, 4, 2, "10000000000000000")
+        Type(grid, 2, 3, "CR") : Type(grid, 3, 3, "IPD Charges") : Type(grid, 5, 3, "10000000000000000")
+        grid.CurrentCell = grid(2, 4)
+        Dim docNo As String = journal.txtDocNo.Text
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim vouchers As New SqlCommand("SELECT COUNT(*) FROM Transactions", cn)
+            Dim lines As New SqlCommand("SELECT COUNT(*) FROM TransactionDetails", cn)
+            Dim counts = Function() New Integer() {CInt(vouchers.ExecuteScalar()), CInt(lines.ExecuteScalar())}
+            Dim before() As Integer = counts()
+            Call New SqlCommand(RefuseHugeAmounts, cn).ExecuteNonQuery()
+            Try
+                Assert.Equal(1, Press(AddressOf journal.btnSave.PerformClick))
+            Finally
+                Call New SqlCommand("DROP INDEX HugeAmount", cn).ExecuteNonQuery()
+            End Try
+            Assert.Equal(before, counts())
+            Assert.Equal(4, journal.VeldaBexDataSet.TransactionDetails.Count)
+            Assert.Equal(docNo, journal.txtDocNo.Text)
+
+            Type(grid, 4, 2, "2") : Type(grid, 5, 3, "2")
+            Assert.Equal(0, Press(AddressOf journal.btnSave.PerformClick))
+            Assert.Equal({before(0) + 1, before(1) + 4}, counts())
+        End Using
         journal.Close()
     End Sub
 

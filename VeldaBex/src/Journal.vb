@@ -251,13 +251,23 @@ Public Class Journal
                         ' writes them.
                         drDet(1) = GAtr.TransactionID
                     Next
-                    Call SyncData()
+                    If Not SyncData() Then
+                        ' The header goes with the lines already written (ON DELETE CASCADE), and
+                        ' those lines are new again, so the next Save posts the voucher once.
+                        Dim cmd As New SqlClient.SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", .TransactionsTableAdapter.Connection)
+                        cmd.Parameters.AddWithValue("@TransID", GAtr.TransactionID)
+                        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                        For Each drDet As DataRow In Me.VeldaBexDataSet.TransactionDetails
+                            If drDet.RowState = DataRowState.Unchanged Then drDet.SetAdded()
+                        Next
+                        Exit Sub
+                    End If
                     ''IncremetDocument
                     Dh.Update(11)
                 Case "Update"
                     Dim drTran As DataRow = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
                     .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
-                    Call SyncData()
+                    If Not SyncData() Then Exit Sub
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
             End Select
 
@@ -268,15 +278,17 @@ Public Class Journal
 
         End With
     End Sub
-    Private Sub SyncData()
+    Private Function SyncData() As Boolean
         Dim nChanges As Integer = 0
         Try
             Dim changes As IDictionary = Me.TransactionDetailsTableAdapter.Synchronize(Me.VeldaBexDataSet.TransactionDetails, nChanges)
         Catch ex As Exception
-            ' Errors are only shown in a message box, and the save flow continues after it.
+            ' Errors are shown in a message box, and the save stops there with the form as it is.
             MsgBox(ex.Message)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     Private Sub txtChkDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         txtChkNo.ReadOnly = False
