@@ -236,14 +236,24 @@ Public Class Receipt
                     For Each row01 In VeldaBexDataSet.TransactionDetails
                         row01.Item(1) = GAtr.TransactionID
                     Next
-                    SyncData()
+                    If Not SyncData() Then
+                        ' The header goes with the lines already written (ON DELETE CASCADE), and
+                        ' those lines are new again, so the next Save posts the voucher once.
+                        Dim cmd As New SqlClient.SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", .TransactionsTableAdapter.Connection)
+                        cmd.Parameters.AddWithValue("@TransID", GAtr.TransactionID)
+                        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                        For Each row01 In VeldaBexDataSet.TransactionDetails
+                            If row01.RowState = DataRowState.Unchanged Then row01.SetAdded()
+                        Next
+                        Exit Sub
+                    End If
                     ' This 10 matches the setGenerator call in RefereshForm.
                     Dh.Update(10) 'Set Generator for TransactionsTable
                 Case "Update"
                     row = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
                     ' This passes the cheque values set above, empty when the panel is hidden.
                     .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
-                    SyncData()
+                    If Not SyncData() Then Exit Sub
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
             End Select
         End With
@@ -251,16 +261,17 @@ Public Class Receipt
         G.UP = 0
         RefereshForm()
     End Sub
-    Private Sub SyncData()
+    Private Function SyncData() As Boolean
         Dim ProjID As Integer = 0
-        ' A failure here is only shown. The header written above stays, and the form is still
-        ' reset.
+        ' A failure here is shown and returns False, and the form keeps its lines.
         Try
             Dim result = TransactionDetailsTableAdapter.Synchronize(VeldaBexDataSet.TransactionDetails, ProjID)
         Catch ex As System.Exception
             MsgBox(ex.Message)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
     Private Sub txtChkDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         txtChkNo.ReadOnly = False
     End Sub
