@@ -244,20 +244,30 @@ Public Class Contra
                     Next
                     ' The header is written before the details, so the details sync against an
                     ' existing TransID.
-                    SyncData()
+                    If Not SyncData() Then
+                        ' The header goes with the lines already written (ON DELETE CASCADE), and
+                        ' those lines are new again, so the next Save posts the voucher once.
+                        Dim cmd As New SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", .TransactionsTableAdapter.Connection)
+                        cmd.Parameters.AddWithValue("@TransID", GAtr.TransactionID)
+                        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                        For Each dRow In VeldaBexDataSet.TransactionDetails
+                            If dRow.RowState = DataRowState.Unchanged Then dRow.SetAdded()
+                        Next
+                        Exit Sub
+                    End If
                     Dh.Update(8)
 
                 Case "Update"
                     tRow = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
                     .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
-                    SyncData()
+                    If Not SyncData() Then Exit Sub
                     .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
 
             End Select
 
             TransactionList.TransactionsTableAdapter.Fill(TransactionList.VeldaBexDataSet.Transactions)
 
-            ' After a save or an update the form always returns to a new voucher.
+            ' After a save or an update the form returns to a new voucher.
             RefereshForm()
 
         End With
@@ -265,19 +275,21 @@ Public Class Contra
 
     End Sub
 
-    Private Sub SyncData()
+    Private Function SyncData() As Boolean
 
         Dim RowsAffected As Integer = 0
         Try
 
             Dim Result As System.Collections.IDictionary
 
-            ' Sync errors are shown but not rethrown, and the form is still reset afterwards.
+            ' Sync errors are shown but not rethrown, and the caller keeps the form as it is.
             Result = TransactionDetailsTableAdapter.Synchronize(VeldaBexDataSet.TransactionDetails, RowsAffected)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     Private Sub txtChkDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         txtChkNo.ReadOnly = False
