@@ -132,6 +132,49 @@ Public Class AccountsJobsTests
         journal.Close()
     End Sub
 
+    ' A debit note whose changed lines are refused stays open for update with the changes, and
+    ' updates once they are put right.
+    <Fact>
+    Public Sub DebitNoteWithRefusedLinesStaysOpenWithTheChanges()
+        FormsOpenTests.SignIn()
+        Dim transID As Integer = CInt(New VeldaBex.VeldaBexDataSetTableAdapters.TransactionsTableAdapter().InsertQuery("DN-2", Today, "Debit Note", "", "", "to change"))
+        Dim ds As New VeldaBex.VeldaBexDataSet
+        For Each side As String In {"DR", "CR"}
+            Dim line As VeldaBex.VeldaBexDataSet.TransactionDetailsRow = ds.TransactionDetails.NewTransactionDetailsRow()
+            line.TransID = transID : line.TranType = side : line.LedgerID = If(side = "DR", 3, 1)
+            line.DR = If(side = "DR", 40D, 0D) : line.CR = If(side = "CR", 40D, 0D)
+            ds.TransactionDetails.AddTransactionDetailsRow(line)
+        Next
+        Dim lines As New VeldaBex.VeldaBexDataSetTableAdapters.TransactionDetailsTableAdapter()
+        lines.Synchronize(ds.TransactionDetails, 0)
+
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.TransactionList.Close() : forms.DebitNote.Close() ' reopened, they load afresh
+        VeldaBex.GlobAttributes.TransactionID = transID
+        VeldaBex.GlobAttributes.FrmStatus = 1 ' as Modify on the transaction list sets it
+        Dim note As VeldaBex.DebitNote = forms.DebitNote
+        note.Show()
+        Type(note.DataGridView1, 4, 0, "10000000000000000") : Type(note.DataGridView1, 5, 1, "10000000000000000")
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Call New SqlCommand(RefuseHugeAmounts, cn).ExecuteNonQuery()
+            Try
+                Assert.Equal(1, Press(AddressOf note.btnSave.PerformClick))
+            Finally
+                Call New SqlCommand("DROP INDEX HugeAmount", cn).ExecuteNonQuery()
+            End Try
+        End Using
+        Assert.Equal("Update", note.btnSave.Text)
+        Assert.Equal(10000000000000000D, note.VeldaBexDataSet.TransactionDetails(0).DR)
+        Type(note.DataGridView1, 4, 0, "50") : Type(note.DataGridView1, 5, 1, "50")
+        Assert.Equal(0, Press(AddressOf note.btnSave.PerformClick))
+        note.Close()
+        VeldaBex.GlobAttributes.FrmStatus = 0
+
+        lines.Fill(ds.TransactionDetails, transID)
+        Assert.Equal(50D, ds.TransactionDetails.Select("TranType = 'CR'")(0)("CR"))
+    End Sub
+
     ''' <summary>Types the text into the grid's cell as the user does: enters the cell, edits it, leaves the edit.</summary>
     Private Shared Sub Type(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer, ByVal text As String)
         grid.CurrentCell = grid(column, row)

@@ -248,13 +248,23 @@ Public Class DebitNote
                         For Each dRow In Me.VeldaBexDataSet.TransactionDetails
                             dRow(1) = GAtr.TransactionID
                         Next
-                        SyncData()
+                        If Not SyncData() Then
+                            ' The header goes with the lines already written (ON DELETE CASCADE), and
+                            ' those lines are new again, so the next Save posts the voucher once.
+                            Dim cmd As New SqlClient.SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", .TransactionsTableAdapter.Connection)
+                            cmd.Parameters.AddWithValue("@TransID", GAtr.TransactionID)
+                            cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                            For Each dRow In Me.VeldaBexDataSet.TransactionDetails
+                                If dRow.RowState = DataRowState.Unchanged Then dRow.SetAdded()
+                            Next
+                            Exit Sub
+                        End If
                         Dh.Update(13)
                     Case "Update"
                         Dim r As DataRow
                         r = .VeldaBexDataSet.Transactions.Rows.Find(GAtr.TransactionID)
                         .TransactionsTableAdapter.UpdateQuery(txtDocNo.Text, dtTransDate.Value.Date, GAtr.VouType, ChkNo, ChkDate, txtAddress.Text, GAtr.TransactionID, GAtr.TransactionID)
-                        SyncData()
+                        If Not SyncData() Then Exit Sub
                         .TransactionsTableAdapter.Fill(.VeldaBexDataSet.Transactions)
                 End Select
                 TransactionList.TransactionsTableAdapter.Fill(TransactionList.VeldaBexDataSet.Transactions)
@@ -263,16 +273,18 @@ Public Class DebitNote
         End If
     End Sub
 
-    Private Sub SyncData()
+    Private Function SyncData() As Boolean
         Dim curentStatuses As Integer = 0
         Dim syncErrors As IDictionary
         Try
-            ' Errors are only shown, so the caller still reloads and resets the form.
+            ' Errors are shown and return False, so the caller keeps the form as it is.
             syncErrors = TransactionDetailsTableAdapter.Synchronize(Me.VeldaBexDataSet.TransactionDetails, curentStatuses)
         Catch exceptionDetails As Exception
             MsgBox(exceptionDetails.Message)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     Private Sub txtChkDate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         txtChkNo.ReadOnly = False
