@@ -175,6 +175,43 @@ Public Class AccountsJobsTests
         Assert.Equal(50D, ds.TransactionDetails.Select("TranType = 'CR'")(0)("CR"))
     End Sub
 
+    ' A payment opened after an OPD bill was saved starts without the bill's lines, so it cannot
+    ' move them, although the transaction list was loaded before the bill.
+    <Fact>
+    Public Sub NewPaymentAfterAnOPDBillStartsWithoutItsLines()
+        FormsOpenTests.SignIn()
+        Dim transID As Integer = CInt(New VeldaBex.VeldaBexDataSetTableAdapters.TransactionsTableAdapter().InsertQuery("PV-1", Today, "Payment", "", "", "paid"))
+        Dim ds As New VeldaBex.VeldaBexDataSet
+        For Each side As String In {"DR", "CR"}
+            Dim line As VeldaBex.VeldaBexDataSet.TransactionDetailsRow = ds.TransactionDetails.NewTransactionDetailsRow()
+            line.TransID = transID : line.TranType = side : line.LedgerID = If(side = "DR", 1, 3)
+            line.DR = If(side = "DR", 30D, 0D) : line.CR = If(side = "CR", 30D, 0D)
+            ds.TransactionDetails.AddTransactionDetailsRow(line)
+        Next
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.TransactionDetailsTableAdapter().Synchronize(ds.TransactionDetails, 0)
+        Dim forms = VeldaBex.My.MyProject.Forms
+        forms.TransactionList.Close() : forms.Payment.Close()
+        forms.MDIParent1.DisplayTransactionsToolStripMenuItem.PerformClick()
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim cmd As New SqlCommand("INSERT INTO PatientDB (PName, LedgerID, Entrydate) VALUES ('Paying Patient', 3, @d); " &
+                "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES ((SELECT MAX(PatientID) FROM PatientDB), 0, @d, '10:00', 0)", cn)
+            cmd.Parameters.AddWithValue("@d", Today)
+            cmd.ExecuteNonQuery()
+        End Using
+        VeldaBex.GlobAttributes.FrmStatus = 0
+        Dim bill As New VeldaBex.Invoice
+        bill.Show()
+        Press(AddressOf bill.btnSave.PerformClick, True)
+        bill.Close()
+
+        Dim payment As VeldaBex.Payment = forms.Payment
+        payment.Show()
+        Assert.Equal(0, payment.VeldaBexDataSet.TransactionDetails.Count)
+        payment.Close()
+        forms.TransactionList.Close()
+    End Sub
+
     ''' <summary>Types the text into the grid's cell as the user does: enters the cell, edits it, leaves the edit.</summary>
     Private Shared Sub Type(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer, ByVal text As String)
         grid.CurrentCell = grid(column, row)

@@ -64,7 +64,8 @@ Public Class Contra
 
     Private Sub RefereshForm()
         GAtr.TransactionID = TransactionList.VeldaBexDataSet.GenerateID("Transactions", "TransID")
-        TransactionDetailsTableAdapter.Fill(VeldaBexDataSet.TransactionDetails, GAtr.TransactionID)
+        ' Cleared, not filled for that ID, which a bill saved since the list was filled may hold.
+        VeldaBexDataSet.TransactionDetails.Clear()
         Diff = 0
         PnlTranMode.Visible = False
 

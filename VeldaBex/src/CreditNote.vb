@@ -60,10 +60,10 @@ Public Class CreditNote
     End Sub
 
     Private Sub RefereshForm()
-        ' ClearBeforeFill is set, so this fill drops the previous voucher's lines before loading
-        ' rows for the new ID.
+        ' The previous voucher's lines are dropped. None are loaded for the generated ID: a bill
+        ' saved since the transaction list was filled may already hold it.
         GAtr.TransactionID = TransactionList.VeldaBexDataSet.GenerateID("Transactions", "TransID")
-        TransactionDetailsTableAdapter.Fill(VeldaBexDataSet.TransactionDetails, GAtr.TransactionID)
+        VeldaBexDataSet.TransactionDetails.Clear()
         Diff = 0
         PnlTranMode.Visible = False
         txtDebit.Text = "0.00"

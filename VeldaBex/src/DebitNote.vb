@@ -72,9 +72,10 @@ Public Class DebitNote
 
     Private Sub RefereshForm()
         ' The generated ID only ties unsaved lines together. On Save it is replaced by the ID that
-        ' InsertQuery returns.
+        ' InsertQuery returns. No lines are loaded for it: a bill saved since the transaction list
+        ' was filled may already hold it.
         GAtr.TransactionID = TransactionList.VeldaBexDataSet.GenerateID("Transactions", "TransID")
-        Me.TransactionDetailsTableAdapter.Fill(Me.VeldaBexDataSet.TransactionDetails, GAtr.TransactionID)
+        Me.VeldaBexDataSet.TransactionDetails.Clear()
         Diff = 0
         PnlTranMode.Visible = False
         txtDebit.Text = "0.00"

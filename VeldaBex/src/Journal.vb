@@ -64,10 +64,10 @@ Public Class Journal
     End Sub
     Private Sub RefereshForm()
 
-        ' Filling with a freshly generated ID leaves only the rows for that ID, because
-        ' ClearBeforeFill is True.
+        ' The lines are cleared, not filled for the generated ID: a bill saved since the
+        ' transaction list was filled may already hold that ID.
         GAtr.TransactionID = VeldaBex.TransactionList.VeldaBexDataSet.GenerateID("Transactions", "TransID")
-        Me.TransactionDetailsTableAdapter.Fill(Me.VeldaBexDataSet.TransactionDetails, CType(GAtr.TransactionID, System.Nullable(Of Integer)))
+        Me.VeldaBexDataSet.TransactionDetails.Clear()
         Diff = 0
         PnlTranMode.Visible = False
         txtDebit.Text = "0.00"

@@ -58,9 +58,10 @@ Public Class Payment
     End Sub
 
     Private Sub RefereshForm()
-        ' A fresh ID is generated, and filling details for it empties the grid.
+        ' A fresh ID is generated and the grid is emptied. No lines are loaded for that ID: a bill
+        ' saved since the transaction list was filled may already hold it.
         GAtr.TransactionID = TransactionList.VeldaBexDataSet.GenerateID("Transactions", "TransID")
-        TransactionDetailsTableAdapter.Fill(Me.VeldaBexDataSet.TransactionDetails, GAtr.TransactionID)
+        Me.VeldaBexDataSet.TransactionDetails.Clear()
         Diff = 0
         PnlTranMode.Visible = False
         txtDebit.Text = "0.00"

@@ -67,9 +67,9 @@ Public Class Receipt
             GAtr.TransactionID = .VeldaBexDataSet.GenerateID("Transactions", "TransID")
         End With
         If G.UP = 0 Then
-            ' Filling with a newly generated ID goes through ClearBeforeFill, so the previous
-            ' voucher's lines are cleared.
-            TransactionDetailsTableAdapter.Fill(VeldaBexDataSet.TransactionDetails, GAtr.TransactionID)
+            ' The previous voucher's lines are cleared. None are loaded for the generated ID: a
+            ' bill saved since the transaction list was filled may already hold it.
+            VeldaBexDataSet.TransactionDetails.Clear()
         ElseIf G.UP = 1 Then
             st = "FRMOPD"
         Else
