@@ -90,7 +90,7 @@ Public Class AccountsJobsTests
 
     ' SQL Server refuses a line whose amount is too large for the decimal(18,2) columns; the stand-in
     ' stores it, so this index refuses it there too (abs of the smallest integer overflows).
-    Private Const RefuseHugeAmounts As String = "CREATE INDEX HugeAmount ON TransactionDetails (abs(CASE WHEN DR + CR >= 10000000000000000 THEN -9223372036854775807 - 1 ELSE 0 END))"
+    Friend Const RefuseHugeAmounts As String = "CREATE INDEX HugeAmount ON TransactionDetails (abs(CASE WHEN DR + CR >= 10000000000000000 THEN -9223372036854775807 - 1 ELSE 0 END))"
 
     ' A journal whose third line is refused posts nothing and keeps its lines and number; saved again
     ' with that amount put right, it is posted once with all four lines.

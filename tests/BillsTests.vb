@@ -31,6 +31,49 @@ Public Class BillsTests
         End Using
     End Sub
 
+    ' An OPD or IPD bill whose lines are refused (an amount too large for the decimal columns) posts
+    ' no voucher; saved again with the amount put right, each posts one.
+    <Fact>
+    Public Sub BillsWithARefusedLineAreNotPosted()
+        FormsOpenTests.SignIn()
+        Using cn As New SqlConnection(VeldaBex.My.MySettings.Default.OPDConnectionString)
+            cn.Open()
+            Dim cmd As New SqlCommand("INSERT INTO PatientDB (PName, LedgerID, Entrydate) VALUES ('Refused Patient', 3, @d); " &
+                "INSERT INTO OPDDB (PatientID, DoctID, Edate, Etime, MRNID) VALUES ((SELECT MAX(PatientID) FROM PatientDB), 0, @d, '10:00', 0); " &
+                "INSERT INTO Admit (OPDID, BedID, AdmitDate, Time, Dignosis, Ward, wcharge) VALUES ((SELECT MAX(OPDID) FROM OPDDB), 'B1', @d, '11:00', 'fever', 'General', 300)", cn)
+            cmd.Parameters.AddWithValue("@d", Today)
+            cmd.ExecuteNonQuery()
+            Dim vouchers As New SqlCommand("SELECT COUNT(*) FROM Transactions", cn)
+            Dim before As Integer = CInt(vouchers.ExecuteScalar())
+            VeldaBex.GlobAttributes.FrmStatus = 0
+            Dim opd As New VeldaBex.Invoice, ipd As New VeldaBex.AdInvoice
+            opd.Show()
+            opd.txtFreight.Focus()
+            opd.txtFreight.Text = "10000000000000000"
+            opd.txtNarration.Focus()
+            ipd.Show()
+            ipd.VeldaBexDataSet.InvItems.Rows.Add(Nothing, 0, 1, 10000000000000000D, 0D, 0D)
+            Call New SqlCommand(AccountsJobsTests.RefuseHugeAmounts, cn).ExecuteNonQuery()
+            Try
+                Press(AddressOf opd.btnSave.PerformClick, True)
+                Press(AddressOf ipd.btnSave.PerformClick, True)
+            Finally
+                Call New SqlCommand("DROP INDEX HugeAmount", cn).ExecuteNonQuery()
+            End Try
+            Assert.Equal(before, CInt(vouchers.ExecuteScalar()))
+
+            opd.txtFreight.Focus()
+            opd.txtFreight.Text = "100"
+            opd.txtNarration.Focus()
+            Press(AddressOf opd.btnSave.PerformClick, True)
+            ipd.VeldaBexDataSet.InvItems(0).Rate = 1000D
+            Press(AddressOf ipd.btnSave.PerformClick, True)
+            Assert.Equal(before + 2, CInt(vouchers.ExecuteScalar()))
+            opd.Close()
+            ipd.Close()
+        End Using
+    End Sub
+
     ''' <summary>Saves a new IPD bill of one item (rate 1000, tax 5 %, discount 10 %) for a new admission; returns its voucher.</summary>
     Private Shared Function SaveIPDBill() As Integer
         FormsOpenTests.SignIn()

@@ -229,6 +229,7 @@ Public Class AdInvoice
                 Catch ex As Exception
                     MsgBox(ex.Message)
                     Me.VeldaBexDataSet.TransactionDetails.RejectChanges()
+                    DeleteHeader(new_TransID)
                     Exit Sub
                 End Try
 
@@ -264,6 +265,12 @@ Public Class AdInvoice
                     aRecs = Me.InvItemsTableAdapter.Synchronize(Me.VeldaBexDataSet.InvItems, iSqlResult)
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    ' The items already written go with the header; all are new again for the next Save.
+                    DeleteHeader(new_TransID)
+                    For Each rw In Me.VeldaBexDataSet.InvItems.Rows
+                        If rw.RowState = DataRowState.Unchanged Then rw.SetAdded()
+                    Next
+                    Exit Sub
                 End Try
                 Dh.Update(TranscodeT.IPDInvoice)
                 MsgBox("Bill Dispatch Successfully..")
@@ -317,6 +324,7 @@ Public Class AdInvoice
                     aRecs = Me.InvItemsTableAdapter.Synchronize(Me.VeldaBexDataSet.InvItems, iSqlResult)
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    Exit Sub
                 End Try
                 ' Refilled so the list shows the header changes written by UpdateQuery.
                 TransactionList.TransactionsTableAdapter.Fill(TransactionList.VeldaBexDataSet.Transactions)
@@ -335,6 +343,14 @@ Public Class AdInvoice
         ' inserts.
         RefereshForm()
 
+    End Sub
+
+    ' Deletes a new bill's header after its lines or items failed; its lines, invoice and items
+    ' already written go with it (ON DELETE CASCADE), so the next Save posts the bill once.
+    Private Sub DeleteHeader(ByVal transID As Integer)
+        Dim cmd As New SqlClient.SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", TransactionList.TransactionsTableAdapter.Connection)
+        cmd.Parameters.AddWithValue("@TransID", transID)
+        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
     End Sub
 
     Private Sub DataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridView1.DataBindingComplete

@@ -193,7 +193,14 @@ Public Class Invoice
                 inRow.Item(10) = cmbSalesReg.SelectedValue
                 VeldaBexDataSet.Invoice.Rows.Add(inRow)
                 SyncData()
-                If syncFailed Then Exit Sub
+                If syncFailed Then
+                    ' The header goes with a line already written (ON DELETE CASCADE), so the next
+                    ' Save posts the bill once.
+                    Dim cmd As New SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", TransactionList.TransactionsTableAdapter.Connection)
+                    cmd.Parameters.AddWithValue("@TransID", new_TransID)
+                    cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                    Exit Sub
+                End If
                 Dh.Update(5)
                 MsgBox("Bill Dispatch Successfully..")
 
