@@ -105,6 +105,9 @@ Public Class RecordFormsTests
         list.PatientDBTableAdapter.Fill(list.DS.PatientDB)
         Dim p As DataRow = list.DS.PatientDB.Select("PName = 'Job " & Tag & "'").Single()
         Assert.Equal("Clerk", p("Job"))
+        Dim named As New VeldaBex.VeldaBexDataSet.LedgersDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.LedgersTableAdapter().Fill(named)
+        Assert.Single(named.Select("LedgerName = 'Job " & Tag & "'"))
 
         ' An edit whose ledger can't take the web address stays open.
         G.FD = 1
@@ -168,6 +171,9 @@ Public Class RecordFormsTests
         f.Dispose()
         list.DocDBTableAdapter.Fill(list.DS.DocDB)
         Dim id As Integer = list.DS.DocDB.Select("DocName = 'Doc C " & Tag & "'").Single()("DoctID")
+        Dim named As New VeldaBex.VeldaBexDataSet.LedgersDataTable
+        Call New VeldaBex.VeldaBexDataSetTableAdapters.LedgersTableAdapter().Fill(named)
+        Assert.Single(named.Select("LedgerName = 'Doc C " & Tag & "'"))
 
         G.FD = 1
         G.od = id

@@ -172,6 +172,9 @@ Public Class DoctorsEntry
             Doctorlist.DocDBTableAdapter.Update(Doctorlist.DS.DocDB)
         Catch ex As Exception
             Doctorlist.DS.DocDB.RejectChanges()
+            ' The ledger saved above for him goes too, so the next Save makes only one.
+            Me.VeldaBexDataSet.Ledgers.FindByLedgerID(LID).Delete()
+            LedgersTableAdapter.Update(Me.VeldaBexDataSet.Ledgers)
             MsgBox(ex.Message)
             saveFailed = True
 

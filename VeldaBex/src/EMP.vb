@@ -218,6 +218,9 @@ Par2:
         Catch ex As Exception
             Saved = False
             Employeelist.DS.EmployeeDB.RejectChanges()
+            ' The ledger saved above for him goes too, so the next Save makes only one.
+            VeldaBexDataSet.Ledgers.FindByLedgerID(LID).Delete()
+            LedgersTableAdapter.Update(VeldaBexDataSet.Ledgers)
             MsgBox(ex.Message)
         End Try
         ' Proposes the next ledger code, so the cleared form is ready for another entry.

@@ -233,6 +233,9 @@ Public Class PatientEntry
         Catch ex As Exception
             Saved = False
             VeldaBex.Patientslist.DS.PatientDB.RejectChanges()
+            ' The ledger saved above for him goes too, so the next Save makes only one.
+            Me.VeldaBexDataSet.Ledgers.FindByLedgerID(LID).Delete()
+            LedgersTableAdapter.Update(Me.VeldaBexDataSet.Ledgers)
             MsgBox(ex.Message)
 
         End Try
