@@ -229,7 +229,8 @@ Public Class AdInvoice
                 Catch ex As Exception
                     MsgBox(ex.Message)
                     Me.VeldaBexDataSet.TransactionDetails.RejectChanges()
-                    DeleteHeader(new_TransID)
+                    ' The header goes with any line already written, so the next Save posts the bill once.
+                    ClsFunctions.DeleteTransaction(TransactionList.TransactionsTableAdapter.Connection, new_TransID)
                     Exit Sub
                 End Try
 
@@ -266,7 +267,7 @@ Public Class AdInvoice
                 Catch ex As Exception
                     MsgBox(ex.Message)
                     ' The items already written go with the header; all are new again for the next Save.
-                    DeleteHeader(new_TransID)
+                    ClsFunctions.DeleteTransaction(TransactionList.TransactionsTableAdapter.Connection, new_TransID)
                     For Each rw In Me.VeldaBexDataSet.InvItems.Rows
                         If rw.RowState = DataRowState.Unchanged Then rw.SetAdded()
                     Next
@@ -343,14 +344,6 @@ Public Class AdInvoice
         ' inserts.
         RefereshForm()
 
-    End Sub
-
-    ' Deletes a new bill's header after its lines or items failed; its lines, invoice and items
-    ' already written go with it (ON DELETE CASCADE), so the next Save posts the bill once.
-    Private Sub DeleteHeader(ByVal transID As Integer)
-        Dim cmd As New SqlClient.SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", TransactionList.TransactionsTableAdapter.Connection)
-        cmd.Parameters.AddWithValue("@TransID", transID)
-        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
     End Sub
 
     Private Sub DataGridView1_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridView1.DataBindingComplete

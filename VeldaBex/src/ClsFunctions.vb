@@ -40,4 +40,14 @@ Public Class ClsFunctions
             Return k.GetBytes(16).SequenceEqual(b.Skip(16))
         End Using
     End Function
+
+    ''' <summary>
+    ''' Deletes the voucher header transID that a Save inserted before its lines failed; the lines,
+    ''' invoice and items already written go with it (ON DELETE CASCADE).
+    ''' </summary>
+    Public Shared Sub DeleteTransaction(ByVal cn As SqlClient.SqlConnection, ByVal transID As Integer)
+        Dim cmd As New SqlClient.SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", cn)
+        cmd.Parameters.AddWithValue("@TransID", transID)
+        cn.Open() : cmd.ExecuteNonQuery() : cn.Close()
+    End Sub
 End Class

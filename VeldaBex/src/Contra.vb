@@ -248,9 +248,7 @@ Public Class Contra
                     If Not SyncData() Then
                         ' The header goes with the lines already written (ON DELETE CASCADE), and
                         ' those lines are new again, so the next Save posts the voucher once.
-                        Dim cmd As New SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", .TransactionsTableAdapter.Connection)
-                        cmd.Parameters.AddWithValue("@TransID", GAtr.TransactionID)
-                        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                        ClsFunctions.DeleteTransaction(.TransactionsTableAdapter.Connection, GAtr.TransactionID)
                         For Each dRow In VeldaBexDataSet.TransactionDetails
                             If dRow.RowState = DataRowState.Unchanged Then dRow.SetAdded()
                         Next

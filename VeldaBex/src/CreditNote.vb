@@ -243,9 +243,7 @@ Public Class CreditNote
                     If Not SyncData() Then
                         ' The header goes with the lines already written (ON DELETE CASCADE), and
                         ' those lines are new again, so the next Save posts the voucher once.
-                        Dim cmd As New SqlClient.SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", .TransactionsTableAdapter.Connection)
-                        cmd.Parameters.AddWithValue("@TransID", GAtr.TransactionID)
-                        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                        ClsFunctions.DeleteTransaction(.TransactionsTableAdapter.Connection, GAtr.TransactionID)
                         For Each row As DataRow In VeldaBexDataSet.TransactionDetails
                             If row.RowState = DataRowState.Unchanged Then row.SetAdded()
                         Next

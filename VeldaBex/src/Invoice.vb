@@ -196,9 +196,7 @@ Public Class Invoice
                 If syncFailed Then
                     ' The header goes with a line already written (ON DELETE CASCADE), so the next
                     ' Save posts the bill once.
-                    Dim cmd As New SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", TransactionList.TransactionsTableAdapter.Connection)
-                    cmd.Parameters.AddWithValue("@TransID", new_TransID)
-                    cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                    ClsFunctions.DeleteTransaction(TransactionList.TransactionsTableAdapter.Connection, new_TransID)
                     Exit Sub
                 End If
                 Dh.Update(5)

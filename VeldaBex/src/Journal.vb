@@ -254,9 +254,7 @@ Public Class Journal
                     If Not SyncData() Then
                         ' The header goes with the lines already written (ON DELETE CASCADE), and
                         ' those lines are new again, so the next Save posts the voucher once.
-                        Dim cmd As New SqlClient.SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", .TransactionsTableAdapter.Connection)
-                        cmd.Parameters.AddWithValue("@TransID", GAtr.TransactionID)
-                        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                        ClsFunctions.DeleteTransaction(.TransactionsTableAdapter.Connection, GAtr.TransactionID)
                         For Each drDet As DataRow In Me.VeldaBexDataSet.TransactionDetails
                             If drDet.RowState = DataRowState.Unchanged Then drDet.SetAdded()
                         Next

@@ -239,9 +239,7 @@ Public Class Receipt
                     If Not SyncData() Then
                         ' The header goes with the lines already written (ON DELETE CASCADE), and
                         ' those lines are new again, so the next Save posts the voucher once.
-                        Dim cmd As New SqlClient.SqlCommand("DELETE FROM Transactions WHERE TransID = @TransID", .TransactionsTableAdapter.Connection)
-                        cmd.Parameters.AddWithValue("@TransID", GAtr.TransactionID)
-                        cmd.Connection.Open() : cmd.ExecuteNonQuery() : cmd.Connection.Close()
+                        ClsFunctions.DeleteTransaction(.TransactionsTableAdapter.Connection, GAtr.TransactionID)
                         For Each row01 In VeldaBexDataSet.TransactionDetails
                             If row01.RowState = DataRowState.Unchanged Then row01.SetAdded()
                         Next
