@@ -294,7 +294,8 @@ Public Class PatientJobsTests
 
     ' A new employee whose ledger cannot be saved (a web address too long for it) is not linked to the
     ' ledger of the employee saved before him; the form keeps him, and once corrected he is saved on his own.
-    ' An edit with a web address or a city too long is not reported updated: the form stays open until it is corrected.
+    ' A new employee whose own row is refused (a salary too long for it) is kept too, and his ledger is not left behind.
+    ' An edit with a web address, a city or a salary too long is not reported updated: the form stays open until it is corrected.
     <Fact>
     Public Sub EmployeeIsSavedOnHisOwnLedger()
         FormsOpenTests.SignIn()
@@ -313,6 +314,10 @@ Public Class PatientJobsTests
         Next
         Assert.Equal("Emp B " & Tag, f.pname.Text, ignoreCase:=True)
         f.web.Text = "b.example"
+        f.Salary.Text = New String("9"c, 51)
+        Press(f.Button3)
+        Assert.Equal("Emp B " & Tag, f.pname.Text, ignoreCase:=True)
+        f.Salary.Text = "100"
         Press(f.Button3)
         f.Dispose()
         list.EmployeeDBTableAdapter.Fill(list.DS.EmployeeDB)
@@ -320,6 +325,7 @@ Public Class PatientJobsTests
         Dim ledgers As New VeldaBex.VeldaBexDataSet.LedgersDataTable
         Call New VeldaBex.VeldaBexDataSetTableAdapters.LedgersTableAdapter().Fill(ledgers)
         Assert.Equal("Emp B " & Tag, ledgers.FindByLedgerID(d("LedgerID"))?.LedgerName, ignoreCase:=True)
+        Assert.Single(ledgers.Select("LedgerName = 'Emp B " & Tag & "'"))
         VeldaBex.glob.FD = 1
         Dim id As Integer = d("EmployeeID")
         VeldaBex.glob.od = id
@@ -333,6 +339,10 @@ Public Class PatientJobsTests
         Press(f.Button3)
         Assert.False(f.IsDisposed)
         f.City.Text = "Pune"
+        f.Salary.Text = New String("9"c, 51)
+        Press(f.Button3)
+        Assert.False(f.IsDisposed)
+        f.Salary.Text = "200"
         Press(f.Button3)
         list.EmployeeDBTableAdapter.Fill(list.DS.EmployeeDB)
         Assert.Equal("Pune", list.DS.EmployeeDB.FindByEmployeeID(id).City)
